@@ -1,0 +1,56 @@
+Partial Class Frm_Home
+    Inherits Sunny.UI.UIPage
+
+    Friend WithEvents pnl9 As Panel
+    Friend WithEvents UiLine34 As Sunny.UI.UILine
+    Friend WithEvents UiLine35 As Sunny.UI.UILine
+    Friend WithEvents UiLine36 As Sunny.UI.UILine
+    Friend WithEvents UiLine37 As Sunny.UI.UILine
+    Friend WithEvents UiPanel10 As Sunny.UI.UIPanel
+    Friend WithEvents pnl8 As Panel
+    Friend WithEvents UiLine30 As Sunny.UI.UILine
+    Friend WithEvents UiLine31 As Sunny.UI.UILine
+    Friend WithEvents UiLine32 As Sunny.UI.UILine
+    Friend WithEvents UiLine33 As Sunny.UI.UILine
+    Friend WithEvents UiPanel9 As Sunny.UI.UIPanel
+    Friend WithEvents pnl7 As Panel
+    Friend WithEvents UiLine26 As Sunny.UI.UILine
+    Friend WithEvents UiLine27 As Sunny.UI.UILine
+    Friend WithEvents UiLine28 As Sunny.UI.UILine
+    Friend WithEvents UiLine29 As Sunny.UI.UILine
+    Friend WithEvents UiPanel8 As Sunny.UI.UIPanel
+    Friend WithEvents pnl6 As Panel
+    Friend WithEvents UiLine22 As Sunny.UI.UILine
+    Friend WithEvents UiLine23 As Sunny.UI.UILine
+    Friend WithEvents UiLine24 As Sunny.UI.UILine
+    Friend WithEvents UiLine25 As Sunny.UI.UILine
+    Friend WithEvents PictureBox1 As PictureBox
+    Friend WithEvents UiPanel15 As Sunny.UI.UIPanel
+    Friend WithEvents pnl13 As Panel
+    Friend WithEvents UiLine50 As Sunny.UI.UILine
+    Friend WithEvents UiLine51 As Sunny.UI.UILine
+    Friend WithEvents UiLine52 As Sunny.UI.UILine
+    Friend WithEvents UiLine53 As Sunny.UI.UILine
+    Friend WithEvents UiPanel14 As Sunny.UI.UIPanel
+    Friend WithEvents pnl12 As Panel
+    Friend WithEvents UiLine46 As Sunny.UI.UILine
+    Friend WithEvents UiLine47 As Sunny.UI.UILine
+    Friend WithEvents UiLine48 As Sunny.UI.UILine
+    Friend WithEvents UiLine49 As Sunny.UI.UILine
+    Friend WithEvents UiPanel13 As Sunny.UI.UIPanel
+    Friend WithEvents pnl11 As Panel
+    Friend WithEvents UiLine42 As Sunny.UI.UILine
+    Friend WithEvents UiLine43 As Sunny.UI.UILine
+    Friend WithEvents UiLine44 As Sunny.UI.UILine
+    Friend WithEvents UiLine45 As Sunny.UI.UILine
+    Friend WithEvents Panel7 As Panel
+    Friend WithEvents Label8 As Label
+    Friend WithEvents Label9 As Label
+    Friend WithEvents PictureBox4 As PictureBox
+    Friend WithEvents Panel6 As Panel
+    Friend WithEvents Label6 As Label
+    Friend WithEvents Label7 As Label
+    Friend WithEvents PictureBox3 As PictureBox
+    Friend WithEvents Panel5 As Panel
+    Friend WithEvents Label4 As Label
+End Class
