@@ -61,7 +61,7 @@ Public Class FrmMain
 
         Dim lstStyles As List(Of UIStyle) = UIStyles.PopularStyles
 
-        For Each style In lstStyles
+        For Each style As UIStyle In lstStyles
             Dim styleMenuItem As ToolStripMenuItem = New ToolStripMenuItem()
             ' The Tag holds the style value that UiContextMenuStrip1_ItemClicked casts back to
             ' UIStyle. Both places must keep the same Tag type.

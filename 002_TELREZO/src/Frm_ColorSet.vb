@@ -119,10 +119,10 @@ Public Class Frm_ColorSet
 
                     ' Alpha is written first, two hex digits per byte. For example, 128, 255, 0,
                     ' 16 gives "80FF0010", the same layout ReadValue parses.
-                    atmp1 = Right("00" & Hex(aData.UiIntegerUpDown1.Value), 2)
-                    atmp1 = atmp1 & Right("00" & Hex(aData.ColorDialog1.Color.R), 2)
-                    atmp1 = atmp1 & Right("00" & Hex(aData.ColorDialog1.Color.G), 2)
-                    atmp1 = atmp1 & Right("00" & Hex(aData.ColorDialog1.Color.B), 2)
+                    atmp1 = Strings.Right("00" & Hex(aData.UiIntegerUpDown1.Value), 2)
+                    atmp1 = atmp1 & Strings.Right("00" & Hex(aData.ColorDialog1.Color.R), 2)
+                    atmp1 = atmp1 & Strings.Right("00" & Hex(aData.ColorDialog1.Color.G), 2)
+                    atmp1 = atmp1 & Strings.Right("00" & Hex(aData.ColorDialog1.Color.B), 2)
 
                     BigConfig.ColorSet(x).value = atmp1
                     x += 1

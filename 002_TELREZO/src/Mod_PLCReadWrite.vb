@@ -130,19 +130,19 @@ Module Mod_PLCReadWrite
         tempNode.NodeType = Enum_NodeType.Leaf
         tempNode.NodeConditionType = CType(CByte(PN.action0), Enum_NodeConditionType)
         Select Case PN.action0
-            Case Enum_NodeConditionType.标志
+            Case Enum_NodeConditionType.Flag
                 tempNode.Source = PN.parameters(0).value
                 tempNode.LblTop.Text = getPLC_Flag_Name(tempNode.Source)
-            Case Enum_NodeConditionType.计数器
+            Case Enum_NodeConditionType.Counter
                 tempNode.Counter = PN.parameters(0).value
                 tempNode.LblTop.Text = GetLanStr("计数器", "Counter# ", "計數器") & tempNode.Counter + 1
-            Case Enum_NodeConditionType.定时器
+            Case Enum_NodeConditionType.Timer
                 tempNode.Timer = PN.parameters(0).value
                 tempNode.LblTop.Text = getPLC_Timer_Name(tempNode.Timer)
-            Case Enum_NodeConditionType.周期定时器
+            Case Enum_NodeConditionType.CycleTimer
                 tempNode.Timer = PN.parameters(0).value
                 tempNode.LblTop.Text = getPLC_CycTimer_Name(tempNode.Timer)
-            Case Enum_NodeConditionType._10个自定义变量
+            Case Enum_NodeConditionType.Variable
                 tempNode.VariableNum = PN.parameters(0).value
                 tempNode.Operator_ID = PN.action1
                 tempNode.Value_1_Type = PN.parameters(1).type
@@ -159,7 +159,7 @@ Module Mod_PLCReadWrite
                 Else
                     tempNode.LblBottom.Text = PLC_Define.Str_Operator_C(tempNode.Operator_ID) & GetStrByValueType(tempNode.Value_1_Type, tempNode.Value_1)
                 End If
-            Case Enum_NodeConditionType._100个自定义变量
+            Case Enum_NodeConditionType.Computation
                 tempNode.VariableNum = PN.parameters(0).value
                 tempNode.Operator_ID = PN.action1
                 tempNode.Value_1_Type = PN.parameters(1).type
@@ -173,7 +173,7 @@ Module Mod_PLCReadWrite
                 Else
                     tempNode.LblBottom.Text = PLC_Define.Str_Operator_C(tempNode.Operator_ID) & GetStrByValueType(tempNode.Value_1_Type, tempNode.Value_1)
                 End If
-            Case Enum_NodeConditionType.协议变量
+            Case Enum_NodeConditionType.ConfigSet
                 tempNode.VariableNum = PN.parameters(0).value
                 tempNode.Operator_ID = PN.action1
                 tempNode.Value_1_Type = PN.parameters(1).type
@@ -187,7 +187,7 @@ Module Mod_PLCReadWrite
                 Else
                     tempNode.LblBottom.Text = PLC_Define.Str_Operator_C(tempNode.Operator_ID) & GetStrByValueType(tempNode.Value_1_Type, tempNode.Value_1)
                 End If
-            Case Enum_NodeConditionType.时间
+            Case Enum_NodeConditionType.Time
                 With tempNode
                     .StartTime_Hour_Type = PN.parameters(0).type
                     .StartTime_Hour = PN.parameters(0).value
@@ -199,25 +199,25 @@ Module Mod_PLCReadWrite
                     .EndTime_Min = PN.parameters(3).value
                 End With
                 tempNode.LblTop.Text = "Time"
-            Case Enum_NodeConditionType.星期
+            Case Enum_NodeConditionType.DayOfWeek
                 tempNode.DayOfWeek_Type = PN.parameters(0).type
                 tempNode.DayOfWeek = PN.parameters(0).value
                 tempNode.LblTop.Text = "DayOfWeek"
-            Case Enum_NodeConditionType.日期_1到31
+            Case Enum_NodeConditionType.DayOfMonth
                 tempNode.DayOfMonth_L_Type = PN.parameters(0).type
                 tempNode.DayOfMonth_L = PN.parameters(0).value
                 tempNode.DayOfMonth_H_Type = PN.parameters(1).type
                 tempNode.DayOfMonth_H = PN.parameters(1).value
                 tempNode.LblTop.Text = "DayOfMonth"
-            Case Enum_NodeConditionType.月份中第几周
+            Case Enum_NodeConditionType.WeekInMonth
                 tempNode.WeekInMonth_Type = PN.parameters(0).type
                 tempNode.WeekInMonth = PN.parameters(0).value
                 tempNode.LblTop.Text = "Week"
-            Case Enum_NodeConditionType.月份
+            Case Enum_NodeConditionType.Month
                 tempNode.Month_Type = PN.parameters(0).type
                 tempNode.Month = PN.parameters(0).value
                 tempNode.LblTop.Text = "Month"
-            Case Enum_NodeConditionType.年份
+            Case Enum_NodeConditionType.Year
                 tempNode.Year_Type = PN.parameters(0).type
                 tempNode.Year = PN.parameters(0).value
                 tempNode.LblTop.Text = "Year"
@@ -226,7 +226,7 @@ Module Mod_PLCReadWrite
             Case Else
         End Select
     End Sub
-    Private Function GetStrByValueType(valueType As Integer, value As Double) As String
+    Friend Function GetStrByValueType(valueType As Integer, value As Double) As String
         Select Case valueType
             Case Enum_valueType.数值
                 Return value
@@ -337,7 +337,7 @@ Module Mod_PLCReadWrite
     Public Function GetDisplayStr(value As UInt32, Str_C() As String, Str_E() As String, Str_TW() As String) As String
         Dim tempStr() As String
         Select Case Language
-            Case _Language.中文
+            Case _Language.简体中文
                 If value = 0 Then
                     Return "未使用"
                 End If
@@ -366,7 +366,7 @@ Module Mod_PLCReadWrite
     End Function
     Public Function GetLanStr(Str_C As String, Str_E As String, Str_TW As String) As String
         Select Case Language
-            Case _Language.中文
+            Case _Language.简体中文
                 Return Str_C
             Case _Language.繁体中文
                 Return Str_TW

@@ -256,21 +256,21 @@ Public Class PLC_Condition_Node
     Private Sub SetPolarityAndColor(ByVal value As Enum_NodeColor)
         Select Case value
             Case Enum_NodeColor.Red
-                If _NodePolarity = Enum_NodePolarity.open Then
+                If _NodePolarity = Enum_NodePolarity.NormallyOpen Then
                     Pic1.Image = My.Resources.openRed
                 Else
                     Pic1.Image = My.Resources.CloseRed
                 End If
 
             Case Enum_NodeColor.Blue
-                If _NodePolarity = Enum_NodePolarity.open Then
+                If _NodePolarity = Enum_NodePolarity.NormallyOpen Then
                     Pic1.Image = My.Resources.openBlue
                 Else
                     Pic1.Image = My.Resources.CloseBlue
                 End If
 
             Case Else
-                If _NodePolarity = Enum_NodePolarity.open Then
+                If _NodePolarity = Enum_NodePolarity.NormallyOpen Then
                     Pic1.Image = My.Resources.openBlank
                 Else
                     Pic1.Image = My.Resources.CloseBlank
@@ -312,7 +312,7 @@ Public Class PLC_Condition_Node
             tempCondition.nodeType = 1
             ' logicType codes in this method: 0 LD, 1 LDNOT, 2 AND, 3 ANDNOT, 4 OR, 5 ORNOT, 6
             ' ANDLD, 7 ORLD.
-            If RootNode.NodePolarity = Enum_NodePolarity.open Then
+            If RootNode.NodePolarity = Enum_NodePolarity.NormallyOpen Then
                 ' tempStr collects a readable listing next to the instruction list. It is appended
                 ' to here and never cleared.
                 tempStr = tempStr & "LD " & RootNode.LblTop.Text
@@ -476,7 +476,7 @@ Public Class PLC_Condition_Node
                     ' combine with the running result according to the parent's type: AND or
                     ' ANDNOT for series, OR or ORNOT for parallel.
                     If tempNode.IsFirstNode = True Then
-                        If tempNode.NodePolarity = Enum_NodePolarity.open Then
+                        If tempNode.NodePolarity = Enum_NodePolarity.NormallyOpen Then
                             tempStr = tempStr & "LD " & tempNode.LblTop.Text
                             tempCondition2.logicType = 0
                         Else
@@ -488,7 +488,7 @@ Public Class PLC_Condition_Node
 
                     Else
                         If tempNode.ParentNode.NodeType = Enum_NodeType.AND_S Then
-                            If tempNode.NodePolarity = Enum_NodePolarity.open Then
+                            If tempNode.NodePolarity = Enum_NodePolarity.NormallyOpen Then
                                 tempStr = tempStr & "AND " & tempNode.LblTop.Text
                                 tempCondition2.logicType = 2
                             Else
@@ -498,7 +498,7 @@ Public Class PLC_Condition_Node
                             tempStr = tempStr & vbCrLf
 
                         ElseIf tempNode.ParentNode.NodeType = Enum_NodeType.OR_P Then
-                            If tempNode.NodePolarity = Enum_NodePolarity.open Then
+                            If tempNode.NodePolarity = Enum_NodePolarity.NormallyOpen Then
                                 tempStr = tempStr & "OR "
                                 tempCondition2.logicType = 4
                             Else

@@ -143,9 +143,8 @@ Public Class PLC_User_Head
                     ReDim n.parameters(0)
                     n.parameters(0).type = 0
                     n.parameters(0).value = A1.TimerValue
-                ' CycleTimer is written exactly like Timer, with action0 2 and action1 0.
                 Case Enum_OutBigType.CycleTimer
-                    n.action0 = 2
+                    n.action0 = 3
                     n.action1 = 0
                     ReDim n.parameters(0)
                     n.parameters(0).type = 0

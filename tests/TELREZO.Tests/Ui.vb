@@ -1,0 +1,109 @@
+Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Runs test steps on one UI thread with its own message loop, the way the program runs, and
+''' answers the modal dialogs and message boxes the program opens.
+''' </summary>
+Public Module Ui
+    Private host As Form
+
+    ' Started on first use, not in a type initializer: the new thread must not wait on this module's initialisation.
+    Private Sub StartThread()
+        If host IsNot Nothing Then Return
+        Dim ready As New ManualResetEvent(False)
+        Dim f As Form = Nothing
+        Dim t As New Thread(Sub()
+                                f = New Form
+                                Dim h = f.Handle
+                                ready.Set()
+                                Application.Run()
+                            End Sub)
+        t.SetApartmentState(ApartmentState.STA)
+        t.IsBackground = True
+        t.Start()
+        ready.WaitOne()
+        host = f
+    End Sub
+
+    ''' <summary>Runs action on the UI thread and rethrows what it throws.</summary>
+    Public Sub Run(action As Action)
+        StartThread()
+        Dim err As Exception = Nothing
+        host.Invoke(Sub()
+                        Try
+                            action()
+                        Catch ex As Exception
+                            err = ex
+                        End Try
+                    End Sub)
+        If err IsNot Nothing Then Throw New Exception(err.ToString(), err)
+    End Sub
+
+    Public Function [Get](Of T)(f As Func(Of T)) As T
+        Dim r As T
+        Run(Sub() r = f())
+        Return r
+    End Function
+
+    ''' <summary>The main window, as the application framework starts it: My.Forms' default instance, shown.</summary>
+    Public Function StartMain() As FrmMain
+        Return [Get](Function()
+                         Dim f = TELREZO.My.MyProject.Forms.FrmMain
+                         If Not f.Visible Then f.Show()
+                         Return f
+                     End Function)
+    End Function
+
+    ''' <summary>
+    ''' Once a window whose type name is typeName (or a message box, for "MessageBoxForm") opens,
+    ''' runs answer on it. Call before the step that opens it.
+    ''' </summary>
+    Public Sub OnDialog(typeName As String, answer As Action(Of Form))
+        Dim tmr As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler tmr.Tick, Sub()
+                                 For Each f As Form In Application.OpenForms
+                                     If f.GetType().Name = typeName AndAlso f.Visible Then
+                                         tmr.Dispose()
+                                         answer(f)
+                                         Return
+                                     End If
+                                 Next
+                             End Sub
+        tmr.Start()
+    End Sub
+
+    ''' <summary>Answers the next message box with the button whose text starts with one of texts; returns its message.</summary>
+    Public Sub AnswerBox(Optional button As String = "OK", Optional seen As List(Of String) = Nothing)
+        OnDialog("MessageBoxForm", Sub(f)
+                                       seen?.Add(String.Join(" ", AllTexts(f)))
+                                       For Each b In AllControls(f).OfType(Of Button)()
+                                           If b.Text.Replace("&", "") = button Then b.PerformClick() : Return
+                                       Next
+                                       f.Close()
+                                   End Sub)
+    End Sub
+
+    Public Iterator Function AllControls(c As Control) As IEnumerable(Of Control)
+        For Each child As Control In c.Controls
+            Yield child
+            For Each g In AllControls(child)
+                Yield g
+            Next
+        Next
+    End Function
+
+    Private Function AllTexts(f As Form) As IEnumerable(Of String)
+        Return {f.Text}.Concat(AllControls(f).Select(Function(c) c.Text))
+    End Function
+
+    ''' <summary>Lets the UI thread process pending messages for ms milliseconds.</summary>
+    Public Sub Pump(Optional ms As Integer = 200)
+        Dim until = Date.Now.AddMilliseconds(ms)
+        While Date.Now < until
+            Run(Sub() Application.DoEvents())
+            Thread.Sleep(20)
+        End While
+    End Sub
+End Module
