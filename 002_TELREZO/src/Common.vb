@@ -58,8 +58,8 @@ Module Common
 
         ' Sections are assigned one after another, so if a later one throws, the earlier ones
         ' already hold the new data and the rest keep their old values. A missing key returns
-        ' Nothing, so its ToObject call throws and the whole load fails. A key set to null makes
-        ' that section Nothing. The dataSet and color sections are not read here.
+        ' Nothing, so its ToObject call throws and the whole load fails; only dataSet and color,
+        ' which older files lack, may be missing. A key set to null makes that section Nothing.
         Try
             Dim jo = JObject.Parse(jstr)
             Dim token = jo("ports")
@@ -80,6 +80,8 @@ Module Common
             BigConfig.System = token.ToObject(Of _System)
             token = jo("about")
             BigConfig.About = token.ToObject(Of _About)
+            BigConfig.DataSet = jo(ConfigTitle.dataSet)?.ToObject(Of _Dataset())
+            BigConfig.ColorSet = jo(ConfigTitle.colorSet)?.ToObject(Of _ColorSet())
             Return True
         Catch ex As Exception
 
@@ -104,10 +106,12 @@ Module Common
         BigConfig.Add("plc", Mod_Define.BigConfig.PLC)
         BigConfig.Add("system", Mod_Define.BigConfig.System)
         BigConfig.Add("about", Mod_Define.BigConfig.About)
+        BigConfig.Add(ConfigTitle.dataSet, Mod_Define.BigConfig.DataSet)
+        BigConfig.Add(ConfigTitle.colorSet, Mod_Define.BigConfig.ColorSet)
 
         Dim jSetting As JsonSerializerSettings = New JsonSerializerSettings()
-        ' Null members, including a whole section that is Nothing, are left out of the output
-        ' rather than written as null.
+        ' Null members inside a section are left out of the output; a whole section that is
+        ' Nothing is a dictionary value and is written as null, which LoadConfig reads back.
         jSetting.NullValueHandling = NullValueHandling.Ignore
         Return JsonConvert.SerializeObject(BigConfig, Formatting.Indented, jSetting)
 

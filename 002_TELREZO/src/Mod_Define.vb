@@ -23,8 +23,8 @@ Module Mod_Define
     ''相关结构体与枚举
     Public Structure ConfigTitle
         ''' <summary>
-        ''' JSON key names. LoadConfig and SaveConfig spell their keys out, so a rename here does
-        ''' not reach them.
+        ''' JSON key names. LoadConfig and SaveConfig take dataSet and colorSet from here and spell
+        ''' the other keys out, so a rename of those here does not reach them.
         ''' </summary>
         Const home = "home"
         Const ports = "ports"

@@ -62,6 +62,7 @@ Public Module Ui
     ''' </summary>
     Public Sub OnDialog(typeName As String, answer As Action(Of Form))
         Dim tmr As New System.Windows.Forms.Timer With {.Interval = 50}
+        pending.Add(tmr)
         AddHandler tmr.Tick, Sub()
                                  For Each f As Form In Application.OpenForms
                                      If f.GetType().Name = typeName AndAlso f.Visible Then
@@ -72,6 +73,28 @@ Public Module Ui
                                  Next
                              End Sub
         tmr.Start()
+    End Sub
+
+    Private ReadOnly pending As New List(Of System.Windows.Forms.Timer)
+
+    ''' <summary>Forgets the answers still waiting for a window, so they cannot answer a later one.</summary>
+    Public Sub ClearDialogs()
+        For Each t In pending
+            t.Dispose()
+        Next
+        pending.Clear()
+    End Sub
+
+    ''' <summary>Clicks the button named name inside root, answering what it opens; then forgets unused answers.</summary>
+    Public Sub Click(root As Control, name As String, ParamArray answers() As Action)
+        Run(Sub()
+                For Each a In answers
+                    a()
+                Next
+                Ctl(Of Button)(root, name).PerformClick()
+                ClearDialogs()
+            End Sub)
+        Pump()
     End Sub
 
     ''' <summary>Answers the next message box with the button whose text starts with one of texts; returns its message.</summary>
@@ -85,6 +108,21 @@ Public Module Ui
                                    End Sub)
     End Sub
 
+    ''' <summary>Answers the next open or save file dialog with path.</summary>
+    Public Sub AnswerFile(path As String)
+        OnDialog("DialogForm", Sub(f)
+                                   Dim name = AllControls(f).OfType(Of ComboBox).Where(Function(c) c.GetType() Is GetType(ComboBox)).OrderBy(Function(c) c.Top).First()
+                                   name.Text = path
+                                   AllControls(f).OfType(Of Button).First(Function(b) b.Text = "Save" OrElse b.Text = "Open").PerformClick()
+                               End Sub)
+    End Sub
+
+    ''' <summary>The control named name inside root, not inside a page or control that root hosts.</summary>
+    Public Function Ctl(Of T As Control)(root As Control, name As String) As T
+        Dim found = root.Controls.Find(name, True)
+        Return CType(If(found.FirstOrDefault(Function(c) c.FindForm() Is root.FindForm()), found(0)), T)
+    End Function
+
     Public Iterator Function AllControls(c As Control) As IEnumerable(Of Control)
         For Each child As Control In c.Controls
             Yield child
@@ -94,8 +132,11 @@ Public Module Ui
         Next
     End Function
 
+    ' A message box draws its text; Mono keeps it in a field of the box.
     Private Function AllTexts(f As Form) As IEnumerable(Of String)
-        Return {f.Text}.Concat(AllControls(f).Select(Function(c) c.Text))
+        Dim fields = f.GetType().GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).
+            Where(Function(x) x.FieldType Is GetType(String)).Select(Function(x) CStr(x.GetValue(f)))
+        Return {f.Text}.Concat(fields).Concat(AllControls(f).Select(Function(c) c.Text))
     End Function
 
     ''' <summary>Lets the UI thread process pending messages for ms milliseconds.</summary>
