@@ -180,12 +180,14 @@ Public Class FrmMain
 
         ' The numbers passed here are page indices that must match the Select Case in
         ' Aside_MenuItemClick. Menu order is not index order: PLC debugging (11) is listed before
-        ' system settings (9). Indices 5 and 6 have no menu entry.
+        ' system settings (9).
         Aside.CreateNode(GetLangString(enum_LangStr.首页), 0)   '创建树形菜单的首页
         Aside.CreateNode(GetLangString(enum_LangStr.端口设置), 1)   '创建树形菜单的PortSet窗体
         Aside.CreateNode(GetLangString(enum_LangStr.设备设置), 2)   '创建树形菜单的DeviceSet窗体
         Aside.CreateNode(GetLangString(enum_LangStr.计算量), 3)   '创建树形菜单的VariableSet窗体
         Aside.CreateNode(GetLangString(enum_LangStr.模块), 4)   '创建树形菜单的ModuleSet窗体
+        Aside.CreateNode(GetLangString(enum_LangStr.数据库设置), 5)
+        Aside.CreateNode(GetLangString(enum_LangStr.配色设置), 6)
         Aside.CreateNode(GetLangString(enum_LangStr.设置量), 7)   '创建树形菜单的Configs窗体
         Aside.CreateNode(GetLangString(enum_LangStr.PLC), 8)
         Aside.CreateNode(GetLangString(enum_LangStr.PLC调试), 11)   '创建树形菜单的PLCMonitor窗体
@@ -703,9 +705,7 @@ Public Class FrmMain
                     CurrentFileName = ""        '将CurrentFileName设置为空，因为内存中的值和文件中的不一致
                     LoadConfigFlag = True    '设置读取数据的flag，将控件与内部变量关联
                 Else
-                    ' This message box is raised from the worker thread. msgStr is not changed on
-                    ' this path.
-                    MsgBox(GetLangString(enum_LangStr.读取配置失败), MsgBoxStyle.Information, GetLangString(enum_LangStr.提示))
+                    msgStr = GetLangString(enum_LangStr.读取配置失败)
                     Exit Sub
                 End If
             Else

@@ -41,6 +41,7 @@ Public Module Mod_HTTP
             Dim sr = New StreamReader(request.GetResponse().GetResponseStream())
             ReadConfigOK = True
             str = sr.ReadToEnd()
+            sr.Close()
         Catch ex As System.Net.WebException
             str = ex.Message
         Catch ex As Exception
@@ -63,6 +64,7 @@ Public Module Mod_HTTP
             Dim sr = New StreamReader(request.GetResponse().GetResponseStream())
             ReadLiveOk = True
             str = sr.ReadToEnd()
+            sr.Close()
         Catch ex As System.Net.WebException
             str = ex.Message
         Catch ex As Exception
@@ -102,6 +104,7 @@ Public Module Mod_HTTP
 
                 Dim sr = New StreamReader(request.GetResponse().GetResponseStream())
                 Dim str = sr.ReadToEnd()
+                sr.Close()
                 Return str
             Catch ex As System.Net.WebException
                 Return ex.Message

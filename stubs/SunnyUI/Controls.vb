@@ -56,6 +56,10 @@ Public Class UILine
     Public Property StyleCustomMode As Boolean
     Public Property ZoomScaleRect As Rectangle
 
+    Public Sub New()
+        SetStyle(ControlStyles.SupportsTransparentBackColor, True)
+    End Sub
+
     Protected Overrides Sub OnPaint(e As PaintEventArgs)
         MyBase.OnPaint(e)
         If LineDashStyle = UILineDashStyle.None Then Return
@@ -305,6 +309,10 @@ Public Class UITrackBar
     Inherits TrackBar
     Public Property Style As UIStyle
     Public Property ZoomScaleRect As Rectangle
+
+    Public Sub New()
+        Maximum = 100
+    End Sub
 End Class
 
 ''' <summary>A date picker whose Text accepts any date text.</summary>
@@ -527,6 +535,10 @@ End Class
 
 Public Class UIProgressIndicator
     Inherits Control
+
+    Public Sub New()
+        SetStyle(ControlStyles.SupportsTransparentBackColor, True)
+    End Sub
     Public Property Style As UIStyle
     Public Property ZoomScaleRect As Rectangle
 End Class

@@ -125,9 +125,19 @@ Public Class UIPage
         RaiseEvent Finalize(Me, EventArgs.Empty)
     End Sub
 
+    Private loaded As Boolean
+
+    ' Load comes before the first VisibleChanged, as for a window of its own.
     Protected Overrides Sub OnLoad(e As EventArgs)
+        If loaded Then Return
+        loaded = True
         MyBase.OnLoad(e)
         RaiseEvent Initialize(Me, EventArgs.Empty)
+    End Sub
+
+    Protected Overrides Sub OnVisibleChanged(e As EventArgs)
+        If Visible AndAlso Not loaded Then OnLoad(EventArgs.Empty)
+        MyBase.OnVisibleChanged(e)
     End Sub
 
     Protected Overrides Sub OnFormClosing(e As FormClosingEventArgs)

@@ -8,6 +8,7 @@ Imports System.Threading
 ''' </summary>
 Public Module Ui
     Private host As Form
+    Private started As Boolean
 
     ' Started on first use, not in a type initializer: the new thread must not wait on this module's initialisation.
     Private Sub StartThread()
@@ -50,8 +51,15 @@ Public Module Ui
     ''' <summary>The main window, as the application framework starts it: My.Forms' default instance, shown.</summary>
     Public Function StartMain() As FrmMain
         Return [Get](Function()
+                         If started Then Return TELREZO.My.MyProject.Forms.FrmMain
+                         ' Settings left by an earlier run must not change how the program starts, and no
+                         ' test may reach the controller address the program names: port 1 here answers nothing.
+                         TELREZO.My.Settings.Language = 0
+                         TELREZO.My.Settings.RemoteIP = "127.0.0.1"
+                         TELREZO.My.Settings.RemotePort = 1
+                         started = True
                          Dim f = TELREZO.My.MyProject.Forms.FrmMain
-                         If Not f.Visible Then f.Show()
+                         f.Show()
                          Return f
                      End Function)
     End Function
@@ -65,7 +73,7 @@ Public Module Ui
         pending.Add(tmr)
         AddHandler tmr.Tick, Sub()
                                  For Each f As Form In Application.OpenForms
-                                     If f.GetType().Name = typeName AndAlso f.Visible Then
+                                     If f.GetType().Name = typeName AndAlso f.Visible AndAlso answered.Add(f) Then
                                          tmr.Dispose()
                                          answer(f)
                                          Return
@@ -76,6 +84,7 @@ Public Module Ui
     End Sub
 
     Private ReadOnly pending As New List(Of System.Windows.Forms.Timer)
+    Private ReadOnly answered As New HashSet(Of Form)
 
     ''' <summary>Forgets the answers still waiting for a window, so they cannot answer a later one.</summary>
     Public Sub ClearDialogs()
