@@ -368,7 +368,7 @@ Public Class Frm_EditPic95
         End If
     End Sub
     Public Sub Linguister()
-        If Common.Language = Common._Language.中文简体 Then
+        If Common.Language = Common._Language.简体中文 Then
             Me.Text = "编辑图片"
             Button10.Text = "颜色翻转"
             Button3.Text = "保存液晶图片"

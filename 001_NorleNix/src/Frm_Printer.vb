@@ -137,6 +137,7 @@ Public Class Frm_Printer
         My.Settings.字串行间距 = PrinterPara.字串行间距
         My.Settings.打印张数 = PrinterPara.打印张数
         My.Settings.二维码大小 = PrinterPara.二维码大小
+        My.Settings.纠错率 = PrinterPara.纠错率
         My.Settings.fontName = PrinterPara.fontName
         My.Settings.fontSize = PrinterPara.fontSize
         My.Settings.fontBolid = PrinterPara.fontBolid
@@ -233,6 +234,7 @@ Public Class Frm_Printer
 
     Private Sub NumericUpDown5_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumStrTop.ValueChanged
         If isLoad Then
+            PrinterPara.字串上边距 = Convert.ToInt32(NumStrTop.Value)
             DrawBarCode()
         End If
     End Sub

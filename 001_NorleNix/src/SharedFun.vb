@@ -270,8 +270,8 @@ Public Class SharedFun
 
         If point = 0 Then
 
-            ' CLng(x * 10) \ 10 drops the fraction. Example: 3.4 gives 34 \ 10 = 3.
-            temsourcenum = CLng(SourceNum * 10) \ 10
+            ' Fix(x * 10) \ 10 drops the fraction. Example: 3.96 gives 39 \ 10 = 3.
+            temsourcenum = Fix(CDec(SourceNum) * 10) \ 10
 
             If Flag = SharedFun.Add_Cut.进位 Then
                 If SourceNum - temsourcenum > 0 Then
@@ -288,7 +288,7 @@ Public Class SharedFun
 
         ElseIf (point = 1) Then
 
-            temsourcenum = ((CLng((SourceNum * 100)) \ 10) / 10)
+            temsourcenum = ((Fix(CDec(SourceNum) * 100) \ 10) / 10)
 
             If Flag = SharedFun.Add_Cut.进位 Then
                 If SourceNum - temsourcenum > 0 Then
@@ -304,7 +304,7 @@ Public Class SharedFun
             End If
         ElseIf (point = 2) Then
 
-            temsourcenum = ((CLng((SourceNum * 1000)) \ 10) / 100)
+            temsourcenum = ((Fix(CDec(SourceNum) * 1000) \ 10) / 100)
 
             If Flag = SharedFun.Add_Cut.进位 Then
                 If SourceNum - temsourcenum > 0 Then

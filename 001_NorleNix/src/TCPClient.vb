@@ -169,7 +169,30 @@ Public Class TCPClient
     ''' <param name="FunNum">操作码</param>
     ''' <returns></returns>
     Public Function WriteSyncData(ByVal startAddress As UInt16, ByVal length As UInt16, ByVal FunNum As Byte) As Boolean
-        Return False
+        If tcpAsyCl IsNot Nothing AndAlso tcpAsyCl.Connected Then
+            ' The function code is also the transaction id, so only one request may be outstanding.
+            write_data = CreateReadHeader(FunNum, startAddress, length, FunNum)
+            Try
+                tcpAsyCl.Send(write_data, write_data.Length, SocketFlags.None)
+                Return True
+            Catch ex As Exception
+                Call CallReturnInfo(FunNum, FunNum, 4)
+                Return False
+            End Try
+        Else
+            _connected = False
+            Call CallReturnInfo(2, FunNum, 3)
+            Return False
+        End If
+    End Function
+
+    ''' <summary>
+    ''' A Modbus-TCP read frame: transaction id, protocol 0, length 6, unit 0, function, start and
+    ''' count, e.g. id 3, start 100, count 2 gives 00 03 00 00 00 06 00 03 00 64 00 02.
+    ''' </summary>
+    Private Function CreateReadHeader(id As UShort, startAddress As UShort, length As UShort, FunNum As Byte) As Byte()
+        Return New Byte() {CByte(id >> 8), CByte(id And &HFF), 0, 0, 0, 6, 0, FunNum,
+                           CByte(startAddress >> 8), CByte(startAddress And &HFF), CByte(length >> 8), CByte(length And &HFF)}
     End Function
 
     ''' <summary>

@@ -25,14 +25,6 @@ Public Class ControllerTests
         Run(Sub() StartMain().Aside.SelectPage(0))
     End Sub
 
-    Friend Shared Function FreePort() As Integer
-        Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
-        l.Start()
-        Dim p = CType(l.LocalEndpoint, Net.IPEndPoint).Port
-        l.Stop()
-        Return p
-    End Function
-
     <Fact>
     Public Sub SetDialogPointsAtControllerAndSwitchesLanguage()
         Dim main = StartMain()

@@ -8,7 +8,6 @@ Imports System.Threading
 ''' </summary>
 Public Module Ui
     Private host As Form
-    Private started As Boolean
 
     ' Started on first use, not in a type initializer: the new thread must not wait on this module's initialisation.
     Private Sub StartThread()
@@ -46,22 +45,6 @@ Public Module Ui
         Dim r As T
         Run(Sub() r = f())
         Return r
-    End Function
-
-    ''' <summary>The main window, as the application framework starts it: My.Forms' default instance, shown.</summary>
-    Public Function StartMain() As FrmMain
-        Return [Get](Function()
-                         If started Then Return TELREZO.My.MyProject.Forms.FrmMain
-                         ' Settings left by an earlier run must not change how the program starts, and no
-                         ' test may reach the controller address the program names: port 1 here answers nothing.
-                         TELREZO.My.Settings.Language = 0
-                         TELREZO.My.Settings.RemoteIP = "127.0.0.1"
-                         TELREZO.My.Settings.RemotePort = 1
-                         started = True
-                         Dim f = TELREZO.My.MyProject.Forms.FrmMain
-                         f.Show()
-                         Return f
-                     End Function)
     End Function
 
     ''' <summary>
@@ -146,6 +129,15 @@ Public Module Ui
         Dim fields = f.GetType().GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).
             Where(Function(x) x.FieldType Is GetType(String)).Select(Function(x) CStr(x.GetValue(f)))
         Return {f.Text}.Concat(fields).Concat(AllControls(f).Select(Function(c) c.Text))
+    End Function
+
+    ''' <summary>A TCP port on 127.0.0.1 that nothing listens on now.</summary>
+    Public Function FreePort() As Integer
+        Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        l.Start()
+        Dim p = CType(l.LocalEndpoint, Net.IPEndPoint).Port
+        l.Stop()
+        Return p
     End Function
 
     ''' <summary>Lets the UI thread process pending messages for ms milliseconds.</summary>
