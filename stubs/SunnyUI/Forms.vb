@@ -38,7 +38,8 @@ Public Class UIForm
         pages(pageIndex) = page
         AddHandler page.Disposed, Sub()
                                       If pages.ContainsKey(pageIndex) AndAlso pages(pageIndex) Is page Then pages.Remove(pageIndex)
-                                      If Not tp.IsDisposed Then
+                                      If Not tp.IsDisposed AndAlso Not tp.Disposing Then
+                                          tp.Controls.Remove(page)
                                           tp.Parent?.Controls.Remove(tp)
                                           tp.Dispose()
                                       End If
