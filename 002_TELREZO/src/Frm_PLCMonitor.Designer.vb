@@ -33,15 +33,25 @@ Partial Class Frm_PLCMonitor
         Me.TabMain.SuspendLayout()
         Me.SuspendLayout()
         Me.FlpFlag.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.FlpFlag.Name = "FlpFlag"
         Me.FlpFlag.AutoScroll = True
         Me.FlpTimer.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.FlpTimer.Name = "FlpTimer"
         Me.FlpTimer.AutoScroll = True
         Me.FlpCycTimer.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.FlpCycTimer.Name = "FlpCycTimer"
         Me.FlpCycTimer.AutoScroll = True
         Me.FlpComputation.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.FlpComputation.Name = "FlpComputation"
         Me.FlpComputation.AutoScroll = True
         Me.FlpConfig.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.FlpConfig.Name = "FlpConfig"
         Me.FlpConfig.AutoScroll = True
+        Me.TabFlag.Name = "TabFlag"
+        Me.TabTimer.Name = "TabTimer"
+        Me.TabCycTimer.Name = "TabCycTimer"
+        Me.TabComputation.Name = "TabComputation"
+        Me.TabConfig.Name = "TabConfig"
         Me.TabFlag.Controls.Add(Me.FlpFlag)
         Me.TabTimer.Controls.Add(Me.FlpTimer)
         Me.TabCycTimer.Controls.Add(Me.FlpCycTimer)

@@ -1,0 +1,90 @@
+Imports Newtonsoft.Json
+
+''' <summary>The PLC editor (page 8) and the PLC monitor (page 11).</summary>
+Public Class PlcTests
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Run(Sub() StartMain().Aside.SelectPage(0))
+    End Sub
+
+    Private Shared Function N(nodeType As Integer, logic As Integer, a0 As Integer, a1 As Integer, ParamArray p() As Double) As _PlcNode
+        Dim ps = Enumerable.Range(0, p.Length \ 2).Select(Function(i) New _PlcParameter With {.type = CInt(p(i * 2)), .value = p(i * 2 + 1)}).ToArray()
+        Return New _PlcNode With {.nodeType = nodeType, .logicType = logic, .action0 = a0, .action1 = a1, .parameters = If(ps.Length = 0, Nothing, ps)}
+    End Function
+
+    ''' <summary>
+    ''' Rung 1: (flag 1 OR NOT flag 2) AND timer 3, setting flag 6. Rung 2: computation 7 &gt; 50,
+    ''' driving cycle timer 5. Then a variable row Z = x + y.
+    ''' </summary>
+    Private Shared Function Program() As List(Of _PlcNode)
+        Dim l As New List(Of _PlcNode) From {
+            N(1, 0, 0, 0, 0, 0), N(1, 5, 0, 0, 0, 1), N(1, 2, 2, 0, 0, 2), N(1, 8, 0, 0, 0, 5), N(1, 9, 0, 0),
+            N(1, 0, 5, 3, 1, 7, 0, 50, 0, 0), N(1, 8, 3, 0, 0, 4), N(1, 9, 0, 0),
+            N(2, 0, 0, 0, 0, 1, 0, 2, 0, 3), N(3, 0, 0, 0)}
+        For i = 0 To l.Count - 1
+            Dim x = l(i)
+            x.id = i + 1
+            l(i) = x
+        Next
+        Return l
+    End Function
+
+    <Fact>
+    Public Sub LadderIsRebuiltFromBigConfigAndStoredBackUnchanged()
+        Dim main = StartMain()
+        Dim expected = JsonConvert.SerializeObject(Program())
+        Run(Sub()
+                InitConfig()
+                BigConfig.Computations = {New _Computation With {.id = 7, .title = "Load", .label = New List(Of String) From {"负载", "Load"}}}
+                BigConfig.PLC.PlcNode = Program()
+                main.Aside.SelectPage(8)
+            End Sub)
+        Run(Sub()
+                Dim page = CType(main.GetPage(8), Frm_PLC)
+                Assert.Equal(3, page.FLPMain.Controls.Count)
+                Assert.IsType(Of PLC_Variable)(page.FLPMain.Controls(2))
+                Dim rung1 = PLC_Information.FindInfoClass(page.FLPMain.Controls(0))
+                Assert.Equal(getPLC_Flag_Name(5), rung1.PLC_OUT_NodeList.Single().LblTop.Text)
+                Assert.Equal(3, page.FLPMain.Controls(0).Controls.OfType(Of PLC_Condition_Node).Count(Function(c) c.NodeType = Enum_NodeType.Leaf AndAlso c.NodeDisplayType <> Enum_NodeDisplayType.Display_Line AndAlso c.NodeDisplayType <> Enum_NodeDisplayType.Display_LineLast))
+                BigConfig.PLC.PlcNode = Nothing
+                main.Aside.SelectPage(0)
+            End Sub)
+        Assert.Equal(expected, [Get](Function() JsonConvert.SerializeObject(BigConfig.PLC.PlcNode)))
+    End Sub
+
+    <Fact>
+    Public Sub MonitorShowsAndFollowsTheControllersLiveValues()
+        Dim main = StartMain()
+        Dim server As New Controller.ControllerServer(FreePort())
+        Dim port = FreePort()
+        server = New Controller.ControllerServer(port)
+        server.Start()
+        Try
+            Run(Sub()
+                    RemoteIP = "127.0.0.1"
+                    RemotePort = port
+                    InitConfig()
+                    BigConfig.Computations = {New _Computation With {.id = 1, .title = "A", .value = 1}, New _Computation With {.id = 2, .title = "B", .value = 2}}
+                End Sub)
+            server.Config = Newtonsoft.Json.Linq.JObject.Parse("{""computations"":[{""value"":11.5},{""value"":22}]}")
+            Run(Sub() main.Aside.SelectPage(11))
+            Dim tile = Function(i As Integer) [Get](Function() CType(Ctl(Of FlowLayoutPanel)(main.GetPage(11), "FlpComputation").Controls(i), UVar).value)
+            WaitUntil(Function() tile(0) = "11.5" AndAlso tile(1) = "22")
+            server.Config = Newtonsoft.Json.Linq.JObject.Parse("{""computations"":[{""value"":3},{""value"":4}]}")
+            WaitUntil(Function() tile(0) = "3" AndAlso tile(1) = "4")
+            Run(Sub() main.Aside.SelectPage(0))
+            Assert.False(ReadLiveFlag)
+        Finally
+            server.Stop()
+        End Try
+    End Sub
+
+    Private Shared Sub WaitUntil(cond As Func(Of Boolean))
+        Dim until = Date.Now.AddSeconds(8)
+        While Not cond()
+            If Date.Now > until Then Throw New TimeoutException()
+            Pump(100)
+        End While
+    End Sub
+End Class
