@@ -140,14 +140,14 @@ Public Class Frm_VariableList
     End Sub
 
     ''' <summary>
-    ''' Fires once for each AddRow. Cell 10 belongs to the hidden edit column.
+    ''' Fires once for each AddRow. Cell 11 is the unbind column, shown in red.
     ''' </summary>
     Private Sub UiDataGridView1_RowsAdded(sender As Object, e As DataGridViewRowsAddedEventArgs) Handles UiDataGridView1.RowsAdded
         UiDataGridView1.Rows(e.RowIndex).Cells(3).Style.Font = New Font("宋体", 9.0!, GraphicsUnit.Point)
         UiDataGridView1.Rows(e.RowIndex).Cells(9).Style.Font = New Font("宋体", 9.0!, GraphicsUnit.Point)
-        UiDataGridView1.Rows(e.RowIndex).Cells(10).Style.Font = New Font("宋体", 9.0!, GraphicsUnit.Point)
-        UiDataGridView1.Rows(e.RowIndex).Cells(10).Style.ForeColor = Color.FromArgb(230, 80, 80)
-        UiDataGridView1.Rows(e.RowIndex).Cells(10).Style.SelectionForeColor = Color.FromArgb(230, 80, 80)
+        UiDataGridView1.Rows(e.RowIndex).Cells(11).Style.Font = New Font("宋体", 9.0!, GraphicsUnit.Point)
+        UiDataGridView1.Rows(e.RowIndex).Cells(11).Style.ForeColor = Color.FromArgb(230, 80, 80)
+        UiDataGridView1.Rows(e.RowIndex).Cells(11).Style.SelectionForeColor = Color.FromArgb(230, 80, 80)
         UiDataGridView1.Rows(e.RowIndex).Cells(2).Style.Alignment = DataGridViewContentAlignment.MiddleLeft
     End Sub
 

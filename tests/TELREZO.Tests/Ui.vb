@@ -112,7 +112,17 @@ Public Module Ui
     ''' <summary>The control named name inside root, not inside a page or control that root hosts.</summary>
     Public Function Ctl(Of T As Control)(root As Control, name As String) As T
         Dim found = root.Controls.Find(name, True)
-        Return CType(If(found.FirstOrDefault(Function(c) c.FindForm() Is root.FindForm()), found(0)), T)
+        Return CType(If(found.FirstOrDefault(Function(c) OwnControl(root, c)), found(0)), T)
+    End Function
+
+    ' c belongs to root itself: no other window or user control stands between them.
+    Private Function OwnControl(root As Control, c As Control) As Boolean
+        Dim p = c.Parent
+        While p IsNot Nothing AndAlso p IsNot root
+            If TypeOf p Is UserControl OrElse TypeOf p Is Form Then Return False
+            p = p.Parent
+        End While
+        Return p Is root
     End Function
 
     Public Iterator Function AllControls(c As Control) As IEnumerable(Of Control)
