@@ -69,3 +69,30 @@ Public Class PrinterTests
         End Using
     End Sub
 End Class
+
+''' <summary>Printing the label through the system's printer (the CUPS PDF printer in CI).</summary>
+Public Class PrintJobTests
+    <Fact>
+    Public Sub PrintSendsTheLabelToThePrinter()
+        If Printing.PrinterSettings.InstalledPrinters.Count = 0 Then Return
+        Dim spool = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        Dim before = If(IO.Directory.Exists(spool), IO.Directory.GetFiles(spool).Length, 0)
+        ReadPrintConfig()
+        BarCode = "867530912345678"
+        Run(Sub()
+                OnDialog("Frm_Printer", Sub(f)
+                                            Ctl(Of Button)(f, "Button7").PerformClick()
+                                            Ctl(Of Button)(f, "Button6").PerformClick()
+                                        End Sub)
+                Using f As New Frm_Printer
+                    f.ShowDialog()
+                End Using
+                ClearDialogs()
+            End Sub)
+        Dim until = Date.Now.AddSeconds(20)
+        While Not (IO.Directory.Exists(spool) AndAlso IO.Directory.GetFiles(spool, "*.pdf").Length > before)
+            Assert.True(Date.Now < until, "no PDF in " & spool)
+            Threading.Thread.Sleep(200)
+        End While
+    End Sub
+End Class
