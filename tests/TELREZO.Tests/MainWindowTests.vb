@@ -31,6 +31,7 @@ Public Class PageTests
     <Fact>
     Public Sub EveryMenuEntryShowsItsPageWithoutError()
         Dim main = StartMain()
+        Run(Sub() InitConfig())
         Dim seen As New List(Of String)
         For i = 0 To 11
             Dim index = i

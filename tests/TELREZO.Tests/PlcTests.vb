@@ -65,7 +65,8 @@ Public Class PlcTests
                     RemoteIP = "127.0.0.1"
                     RemotePort = port
                     InitConfig()
-                    BigConfig.Computations = {New _Computation With {.id = 1, .title = "A", .value = 1}, New _Computation With {.id = 2, .title = "B", .value = 2}}
+                    BigConfig.Computations = {New _Computation With {.id = 1, .title = "A", .value = 1, .label = New List(Of String) From {"A", "A"}},
+                                              New _Computation With {.id = 2, .title = "B", .value = 2, .label = New List(Of String) From {"B", "B"}}}
                 End Sub)
             server.Config = Newtonsoft.Json.Linq.JObject.Parse("{""computations"":[{""value"":11.5},{""value"":22}]}")
             Run(Sub() main.Aside.SelectPage(11))
@@ -73,6 +74,17 @@ Public Class PlcTests
             WaitUntil(Function() tile(0) = "11.5" AndAlso tile(1) = "22")
             server.Config = Newtonsoft.Json.Linq.JObject.Parse("{""computations"":[{""value"":3},{""value"":4}]}")
             WaitUntil(Function() tile(0) = "3" AndAlso tile(1) = "4")
+            Dim shown As String = Nothing
+            Run(Sub()
+                    OnDialog("Frm_PLC_Search", Sub(f)
+                                                   shown = Ctl(Of Label)(f, "lblValue").Text
+                                                   f.Close()
+                                               End Sub)
+                    Dim t = Ctl(Of FlowLayoutPanel)(main.GetPage(11), "FlpComputation").Controls(1)
+                    GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(t, {EventArgs.Empty})
+                    ClearDialogs()
+                End Sub)
+            Assert.Equal("4", shown)
             Run(Sub() main.Aside.SelectPage(0))
             Assert.False(ReadLiveFlag)
         Finally

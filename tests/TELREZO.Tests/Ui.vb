@@ -25,6 +25,18 @@ Public Module Ui
         t.Start()
         ready.WaitOne()
         host = f
+        ' A message box that no test answers is closed after a while, so a test fails instead of hanging.
+        host.Invoke(Sub()
+                        Dim firstSeen As New Dictionary(Of Form, Date)
+                        Dim watchdog As New System.Windows.Forms.Timer With {.Interval = 1000}
+                        AddHandler watchdog.Tick, Sub()
+                                                      For Each box In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name = "MessageBoxForm" AndAlso x.Visible).ToList()
+                                                          If Not firstSeen.ContainsKey(box) Then firstSeen(box) = Date.Now
+                                                          If Date.Now - firstSeen(box) > TimeSpan.FromSeconds(10) Then box.Close()
+                                                      Next
+                                                  End Sub
+                        watchdog.Start()
+                    End Sub)
     End Sub
 
     ''' <summary>Runs action on the UI thread and rethrows what it throws.</summary>
