@@ -38,6 +38,25 @@ Partial Class Frm_PLC_Condition
         Me.Btn_Cancel = New System.Windows.Forms.Button()
         CType(Me.NumIndex, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
+        Me.LblType.Name = "LblType"
+        Me.CboType.Name = "CboType"
+        Me.RbOpen.Name = "RbOpen"
+        Me.RbClose.Name = "RbClose"
+        Me.LblIndex.Name = "LblIndex"
+        Me.CboIndex.Name = "CboIndex"
+        Me.NumIndex.Name = "NumIndex"
+        Me.UcSubject.Name = "UcSubject"
+        Me.CboOperator.Name = "CboOperator"
+        Me.LblV1.Name = "LblV1"
+        Me.LblV2.Name = "LblV2"
+        Me.LblV3.Name = "LblV3"
+        Me.LblV4.Name = "LblV4"
+        Me.Var1.Name = "Var1"
+        Me.Var2.Name = "Var2"
+        Me.Var3.Name = "Var3"
+        Me.Var4.Name = "Var4"
+        Me.Btn_OK.Name = "Btn_OK"
+        Me.Btn_Cancel.Name = "Btn_Cancel"
         Me.LblType.Location = New System.Drawing.Point(12, 15)
         Me.LblType.Size = New System.Drawing.Size(100, 22)
         Me.LblType.Text = "类型"

@@ -33,6 +33,20 @@ Partial Class Frm_PLC_OUT
         Me.Btn_Cancel = New System.Windows.Forms.Button()
         CType(Me.NumValue, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
+        Me.LblType.Name = "LblType"
+        Me.CboType.Name = "CboType"
+        Me.LblAction.Name = "LblAction"
+        Me.CboAction.Name = "CboAction"
+        Me.LblValue.Name = "LblValue"
+        Me.CboValue.Name = "CboValue"
+        Me.NumValue.Name = "NumValue"
+        Me.LblP1.Name = "LblP1"
+        Me.LblP2.Name = "LblP2"
+        Me.Var1.Name = "Var1"
+        Me.Var2.Name = "Var2"
+        Me.Btn_Data.Name = "Btn_Data"
+        Me.Btn_OK.Name = "Btn_OK"
+        Me.Btn_Cancel.Name = "Btn_Cancel"
         Me.LblType.Location = New System.Drawing.Point(12, 15)
         Me.LblType.Size = New System.Drawing.Size(100, 22)
         Me.CboType.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList

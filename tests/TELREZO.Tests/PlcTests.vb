@@ -53,6 +53,60 @@ Public Class PlcTests
         Assert.Equal(expected, [Get](Function() JsonConvert.SerializeObject(BigConfig.PLC.PlcNode)))
     End Sub
 
+    ''' <summary>Drops a fresh contact from the palette onto the program area, answering its editor.</summary>
+    Private Shared Sub DropNewContact(page As Frm_PLC, answer As Action(Of Form))
+        Run(Sub()
+                OnDialog("Frm_PLC_Condition", answer)
+                Dim node As New PLC_Condition_Node
+                Dim data As New DataObject(node)
+                page.FLPMain_DragDrop(page.FLPMain, New DragEventArgs(data, 0, 0, 0, DragDropEffects.Copy Or DragDropEffects.Move, DragDropEffects.Copy))
+                ClearDialogs()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DroppedContactMakesARungAndCancelRemovesIt()
+        Dim main = StartMain()
+        Run(Sub()
+                InitConfig()
+                main.Aside.SelectPage(8)
+            End Sub)
+        Dim page = [Get](Function() CType(main.GetPage(8), Frm_PLC))
+        DropNewContact(page, Sub(f) Ctl(Of Button)(f, "Btn_Cancel").PerformClick())
+        Assert.Equal(0, [Get](Function() page.FLPMain.Controls.Count))
+        DropNewContact(page, Sub(f)
+                                 Ctl(Of ComboBox)(f, "CboType").SelectedIndex = Enum_NodeConditionType.Flag
+                                 Ctl(Of ComboBox)(f, "CboIndex").SelectedIndex = 4
+                                 Ctl(Of RadioButton)(f, "RbClose").Checked = True
+                                 Ctl(Of Button)(f, "Btn_OK").PerformClick()
+                             End Sub)
+        Run(Sub()
+                ' A coil dragged from the palette onto the rung's end piece.
+                OnDialog("Frm_PLC_OUT", Sub(f)
+                                            Ctl(Of ComboBox)(f, "CboType").SelectedIndex = Enum_OutBigType.Flag
+                                            Ctl(Of ComboBox)(f, "CboAction").SelectedIndex = Enum_OutSmallType_Flag.复位
+                                            Ctl(Of ComboBox)(f, "CboValue").SelectedIndex = 6
+                                            Ctl(Of Button)(f, "Btn_OK").PerformClick()
+                                        End Sub)
+                Dim contact = page.FLPMain.Controls(0).Controls.OfType(Of PLC_Condition_Node).First(Function(c) c.NodeDisplayType = Enum_NodeDisplayType.Display_Last)
+                Dim coil As New DragEventArgs(New DataObject(New PLC_OUT_Node), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)
+                For Each ev In {"OnDragEnter", "OnDragDrop"}
+                    GetType(Control).GetMethod(ev, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(contact.PnlLast, {coil})
+                Next
+                ClearDialogs()
+                Assert.Equal(1, page.FLPMain.Controls.Count)
+                Assert.Single(page.FLPMain.Controls(0).Controls.OfType(Of PLC_User_Head))
+                Assert.Equal(getPLC_Flag_Name(6), PLC_Information.FindInfoClass(page.FLPMain.Controls(0)).PLC_OUT_NodeList.Single().LblTop.Text)
+                main.Aside.SelectPage(0)
+                Dim coilNode = BigConfig.PLC.PlcNode.Single(Function(x) x.logicType = 8)
+                Assert.Equal({0, 1, 6}, {coilNode.action0, coilNode.action1, CInt(coilNode.parameters(0).value)})
+                Dim first = BigConfig.PLC.PlcNode(0)
+                Assert.Equal(1, first.logicType)
+                Assert.Equal(Enum_NodeConditionType.Flag, CType(first.action0, Enum_NodeConditionType))
+                Assert.Equal(4, first.parameters(0).value)
+            End Sub)
+    End Sub
+
     <Fact>
     Public Sub MonitorShowsAndFollowsTheControllersLiveValues()
         Dim main = StartMain()
