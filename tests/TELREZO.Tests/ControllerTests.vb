@@ -87,10 +87,12 @@ Public Class ControllerTests
             End Sub)
         WaitFor(Function() server.TimeZoneId <> "")
         Assert.Equal(Mod_ParaSet.TimeZone(0), server.TimeZoneId)
+        ' The page reports the result from its worker thread; that box is closed on its own thread.
+        WaitFor(Function() Application.OpenForms.Cast(Of Form).Any(Function(x) x.GetType().Name = "MessageBoxForm"))
+        CloseWorkerBoxes()
         WaitFor(Function() Ctl(Of Label)(page, "Label12").Text.StartsWith("2030-01-02 03:04"))
         server.Stop()
         WaitFor(Function() Ctl(Of Label)(page, "Label12").Text = "---", 20000)
-        CloseWorkerBoxes()
     End Sub
 
     ''' <summary>Waits on the UI thread's messages until cond holds.</summary>
@@ -105,7 +107,7 @@ Public Class ControllerTests
     ''' <summary>Closes the message box that the page's worker thread shows after Set.</summary>
     Private Shared Sub CloseWorkerBoxes()
         For Each f In [Get](Function() Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList())
-            f.Invoke(Sub() f.Close())
+            f.BeginInvoke(New Action(AddressOf f.Close))
         Next
     End Sub
 End Class

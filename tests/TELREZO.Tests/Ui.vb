@@ -32,7 +32,7 @@ Public Module Ui
                         AddHandler watchdog.Tick, Sub()
                                                       For Each box In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name = "MessageBoxForm" AndAlso x.Visible).ToList()
                                                           If Not firstSeen.ContainsKey(box) Then firstSeen(box) = Date.Now
-                                                          If Date.Now - firstSeen(box) > TimeSpan.FromSeconds(10) Then box.Close()
+                                                          If Date.Now - firstSeen(box) > TimeSpan.FromSeconds(10) Then box.BeginInvoke(New Action(AddressOf box.Close))
                                                       Next
                                                   End Sub
                         watchdog.Start()
