@@ -31,3 +31,44 @@ Public Class SettingsPageTests
             End Sub)
     End Sub
 End Class
+
+''' <summary>The port settings page (page 1) and the About page (page 10).</summary>
+Public Class PortAndAboutTests
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Run(Sub() StartMain().Aside.SelectPage(0))
+    End Sub
+
+    <Fact>
+    Public Sub LeavingThePortPageStoresAllSixPortsAndTheMaskAndGateway()
+        Dim main = StartMain()
+        Run(Sub()
+                InitConfig()
+                main.Aside.SelectPage(1)
+                Dim page = main.GetPage(1)
+                Ctl(Of ComboBox)(page, "UiComboBox6").SelectedIndex = 5
+                Ctl(Of ComboBox)(page, "UiComboBox15").SelectedIndex = 2
+                Ctl(Of TextBox)(page, "UiipTextBox2").Text = "255.255.0.0"
+                Ctl(Of TextBox)(page, "UiipTextBox3").Text = "127.0.0.254"
+                main.Aside.SelectPage(0)
+                Assert.Equal(6, BigConfig.Ports.Length)
+                Assert.Equal(5, BigConfig.Ports(1).baudRate)
+                Assert.Equal(2, BigConfig.Ports(4).baudRate)
+                Assert.Equal("255.255.0.0", BigConfig.Ports(5).mask)
+                Assert.Equal("127.0.0.254", TELREZO.My.Settings.Gateway)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AboutShowsTheVersionsOfTheConfiguration()
+        Dim main = StartMain()
+        Run(Sub()
+                InitConfig()
+                BigConfig.About = New _About With {.model = "EMS-15", .softwareVersion = "1.2", .hardwareVersion = "3.4", .PD = "2024-05"}
+                main.Aside.SelectPage(10)
+                Dim page = main.GetPage(10)
+                Assert.Equal({"EMS-15", "V1.2", "V3.4", "2024-05"}, {"Label12", "Label13", "Label14", "Label15"}.Select(Function(n) Ctl(Of Label)(page, n).Text).ToArray())
+            End Sub)
+    End Sub
+End Class
