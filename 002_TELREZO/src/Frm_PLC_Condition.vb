@@ -116,20 +116,13 @@ Public Class Frm_PLC_Condition
         Dim n = EditNode
         n.NodeConditionType = CType(t, Enum_NodeConditionType)
         n.NodePolarity = If(RbClose.Checked, Enum_NodePolarity.NormallyClosed, Enum_NodePolarity.NormallyOpen)
-        n.LblBottom.Text = ""
         Select Case t
             Case Enum_NodeConditionType.Flag
                 n.Source = CboIndex.SelectedIndex
-                n.LblTop.Text = getPLC_Flag_Name(n.Source)
             Case Enum_NodeConditionType.Counter
                 n.Counter = NumIndex.Value - 1
-                n.LblTop.Text = GetLanStr("计数器", "Counter# ", "計數器") & n.Counter + 1
-            Case Enum_NodeConditionType.Timer
+            Case Enum_NodeConditionType.Timer, Enum_NodeConditionType.CycleTimer
                 n.Timer = CboIndex.SelectedIndex
-                n.LblTop.Text = getPLC_Timer_Name(n.Timer)
-            Case Enum_NodeConditionType.CycleTimer
-                n.Timer = CboIndex.SelectedIndex
-                n.LblTop.Text = getPLC_CycTimer_Name(n.Timer)
             Case Enum_NodeConditionType.Variable, Enum_NodeConditionType.Computation, Enum_NodeConditionType.ConfigSet
                 n.VariableNum = UcSubject.VarbValue
                 n.Operator_ID = CboOperator.SelectedIndex
@@ -137,10 +130,6 @@ Public Class Frm_PLC_Condition
                 n.Value_1 = Var1.VarbValue
                 n.Value_2_Type = If(Var2.Visible, Var2.VarbType, 0)
                 n.Value_2 = If(Var2.Visible, Var2.VarbValue, 0)
-                n.LblTop.Text = GetStrByValueType(t - 3, n.VariableNum)
-                n.LblBottom.Text = If(n.Operator_ID = Enum_Operator.介于,
-                    GetStrByValueType(n.Value_1_Type, n.Value_1) & Str_Operator_C(n.Operator_ID) & GetStrByValueType(n.Value_2_Type, n.Value_2),
-                    Str_Operator_C(n.Operator_ID) & GetStrByValueType(n.Value_1_Type, n.Value_1))
             Case Enum_NodeConditionType.Time
                 n.StartTime_Hour_Type = Var1.VarbType : n.StartTime_Hour = Var1.VarbValue
                 n.StartTime_Min_Type = Var2.VarbType : n.StartTime_Min = Var2.VarbValue
@@ -158,7 +147,11 @@ Public Class Frm_PLC_Condition
             Case Enum_NodeConditionType.Year
                 n.Year_Type = Var1.VarbType : n.Year = Var1.VarbValue
         End Select
-        If t >= Enum_NodeConditionType.Time Then n.LblTop.Text = CType(t, Enum_NodeConditionType).ToString()
+        ' The labels come from the stored form of the contact, so they read as after a reload.
+        n.LblBottom.Text = ""
+        Dim stored As New List(Of _PlcNode)
+        PLC_Condition_Node.LaddertoI(n, stored)
+        RestoreNode(n, stored(0))
         n.NodeName = n.LblTop.Text
         Me.DialogResult = DialogResult.OK
     End Sub

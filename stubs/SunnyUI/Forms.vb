@@ -91,11 +91,7 @@ End Class
 Public Class TipWindow
     Inherits Form
 
-    ''' <summary>The text of the last tip shown.</summary>
-    Public Shared LastTip As String
-
     Public Shared Sub Tip(text As String, delay As Integer, back As Color)
-        LastTip = text
         Dim f As New TipWindow With {.FormBorderStyle = FormBorderStyle.None, .TopMost = True, .ShowInTaskbar = False,
             .StartPosition = FormStartPosition.CenterScreen, .BackColor = back, .Size = New Size(320, 48)}
         f.Controls.Add(New Label With {.Text = text, .Dock = DockStyle.Fill, .ForeColor = Color.White,

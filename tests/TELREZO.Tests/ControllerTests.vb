@@ -95,15 +95,6 @@ Public Class ControllerTests
         WaitFor(Function() Ctl(Of Label)(page, "Label12").Text = "---", 20000)
     End Sub
 
-    ''' <summary>Waits on the UI thread's messages until cond holds.</summary>
-    Private Shared Sub WaitFor(cond As Func(Of Boolean), Optional ms As Integer = 5000)
-        Dim until = Date.Now.AddMilliseconds(ms)
-        While Not [Get](cond)
-            If Date.Now > until Then Throw New TimeoutException()
-            Pump(100)
-        End While
-    End Sub
-
     ''' <summary>Closes the message box that the page's worker thread shows after Set.</summary>
     Private Shared Sub CloseWorkerBoxes()
         For Each f In [Get](Function() Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList())

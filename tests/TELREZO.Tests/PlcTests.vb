@@ -110,9 +110,8 @@ Public Class PlcTests
     <Fact>
     Public Sub MonitorShowsAndFollowsTheControllersLiveValues()
         Dim main = StartMain()
-        Dim server As New Controller.ControllerServer(FreePort())
         Dim port = FreePort()
-        server = New Controller.ControllerServer(port)
+        Dim server As New Controller.ControllerServer(port)
         server.Start()
         Try
             Run(Sub()
@@ -125,9 +124,9 @@ Public Class PlcTests
             server.Config = Newtonsoft.Json.Linq.JObject.Parse("{""computations"":[{""value"":11.5},{""value"":22}]}")
             Run(Sub() main.Aside.SelectPage(11))
             Dim tile = Function(i As Integer) [Get](Function() CType(Ctl(Of FlowLayoutPanel)(main.GetPage(11), "FlpComputation").Controls(i), UVar).value)
-            WaitUntil(Function() tile(0) = "11.5" AndAlso tile(1) = "22")
+            WaitFor(Function() tile(0) = "11.5" AndAlso tile(1) = "22", 8000)
             server.Config = Newtonsoft.Json.Linq.JObject.Parse("{""computations"":[{""value"":3},{""value"":4}]}")
-            WaitUntil(Function() tile(0) = "3" AndAlso tile(1) = "4")
+            WaitFor(Function() tile(0) = "3" AndAlso tile(1) = "4", 8000)
             Dim shown As String = Nothing
             Run(Sub()
                     OnDialog("Frm_PLC_Search", Sub(f)
@@ -144,13 +143,5 @@ Public Class PlcTests
         Finally
             server.Stop()
         End Try
-    End Sub
-
-    Private Shared Sub WaitUntil(cond As Func(Of Boolean))
-        Dim until = Date.Now.AddSeconds(8)
-        While Not cond()
-            If Date.Now > until Then Throw New TimeoutException()
-            Pump(100)
-        End While
     End Sub
 End Class

@@ -162,6 +162,15 @@ Public Module Ui
         Return p
     End Function
 
+    ''' <summary>Waits on the UI thread's messages until cond holds.</summary>
+    Public Sub WaitFor(cond As Func(Of Boolean), Optional ms As Integer = 5000)
+        Dim until = Date.Now.AddMilliseconds(ms)
+        While Not [Get](cond)
+            If Date.Now > until Then Throw New TimeoutException()
+            Pump(100)
+        End While
+    End Sub
+
     ''' <summary>Lets the UI thread process pending messages for ms milliseconds.</summary>
     Public Sub Pump(Optional ms As Integer = 200)
         Dim until = Date.Now.AddMilliseconds(ms)
