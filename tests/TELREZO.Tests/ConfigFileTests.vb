@@ -6,19 +6,6 @@ Public Class ConfigFileTests
     Public Sub Dispose() Implements IDisposable.Dispose
         Run(Sub() StartMain().Aside.SelectPage(0))
     End Sub
-    Private Shared Function TempFile() As String
-        Return IO.Path.Combine(IO.Path.GetTempPath(), "telrezo_" & Guid.NewGuid().ToString("N") & ".jsonc")
-    End Function
-
-    ''' <summary>Clicks a toolbar button, answering the message box or file dialog it opens.</summary>
-    Private Shared Sub Click(main As FrmMain, button As String, Optional file As String = Nothing, Optional seen As List(Of String) = Nothing)
-        If file Is Nothing Then
-            Ui.Click(main, button, Sub() AnswerBox("OK", seen))
-        Else
-            Ui.Click(main, button, Sub() AnswerFile(file), Sub() AnswerBox("OK", seen))
-        End If
-    End Sub
-
     <Fact>
     Public Sub SaveAsNewOpenBringsThePagesBack()
         Dim main = StartMain()
@@ -32,15 +19,15 @@ Public Class ConfigFileTests
                 BigConfig.DataSet = {New _Dataset With {.id = 1, .title = "Power", .sources = {New _Source With {.computationId = 3}}}}
                 BigConfig.ColorSet = {New _ColorSet With {.id = 0, .value = "80FF0010"}}
             End Sub)
-        Click(main, "UiSymbolButton5", path)
+        Toolbar(main, "UiSymbolButton5", path)
         Assert.True(IO.File.Exists(path))
-        Click(main, "UiSymbolButton7")
+        Toolbar(main, "UiSymbolButton7")
         Run(Sub()
                 Assert.Null(BigConfig.Devices)
                 Assert.Equal(3, CType(main.GetPage(1), Frm_PortSet).UiComboBox1.SelectedIndex)
             End Sub)
         Dim seen As New List(Of String)
-        Click(main, "UiSymbolButton3", path, seen)
+        Toolbar(main, "UiSymbolButton3", path, seen)
         Run(Sub()
                 Assert.Empty(seen)
                 Assert.Equal(6, CType(main.GetPage(1), Frm_PortSet).UiComboBox1.SelectedIndex)
@@ -56,12 +43,12 @@ Public Class ConfigFileTests
     Public Sub FileSavedRightAfterNewOpensWithoutMessage()
         Dim main = StartMain()
         Dim path = TempFile()
-        Click(main, "UiSymbolButton7")
+        Toolbar(main, "UiSymbolButton7")
         Run(Sub() CurrentFileName = "")
-        Click(main, "UiSymbolButton4", path)
+        Toolbar(main, "UiSymbolButton4", path)
         Assert.Contains("""ports"": null", IO.File.ReadAllText(path))
         Dim seen As New List(Of String)
-        Click(main, "UiSymbolButton3", path, seen)
+        Toolbar(main, "UiSymbolButton3", path, seen)
         Run(Sub()
                 Assert.Empty(seen)
                 Assert.Null(BigConfig.Ports)
@@ -75,7 +62,7 @@ Public Class ConfigFileTests
         Dim path = TempFile()
         IO.File.WriteAllText(path, "{ ""ports"": [ not json")
         Dim seen As New List(Of String)
-        Click(main, "UiSymbolButton3", path, seen)
+        Toolbar(main, "UiSymbolButton3", path, seen)
         Assert.Single(seen)
         Assert.Contains(GetLangString(enum_LangStr.读取配置失败), seen(0))
         Assert.NotEqual(path, Run2(Function() CurrentFileName))

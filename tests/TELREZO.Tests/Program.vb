@@ -15,4 +15,36 @@ Public Module Program
                      End Function)
     End Function
 
+    Public Function TempFile(Optional extension As String = ".jsonc") As String
+        Return IO.Path.Combine(IO.Path.GetTempPath(), "telrezo_" & Guid.NewGuid().ToString("N") & extension)
+    End Function
+
+    ''' <summary>Clicks a toolbar button, answering the message box or file dialog it opens.</summary>
+    Public Sub Toolbar(main As FrmMain, button As String, Optional file As String = Nothing, Optional seen As List(Of String) = Nothing)
+        If file Is Nothing Then
+            Ui.Click(main, button, Sub() AnswerBox("OK", seen))
+        Else
+            Ui.Click(main, button, Sub() AnswerFile(file), Sub() AnswerBox("OK", seen))
+        End If
+    End Sub
+
+    ''' <summary>Save as a new file, New, then Open that file; returns the messages that Open showed.</summary>
+    Public Function SaveAsNewOpen(main As FrmMain) As List(Of String)
+        Dim path = TempFile()
+        Toolbar(main, "UiSymbolButton5", path)
+        Toolbar(main, "UiSymbolButton7")
+        Assert.Null([Get](Function() BigConfig.Computations))
+        Dim seen As New List(Of String)
+        Toolbar(main, "UiSymbolButton3", path, seen)
+        Return seen
+    End Function
+
+    ''' <summary>Answers Frm_SelectVariable by choosing the computation in row index.</summary>
+    Public Function PickComputation(index As Integer) As Action
+        Return Sub() OnDialog("Frm_SelectVariable", Sub(f)
+                                                        Dim grid = Ctl(Of DataGridView)(f, "UiDataGridView1")
+                                                        grid.CurrentCell = grid.Rows(index).Cells(1)
+                                                        Ctl(Of Button)(f, "UiSymbolButton3").PerformClick()
+                                                    End Sub)
+    End Function
 End Module

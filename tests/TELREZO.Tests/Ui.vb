@@ -153,6 +153,23 @@ Public Module Ui
         Return {f.Text}.Concat(fields).Concat(AllControls(f).Select(Function(c) c.Text))
     End Function
 
+    ''' <summary>Raises a control's protected On… event method, as the user's click, double-click or drag would.</summary>
+    Public Sub Raise(c As Control, method As String, Optional e As EventArgs = Nothing)
+        GetType(Control).GetMethod(method, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {If(e, EventArgs.Empty)})
+    End Sub
+
+    ''' <summary>
+    ''' Delivers a drag of data to target the way Windows Forms does once the pointer is over it:
+    ''' enter, over, and the drop if the target chose an effect. Returns that effect.
+    ''' </summary>
+    Public Function Drop(target As Control, data As Object, allowed As DragDropEffects) As DragDropEffects
+        Dim e As New DragEventArgs(New DataObject(data), 1, 0, 0, allowed, DragDropEffects.None)
+        Raise(target, "OnDragEnter", e)
+        Raise(target, "OnDragOver", e)
+        If e.Effect <> DragDropEffects.None Then Raise(target, "OnDragDrop", e)
+        Return e.Effect
+    End Function
+
     ''' <summary>A TCP port on 127.0.0.1 that nothing listens on now.</summary>
     Public Function FreePort() As Integer
         Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
