@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>The computations page (page 3) and its add dialog.</summary>
 Public Class ComputationPageTests
     Implements IDisposable
@@ -7,11 +5,6 @@ Public Class ComputationPageTests
     Public Sub Dispose() Implements IDisposable.Dispose
         Run(Sub() StartMain().Aside.SelectPage(0))
     End Sub
-
-    Private Shared Function Comp(id As Integer, title As String, deviceId As Integer) As _Computation
-        Return New _Computation With {.id = id, .title = title, .deviceId = deviceId, .outAddress = -1, .outRatio = 1, .inRatio = 1,
-                                      .label = New List(Of String) From {title, title}}
-    End Function
 
     <Fact>
     Public Sub BoundComputationCannotBeDeletedAndAnUnboundOneIs()
@@ -23,8 +16,7 @@ Public Class ComputationPageTests
                 main.Aside.SelectPage(3)
             End Sub)
         Dim grid = [Get](Function() Ctl(Of DataGridView)(main.GetPage(3), "UiDataGridView1"))
-        Dim clickDelete = Sub(row As Integer) GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.Instance Or BindingFlags.NonPublic).
-                                                  Invoke(grid, {New DataGridViewCellEventArgs(28, row)})
+        Dim clickDelete = Sub(row As Integer) Raise(grid, "OnCellContentClick", New DataGridViewCellEventArgs(28, row))
         Dim seen As New List(Of String)
         Run(Sub()
                 AnswerBox("OK", seen)
@@ -59,5 +51,92 @@ Public Class ComputationPageTests
         Assert.Contains(GetLangString(enum_LangStr.名称已使用), seen.Single())
         Run(Sub() main.Aside.SelectPage(0))
         Assert.Single([Get](Function() BigConfig.Computations))
+    End Sub
+
+    ''' <summary>Answers Frm_AddVariable: name, labels and output address, then more, then OK.</summary>
+    Private Shared Sub AnswerComputation(name As String, outAddress As Integer, Optional more As Action(Of Form) = Nothing)
+        OnDialog("Frm_AddVariable", Sub(f)
+                                        Ctl(Of TextBox)(f, "UiTextBox1").Text = name
+                                        Ctl(Of TextBox)(f, "UiTextBox7").Text = name & "-zh"
+                                        Ctl(Of TextBox)(f, "UiTextBox8").Text = name
+                                        Ctl(Of Sunny.UI.UIIntegerUpDown)(f, "UiIntegerUpDown4").Value = outAddress
+                                        more?.Invoke(f)
+                                        Ctl(Of Button)(f, "UiSymbolButton3").PerformClick()
+                                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AddedComputationsWithAStringListComeBackFromCsvAndAfterSaveAsNewOpen()
+        Dim main = StartMain()
+        Dim file = TempFile(".CSV")
+        Run(Sub()
+                main.Aside.SelectPage(0)
+                InitConfig()
+                main.Aside.SelectPage(3)
+            End Sub)
+        Dim page = [Get](Function() main.GetPage(3))
+        Ui.Click(page, "uiSymbolButton1", Sub() AnswerComputation("Voltage", 10, Sub(f)
+                                                                                 Ctl(Of TextBox)(f, "UiTextBox4").Text = "230"
+                                                                                 Ctl(Of ComboBox)(f, "UiComboBox4").Text = "V"
+                                                                             End Sub))
+        ' A string list pasted with Batch add.
+        Ui.Click(page, "uiSymbolButton1", Sub() AnswerComputation("Mode", 11, Sub(f)
+                                                                              OnDialog("Frm_EditVarStr", Sub(s)
+                                                                                                             OnDialog("Frm_AddVarStr", Sub(b)
+                                                                                                                                           Ctl(Of TextBox)(b, "UiTextBox1").Text = "关" & vbCrLf & "开"
+                                                                                                                                           Ctl(Of TextBox)(b, "UiTextBox2").Text = "Off" & vbCrLf & "On"
+                                                                                                                                           Ctl(Of Button)(b, "UiSymbolButton3").PerformClick()
+                                                                                                                                       End Sub)
+                                                                                                             Ctl(Of Button)(s, "uiSymbolButton1").PerformClick()
+                                                                                                             ' Under Mono the grid's EditOnEnter turns its new row into an empty row as the
+                                                                                                             ' dialog opens; a user deletes it with its Delete cell.
+                                                                                                             Dim grid = Ctl(Of DataGridView)(s, "UiDataGridView1")
+                                                                                                             If grid.Rows.Count > 3 Then
+                                                                                                                 AnswerBox("OK")
+                                                                                                                 Raise(grid, "OnCellContentClick", New DataGridViewCellEventArgs(4, 0))
+                                                                                                             End If
+                                                                                                             Ctl(Of Button)(s, "UiSymbolButton3").PerformClick()
+                                                                                                         End Sub)
+                                                                              Ctl(Of Button)(f, "UiSymbolButton1").PerformClick()
+                                                                          End Sub))
+        Ui.Click(page, "uiSymbolButton1", Sub() AnswerComputation("Power", 20, Sub(f)
+                                                                               Ctl(Of ComboBox)(f, "UiComboBox5").SelectedIndex = 2
+                                                                               Ctl(Of TextBox)(f, "UiTextBox9").Text = "1A2B"
+                                                                           End Sub))
+        Assert.Equal(3, [Get](Function() Ctl(Of DataGridView)(page, "UiDataGridView1").Rows.Count))
+        Ui.Click(page, "UiSymbolButton4", Sub() AnswerFile(file))
+        Assert.Null([Get](Function() BigConfig.Computations))
+        Ui.Click(page, "UiSymbolButton3", Sub() AnswerFile(file))
+        Dim check = Sub()
+                        Assert.Equal({"Voltage", "Mode", "Power"}, BigConfig.Computations.Select(Function(c) c.title).ToArray())
+                        Assert.Equal({"230", "V", "Voltage-zh"}, {CStr(BigConfig.Computations(0).value), BigConfig.Computations(0).unit, BigConfig.Computations(0).label(0)})
+                        Assert.Equal({"关/Off", "开/On"}, BigConfig.Computations(1).options.Select(Function(o) o.label(0) & "/" & o.label(1)).ToArray())
+                        Assert.Equal({1.0, 2.0}, BigConfig.Computations(1).options.Select(Function(o) o.value).ToArray())
+                        Assert.Equal({2L, &H1A2BL, 20L}, {CLng(BigConfig.Computations(2).protocolType), BigConfig.Computations(2).frameId, CLng(BigConfig.Computations(2).outAddress)})
+                    End Sub
+        Run(check)
+        Assert.Empty(SaveAsNewOpen(main))
+        Run(Sub()
+                Assert.Equal(3, Ctl(Of DataGridView)(page, "UiDataGridView1").Rows.Count)
+                check()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub EditedComputationKeepsItsIdAndTakesTheNewValues()
+        Dim main = StartMain()
+        Run(Sub()
+                main.Aside.SelectPage(0)
+                InitConfig()
+                BigConfig.Computations = {Comp(5, "Voltage", -1), Comp(6, "Current", -1)}
+                main.Aside.SelectPage(3)
+                AnswerComputation("Load", 7, Sub(f) Ctl(Of TextBox)(f, "UiTextBox4").Text = "12.5")
+                Raise(Ctl(Of DataGridView)(main.GetPage(3), "UiDataGridView1"), "OnCellContentClick", New DataGridViewCellEventArgs(27, 0))
+                ClearDialogs()
+                main.Aside.SelectPage(0)
+                Dim edited = BigConfig.Computations(0)
+                Assert.Equal({"5", "Load", "12.5", "7", "Load-zh"}, {CStr(edited.id), edited.title, CStr(edited.value), CStr(edited.outAddress), edited.label(0)})
+                Assert.Equal("Current", BigConfig.Computations(1).title)
+            End Sub)
     End Sub
 End Class

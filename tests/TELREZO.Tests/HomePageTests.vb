@@ -6,17 +6,13 @@ Public Class HomePageTests
         Run(Sub() StartMain().Aside.SelectPage(0))
     End Sub
 
-    Private Shared Function Comp(id As Integer, title As String, unit As String) As _Computation
-        Return New _Computation With {.id = id, .title = title, .unit = unit, .deviceId = -1, .label = New List(Of String) From {title, title}}
-    End Function
-
     ''' <summary>Home page with two computations, a module and a data set to bind, emptied of tiles.</summary>
     Private Shared Function Home(main As FrmMain) As Frm_Home
         Return [Get](Function()
                          ' Leaving the Home page stores its tiles, so it is left before the configuration is reset.
                          main.Aside.SelectPage(1)
                          InitConfig()
-                         BigConfig.Computations = {Comp(1, "Power", "kW"), Comp(2, "Energy", "kWh")}
+                         BigConfig.Computations = {Comp(1, "Power", unit:="kW"), Comp(2, "Energy", unit:="kWh")}
                          BigConfig.Modules = {New _Module With {.id = 4, .title = "PV plant"}}
                          BigConfig.DataSet = {New _Dataset With {.id = 2, .title = "Daily"}}
                          main.Aside.SelectPage(0)

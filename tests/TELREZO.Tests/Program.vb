@@ -47,4 +47,10 @@ Public Module Program
                                                         Ctl(Of Button)(f, "UiSymbolButton3").PerformClick()
                                                     End Sub)
     End Function
+
+    ''' <summary>A computation as the add dialog makes one: no output address, ratios 1, labels in both languages.</summary>
+    Friend Function Comp(id As Integer, title As String, Optional deviceId As Integer = -1, Optional unit As String = Nothing) As _Computation
+        Return New _Computation With {.id = id, .title = title, .deviceId = deviceId, .unit = unit, .outAddress = -1, .outRatio = 1, .inRatio = 1,
+                                      .label = New List(Of String) From {title, title}}
+    End Function
 End Module

@@ -153,9 +153,9 @@ Public Module Ui
         Return {f.Text}.Concat(fields).Concat(AllControls(f).Select(Function(c) c.Text))
     End Function
 
-    ''' <summary>Raises a control's protected On… event method, as the user's click, double-click or drag would.</summary>
+    ''' <summary>Raises a control's protected On… event method, as the user's click, double-click, cell click or drag would.</summary>
     Public Sub Raise(c As Control, method As String, Optional e As EventArgs = Nothing)
-        GetType(Control).GetMethod(method, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {If(e, EventArgs.Empty)})
+        c.GetType().GetMethod(method, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {If(e, EventArgs.Empty)})
     End Sub
 
     ''' <summary>
