@@ -313,6 +313,16 @@ Public Class UITrackBar
     Public Sub New()
         Maximum = 100
     End Sub
+
+    ''' <summary>Kept inside Minimum..Maximum rather than refused, as a drawn slider does.</summary>
+    Public Shadows Property Value As Integer
+        Get
+            Return MyBase.Value
+        End Get
+        Set(v As Integer)
+            MyBase.Value = Math.Min(Math.Max(v, Minimum), Maximum)
+        End Set
+    End Property
 End Class
 
 ''' <summary>A date picker whose Text accepts any date text.</summary>

@@ -81,22 +81,7 @@ Public Class ComputationPageTests
                                                                              End Sub))
         ' A string list pasted with Batch add.
         Ui.Click(page, "uiSymbolButton1", Sub() AnswerComputation("Mode", 11, Sub(f)
-                                                                              OnDialog("Frm_EditVarStr", Sub(s)
-                                                                                                             OnDialog("Frm_AddVarStr", Sub(b)
-                                                                                                                                           Ctl(Of TextBox)(b, "UiTextBox1").Text = "关" & vbCrLf & "开"
-                                                                                                                                           Ctl(Of TextBox)(b, "UiTextBox2").Text = "Off" & vbCrLf & "On"
-                                                                                                                                           Ctl(Of Button)(b, "UiSymbolButton3").PerformClick()
-                                                                                                                                       End Sub)
-                                                                                                             Ctl(Of Button)(s, "uiSymbolButton1").PerformClick()
-                                                                                                             ' Under Mono the grid's EditOnEnter turns its new row into an empty row as the
-                                                                                                             ' dialog opens; a user deletes it with its Delete cell.
-                                                                                                             Dim grid = Ctl(Of DataGridView)(s, "UiDataGridView1")
-                                                                                                             If grid.Rows.Count > 3 Then
-                                                                                                                 AnswerBox("OK")
-                                                                                                                 Raise(grid, "OnCellContentClick", New DataGridViewCellEventArgs(4, 0))
-                                                                                                             End If
-                                                                                                             Ctl(Of Button)(s, "UiSymbolButton3").PerformClick()
-                                                                                                         End Sub)
+                                                                              AnswerStringList({"关", "开"}, {"Off", "On"})
                                                                               Ctl(Of Button)(f, "UiSymbolButton1").PerformClick()
                                                                           End Sub))
         Ui.Click(page, "uiSymbolButton1", Sub() AnswerComputation("Power", 20, Sub(f)

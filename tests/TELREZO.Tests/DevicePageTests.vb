@@ -8,14 +8,10 @@ Public Class DevicePageTests
 
     ''' <summary>The device page, opened on a configuration holding computations and devices.</summary>
     Private Shared Function Devices(main As FrmMain, computations As _Computation(), Optional devs As _Device() = Nothing) As Frm_DeviceSet
-        Return [Get](Function()
-                         main.Aside.SelectPage(0)
-                         InitConfig()
-                         BigConfig.Computations = computations
-                         BigConfig.Devices = devs
-                         main.Aside.SelectPage(2)
-                         Return CType(main.GetPage(2), Frm_DeviceSet)
-                     End Function)
+        Return CType(OpenPage(main, 2, Sub()
+                                           BigConfig.Computations = computations
+                                           BigConfig.Devices = devs
+                                       End Sub), Frm_DeviceSet)
     End Function
 
     Private Shared Function Cards(page As Frm_DeviceSet) As UC_Device()

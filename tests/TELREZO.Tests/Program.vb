@@ -53,4 +53,35 @@ Public Module Program
         Return New _Computation With {.id = id, .title = title, .deviceId = deviceId, .unit = unit, .outAddress = -1, .outRatio = 1, .inRatio = 1,
                                       .label = New List(Of String) From {title, title}}
     End Function
+
+    ''' <summary>Leaves for the Home page, starts a new configuration, lets setup fill it, and opens page index from the menu.</summary>
+    Public Function OpenPage(main As FrmMain, index As Integer, Optional setup As Action = Nothing) As Sunny.UI.UIPage
+        Return [Get](Function()
+                         main.Aside.SelectPage(0)
+                         InitConfig()
+                         setup?.Invoke()
+                         main.Aside.SelectPage(index)
+                         Return main.GetPage(index)
+                     End Function)
+    End Function
+
+    ''' <summary>Answers Frm_EditVarStr: pastes the Chinese and English texts with Batch add, then OK.</summary>
+    Public Sub AnswerStringList(chinese As String(), english As String())
+        OnDialog("Frm_EditVarStr", Sub(s)
+                                       OnDialog("Frm_AddVarStr", Sub(b)
+                                                                     Ctl(Of TextBox)(b, "UiTextBox1").Text = String.Join(vbCrLf, chinese)
+                                                                     Ctl(Of TextBox)(b, "UiTextBox2").Text = String.Join(vbCrLf, english)
+                                                                     Ctl(Of Button)(b, "UiSymbolButton3").PerformClick()
+                                                                 End Sub)
+                                       Ctl(Of Button)(s, "uiSymbolButton1").PerformClick()
+                                       ' Under Mono the grid's EditOnEnter turns its new row into an empty row as the
+                                       ' dialog opens; a user deletes it with its Delete cell.
+                                       Dim grid = Ctl(Of DataGridView)(s, "UiDataGridView1")
+                                       If grid.Rows.Count > chinese.Length + 1 Then
+                                           AnswerBox("OK")
+                                           Raise(grid, "OnCellContentClick", New DataGridViewCellEventArgs(4, 0))
+                                       End If
+                                       Ctl(Of Button)(s, "UiSymbolButton3").PerformClick()
+                                   End Sub)
+    End Sub
 End Module
