@@ -30,70 +30,61 @@ Public Class PlcTests
         Return l
     End Function
 
-    <Fact>
-    Public Sub LadderIsRebuiltFromBigConfigAndStoredBackUnchanged()
-        Dim main = StartMain()
-        Dim expected = JsonConvert.SerializeObject(Program())
-        Run(Sub()
-                InitConfig()
-                BigConfig.Computations = {New _Computation With {.id = 7, .title = "Load", .label = New List(Of String) From {"负载", "Load"}}}
-                BigConfig.PLC.PlcNode = Program()
-                main.Aside.SelectPage(8)
-            End Sub)
-        Run(Sub()
-                Dim page = CType(main.GetPage(8), Frm_PLC)
-                Assert.Equal(3, page.FLPMain.Controls.Count)
-                Assert.IsType(Of PLC_Variable)(page.FLPMain.Controls(2))
-                Dim rung1 = PLC_Information.FindInfoClass(page.FLPMain.Controls(0))
-                Assert.Equal(getPLC_Flag_Name(5), rung1.PLC_OUT_NodeList.Single().LblTop.Text)
-                Assert.Equal(3, page.FLPMain.Controls(0).Controls.OfType(Of PLC_Condition_Node).Count(Function(c) c.NodeType = Enum_NodeType.Leaf AndAlso c.NodeDisplayType <> Enum_NodeDisplayType.Display_Line AndAlso c.NodeDisplayType <> Enum_NodeDisplayType.Display_LineLast))
-                BigConfig.PLC.PlcNode = Nothing
-                main.Aside.SelectPage(0)
-            End Sub)
-        Assert.Equal(expected, [Get](Function() JsonConvert.SerializeObject(BigConfig.PLC.PlcNode)))
-    End Sub
-
-    ''' <summary>Drops a fresh contact from the palette onto the program area, answering its editor.</summary>
-    Private Shared Sub DropNewContact(page As Frm_PLC, answer As Action(Of Form))
+    ''' <summary>Drops a fresh contact from the palette (Copy only) onto target, answering its editor.</summary>
+    Private Shared Sub DropContact(target As Control, answer As Action(Of Form))
         Run(Sub()
                 OnDialog("Frm_PLC_Condition", answer)
-                Dim node As New PLC_Condition_Node
-                Dim data As New DataObject(node)
-                page.FLPMain_DragDrop(page.FLPMain, New DragEventArgs(data, 0, 0, 0, DragDropEffects.Copy Or DragDropEffects.Move, DragDropEffects.Copy))
+                Drop(target, New PLC_Condition_Node, DragDropEffects.Copy)
                 ClearDialogs()
             End Sub)
     End Sub
+
+    ''' <summary>Answers Frm_PLC_Condition with a flag, timer or cycle-timer contact.</summary>
+    Private Shared Function Contact(type As Enum_NodeConditionType, index As Integer, Optional closed As Boolean = False) As Action(Of Form)
+        Return Sub(f)
+                   Ctl(Of ComboBox)(f, "CboType").SelectedIndex = type
+                   Ctl(Of ComboBox)(f, "CboIndex").SelectedIndex = index
+                   Ctl(Of RadioButton)(f, If(closed, "RbClose", "RbOpen")).Checked = True
+                   Ctl(Of Button)(f, "Btn_OK").PerformClick()
+               End Sub
+    End Function
+
+    ''' <summary>Drops a coil from the palette on the end piece of a rung, answering Frm_PLC_OUT.</summary>
+    Private Shared Sub DropCoil(rung As Control, type As Enum_OutBigType, action As Integer, value As Integer)
+        Run(Sub()
+                OnDialog("Frm_PLC_OUT", Sub(f)
+                                            Ctl(Of ComboBox)(f, "CboType").SelectedIndex = type
+                                            If action >= 0 Then Ctl(Of ComboBox)(f, "CboAction").SelectedIndex = action
+                                            Ctl(Of ComboBox)(f, "CboValue").SelectedIndex = value
+                                            Ctl(Of Button)(f, "Btn_OK").PerformClick()
+                                        End Sub)
+                Dim last = rung.Controls.OfType(Of PLC_Condition_Node).First(Function(c) c.NodeDisplayType = Enum_NodeDisplayType.Display_Last)
+                Drop(last.PnlLast, New PLC_OUT_Node, DragDropEffects.Copy)
+                ClearDialogs()
+            End Sub)
+    End Sub
+
+    ''' <summary>The contacts a rung shows, without its wire pieces.</summary>
+    Private Shared Function Contacts(rung As Control) As PLC_Condition_Node()
+        Return rung.Controls.OfType(Of PLC_Condition_Node).Where(Function(c) c.NodeType = Enum_NodeType.Leaf AndAlso c.NodeDisplayType <> Enum_NodeDisplayType.Display_Line AndAlso c.NodeDisplayType <> Enum_NodeDisplayType.Display_LineLast).ToArray()
+    End Function
+
+    Private Shared Function PlcPage(main As FrmMain, Optional program As List(Of _PlcNode) = Nothing) As Frm_PLC
+        Return CType(OpenPage(main, 8, Sub()
+                                           BigConfig.Computations = {Comp(7, "Load")}
+                                           BigConfig.PLC.PlcNode = program
+                                       End Sub), Frm_PLC)
+    End Function
 
     <Fact>
     Public Sub DroppedContactMakesARungAndCancelRemovesIt()
         Dim main = StartMain()
-        Run(Sub()
-                InitConfig()
-                main.Aside.SelectPage(8)
-            End Sub)
-        Dim page = [Get](Function() CType(main.GetPage(8), Frm_PLC))
-        DropNewContact(page, Sub(f) Ctl(Of Button)(f, "Btn_Cancel").PerformClick())
+        Dim page = PlcPage(main)
+        DropContact(page.FLPMain, Sub(f) Ctl(Of Button)(f, "Btn_Cancel").PerformClick())
         Assert.Equal(0, [Get](Function() page.FLPMain.Controls.Count))
-        DropNewContact(page, Sub(f)
-                                 Ctl(Of ComboBox)(f, "CboType").SelectedIndex = Enum_NodeConditionType.Flag
-                                 Ctl(Of ComboBox)(f, "CboIndex").SelectedIndex = 4
-                                 Ctl(Of RadioButton)(f, "RbClose").Checked = True
-                                 Ctl(Of Button)(f, "Btn_OK").PerformClick()
-                             End Sub)
+        DropContact(page.FLPMain, Contact(Enum_NodeConditionType.Flag, 4, closed:=True))
+        DropCoil([Get](Function() page.FLPMain.Controls(0)), Enum_OutBigType.Flag, Enum_OutSmallType_Flag.复位, 6)
         Run(Sub()
-                ' A coil dragged from the palette onto the rung's end piece.
-                OnDialog("Frm_PLC_OUT", Sub(f)
-                                            Ctl(Of ComboBox)(f, "CboType").SelectedIndex = Enum_OutBigType.Flag
-                                            Ctl(Of ComboBox)(f, "CboAction").SelectedIndex = Enum_OutSmallType_Flag.复位
-                                            Ctl(Of ComboBox)(f, "CboValue").SelectedIndex = 6
-                                            Ctl(Of Button)(f, "Btn_OK").PerformClick()
-                                        End Sub)
-                Dim contact = page.FLPMain.Controls(0).Controls.OfType(Of PLC_Condition_Node).First(Function(c) c.NodeDisplayType = Enum_NodeDisplayType.Display_Last)
-                Dim coil As New DragEventArgs(New DataObject(New PLC_OUT_Node), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)
-                For Each ev In {"OnDragEnter", "OnDragDrop"}
-                    GetType(Control).GetMethod(ev, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(contact.PnlLast, {coil})
-                Next
-                ClearDialogs()
                 Assert.Equal(1, page.FLPMain.Controls.Count)
                 Assert.Single(page.FLPMain.Controls(0).Controls.OfType(Of PLC_User_Head))
                 Assert.Equal(getPLC_Flag_Name(6), PLC_Information.FindInfoClass(page.FLPMain.Controls(0)).PLC_OUT_NodeList.Single().LblTop.Text)
@@ -104,6 +95,163 @@ Public Class PlcTests
                 Assert.Equal(1, first.logicType)
                 Assert.Equal(Enum_NodeConditionType.Flag, CType(first.action0, Enum_NodeConditionType))
                 Assert.Equal(4, first.parameters(0).value)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub LadderBuiltOnThePageWithARenamedFlagComesBackAfterSaveAsNewOpen()
+        Dim main = StartMain()
+        Dim file = TempFile(".plc")
+        Dim page = PlcPage(main)
+        ' Rung 1: flag 1, a timer 3 contact in series on its right wire, NOT flag 2 in parallel on its picture; coil sets flag 6.
+        DropContact(page.FLPMain, Contact(Enum_NodeConditionType.Flag, 0))
+        Dim first = [Get](Function() Contacts(page.FLPMain.Controls(0)).Single())
+        DropContact(first.PnlRight, Contact(Enum_NodeConditionType.Timer, 2))
+        DropContact(first.Pic1, Contact(Enum_NodeConditionType.Flag, 1, closed:=True))
+        DropCoil([Get](Function() page.FLPMain.Controls(0)), Enum_OutBigType.Flag, Enum_OutSmallType_Flag.置位, 5)
+        ' Rung 2: computation 7 > 50, driving cycle timer 5.
+        DropContact(page.FLPMain, Sub(f)
+                                      Ctl(Of ComboBox)(f, "CboType").SelectedIndex = Enum_NodeConditionType.Computation
+                                      Ctl(Of UC_VarConstConfigSel)(f, "UcSubject").VarbValue = 7
+                                      Ctl(Of ComboBox)(f, "CboOperator").SelectedIndex = 3
+                                      Ctl(Of UC_VarSelect)(f, "Var1").VarbValue = 50
+                                      Ctl(Of Button)(f, "Btn_OK").PerformClick()
+                                  End Sub)
+        DropCoil([Get](Function() page.FLPMain.Controls(1)), Enum_OutBigType.CycleTimer, -1, 4)
+        Run(Sub()
+                ' A variable row: the second variable = 2 + 3.
+                Ctl(Of Button)(page, "BtnVariable").PerformClick()
+                OnDialog("Frm_Variable", Sub(f)
+                                             Dim z = Ctl(Of UC_VarConstConfigSel)(f, "UC_VarConstConfigSel1")
+                                             z.VarbType = 0
+                                             z.VarbValue = 1
+                                             Ctl(Of UC_VarSelect)(f, "UC_VarSelect1").VarbType = 0
+                                             Ctl(Of UC_VarSelect)(f, "UC_VarSelect1").VarbValue = 2
+                                             Ctl(Of UC_VarSelect)(f, "UC_VarSelect2").VarbType = 0
+                                             Ctl(Of UC_VarSelect)(f, "UC_VarSelect2").VarbValue = 3
+                                             Ctl(Of ComboBox)(f, "ComboBox1").SelectedIndex = 0
+                                             Ctl(Of Button)(f, "Btn_OK").PerformClick()
+                                         End Sub)
+                Ctl(Of Button)(page.FLPMain.Controls(2), "Button1").PerformClick()
+                ' Flag 6 renamed.
+                Ctl(Of ComboBox)(page, "CboRename").SelectedIndex = 5
+                OnDialog("Frm_PLC_Rename", Sub(f)
+                                               Ctl(Of TextBox)(f, "txt_Name").Text = "Pump"
+                                               Ctl(Of Button)(f, "Btn_OK").PerformClick()
+                                           End Sub)
+                Ctl(Of Button)(page, "BtnRename").PerformClick()
+                ' The first rung saved from its head.
+                AnswerFile(file)
+                Raise(page.FLPMain.Controls(0).Controls.OfType(Of PLC_User_Head).Single().Pic2, "OnClick")
+                ClearDialogs()
+                page.WriteValue()
+                Assert.Equal(JsonConvert.SerializeObject(Program()), JsonConvert.SerializeObject(BigConfig.PLC.PlcNode))
+            End Sub)
+        Assert.Equal(JsonConvert.SerializeObject(Program().Take(5).Select(Function(x) x.logicType)),
+                     JsonConvert.SerializeObject(Linq.JObject.Parse(IO.File.ReadAllText(file))("PlcNode").Select(Function(x) CInt(x("logicType"))).Take(5)))
+        Assert.Empty(SaveAsNewOpen(main))
+        Run(Sub()
+                main.Aside.SelectPage(8)
+                Dim again = CType(main.GetPage(8), Frm_PLC)
+                Assert.Equal(3, again.FLPMain.Controls.Count)
+                Assert.Equal("Pump", PLC_Information.FindInfoClass(again.FLPMain.Controls(0)).PLC_OUT_NodeList.Single().LblTop.Text)
+                Assert.Equal("Pump", BigConfig.PLC.PlcFlag(5).title)
+                again.WriteValue()
+                Assert.Equal(JsonConvert.SerializeObject(Program()), JsonConvert.SerializeObject(BigConfig.PLC.PlcNode))
+            End Sub)
+    End Sub
+
+    ''' <summary>The stored ladder's nodes as "logicType/action0", for comparing shapes.</summary>
+    Private Shared Function Shape() As String
+        Return String.Join(" ", BigConfig.PLC.PlcNode.Select(Function(x) x.logicType & "/" & x.action0))
+    End Function
+
+    <Fact>
+    Public Sub ContactMovedByDragAndSelectedPartsDeletedWithTheDeleteKeyAndTheHead()
+        Dim main = StartMain()
+        Dim page = PlcPage(main, Program())
+        Run(Sub()
+                Dim rung = page.FLPMain.Controls(0)
+                Dim c = Contacts(rung)
+                Dim notFlag2 = c.Single(Function(x) x.NodePolarity = Enum_NodePolarity.NormallyClosed)
+                Dim timer = c.Single(Function(x) x.NodeConditionType = Enum_NodeConditionType.Timer)
+                ' NOT flag 2 dragged from its parallel branch onto the timer's right wire: now in series.
+                Assert.Equal(DragDropEffects.Move, Drop(timer.PnlRight, notFlag2, DragDropEffects.Move))
+                page.WriteValue()
+                Assert.Equal("0/0 2/2 3/0 8/0 9/0", String.Join(" ", Shape().Split(" "c).Take(5)))
+                ' The timer contact and then the coil selected and deleted with the Delete key.
+                Raise(Contacts(rung).Single(Function(x) x.NodeConditionType = Enum_NodeConditionType.Timer).Pic2, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+                Raise(main, "OnKeyDown", New KeyEventArgs(Keys.Delete))
+                Raise(PLC_Information.FindInfoClass(rung).PLC_OUT_NodeList.Single().Pic1, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+                Raise(main, "OnKeyDown", New KeyEventArgs(Keys.Delete))
+                page.WriteValue()
+                Assert.Equal("0/0 3/0 9/0", String.Join(" ", Shape().Split(" "c).Take(3)))
+                ' The second rung removed with its head's delete.
+                AnswerBox("OK")
+                Raise(page.FLPMain.Controls(1).Controls.OfType(Of PLC_User_Head).Single().Pic1, "OnClick")
+                ClearDialogs()
+                Assert.Equal(2, page.FLPMain.Controls.Count)
+                page.WriteValue()
+                Assert.Equal("0/0 3/0 9/0 0/0 0/0", Shape())
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RowDraggedByItsMoveHandleGoesWhereItIsDropped()
+        Dim main = StartMain()
+        Dim page = PlcPage(main, Program())
+        Run(Sub()
+                Dim row = page.FLPMain.Controls(2)
+                Cursor.Position = page.FLPMain.PointToScreen(New Point(10, 2))
+                Dim press As New MouseEventArgs(MouseButtons.Left, 1, 2, 2, 0)
+                For Each ev In {"OnMouseDown", "OnMouseMove", "OnMouseUp"}
+                    Raise(CType(row, PLC_Variable).PicMove, ev, press)
+                Next
+                Assert.Equal(0, page.FLPMain.Controls.IndexOf(row))
+                page.WriteValue()
+                Assert.Equal(2, BigConfig.PLC.PlcNode(0).nodeType)
+                Assert.Equal(0, BigConfig.PLC.PlcNode(1).logicType)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub OutputEditedToModbusKeepsItsParametersAndAContactToATimeWindow()
+        Dim main = StartMain()
+        Dim page = PlcPage(main, Program())
+        Run(Sub()
+                Dim rung = page.FLPMain.Controls(1)
+                OnDialog("Frm_PLC_OUT", Sub(f)
+                                            Ctl(Of ComboBox)(f, "CboType").SelectedIndex = Enum_OutBigType.Modbus
+                                            Ctl(Of ComboBox)(f, "CboAction").SelectedIndex = 1
+                                            Ctl(Of UC_VarSelect)(f, "Var1").VarbValue = 10
+                                            Ctl(Of UC_VarSelect)(f, "Var2").VarbValue = 20
+                                            OnDialog("Frm_OUT_EditData", Sub(d)
+                                                                             Ctl(Of Button)(d, "uiSymbolButton1").PerformClick()
+                                                                             Dim more = AllControls(d).OfType(Of UC_VarSelect).Single()
+                                                                             more.VarbType = 0
+                                                                             more.VarbValue = 30
+                                                                             Ctl(Of Button)(d, "UiSymbolButton3").PerformClick()
+                                                                         End Sub)
+                                            Ctl(Of Button)(f, "Btn_Data").PerformClick()
+                                            Ctl(Of Button)(f, "Btn_OK").PerformClick()
+                                        End Sub)
+                Raise(PLC_Information.FindInfoClass(rung).PLC_OUT_NodeList.Single().Pic1, "OnDoubleClick")
+                OnDialog("Frm_PLC_Condition", Sub(f)
+                                                  Ctl(Of ComboBox)(f, "CboType").SelectedIndex = Enum_NodeConditionType.Time
+                                                  For Each v In {"Var1:8", "Var2:0", "Var3:17", "Var4:30"}
+                                                      Ctl(Of UC_VarSelect)(f, v.Split(":"c)(0)).VarbValue = CDbl(v.Split(":"c)(1))
+                                                  Next
+                                                  Ctl(Of Button)(f, "Btn_OK").PerformClick()
+                                              End Sub)
+                Raise(Contacts(rung).Single().Pic1, "OnDoubleClick")
+                ClearDialogs()
+                page.WriteValue()
+                Dim coil = BigConfig.PLC.PlcNode(6)
+                Assert.Equal({5, 1}, {coil.action0, coil.action1})
+                Assert.Equal({10.0, 20.0, 30.0}, coil.parameters.Select(Function(p) p.value).ToArray())
+                Dim window = BigConfig.PLC.PlcNode(5)
+                Assert.Equal(Enum_NodeConditionType.Time, CType(window.action0, Enum_NodeConditionType))
+                Assert.Equal({8.0, 0.0, 17.0, 30.0}, window.parameters.Select(Function(p) p.value).ToArray())
             End Sub)
     End Sub
 
