@@ -101,4 +101,26 @@ Public Class ControllerTests
             f.BeginInvoke(New Action(AddressOf f.Close))
         Next
     End Sub
+
+    <Fact>
+    Public Sub LadderWrittenToTheControllerIsReadBackOntoThePlcPage()
+        Dim main = StartMain()
+        Dim page = CType(OpenPage(main, 8, Sub()
+                                               BigConfig.Computations = {Comp(7, "Load")}
+                                               BigConfig.PLC.PlcNode = PlcTests.Program()
+                                           End Sub), Frm_PLC)
+        Ui.Click(main, "UiSymbolButton2", Sub() AnswerBox(), Sub() AnswerBox("OK"))
+        Run(Sub()
+                AnswerBox("OK")
+                Raise(page.FLPMain.Controls(1).Controls.OfType(Of PLC_User_Head).Single().Pic1, "OnClick")
+                ClearDialogs()
+                Assert.Equal(2, page.FLPMain.Controls.Count)
+            End Sub)
+        Ui.Click(main, "uiSymbolButton1", Sub() AnswerBox("OK"))
+        Run(Sub()
+                Assert.Equal(3, page.FLPMain.Controls.Count)
+                page.WriteValue()
+                Assert.Equal(Newtonsoft.Json.JsonConvert.SerializeObject(PlcTests.Program()), Newtonsoft.Json.JsonConvert.SerializeObject(BigConfig.PLC.PlcNode))
+            End Sub)
+    End Sub
 End Class

@@ -17,7 +17,7 @@ Public Class PlcTests
     ''' Rung 1: (flag 1 OR NOT flag 2) AND timer 3, setting flag 6. Rung 2: computation 7 &gt; 50,
     ''' driving cycle timer 5. Then a variable row Z = x + y.
     ''' </summary>
-    Private Shared Function Program() As List(Of _PlcNode)
+    Friend Shared Function Program() As List(Of _PlcNode)
         Dim l As New List(Of _PlcNode) From {
             N(1, 0, 0, 0, 0, 0), N(1, 5, 0, 0, 0, 1), N(1, 2, 2, 0, 0, 2), N(1, 8, 0, 0, 0, 5), N(1, 9, 0, 0),
             N(1, 0, 5, 3, 1, 7, 0, 50, 0, 0), N(1, 8, 3, 0, 0, 4), N(1, 9, 0, 0),
