@@ -197,20 +197,20 @@ Public Class PlcTests
     End Sub
 
     <Fact>
-    Public Sub RowDraggedByItsMoveHandleGoesWhereItIsDropped()
+    Public Sub RungDraggedByItsHeadsMoveHandleGoesWhereItIsDropped()
         Dim main = StartMain()
         Dim page = PlcPage(main, Program())
         Run(Sub()
-                Dim row = page.FLPMain.Controls(2)
+                Dim rung = page.FLPMain.Controls(1)
+                ' Pressed on the second rung's handle and released with the pointer at the top of the program.
                 Cursor.Position = page.FLPMain.PointToScreen(New Point(10, 2))
                 Dim press As New MouseEventArgs(MouseButtons.Left, 1, 2, 2, 0)
                 For Each ev In {"OnMouseDown", "OnMouseMove", "OnMouseUp"}
-                    Raise(CType(row, PLC_Variable).PicMove, ev, press)
+                    Raise(rung.Controls.OfType(Of PLC_User_Head).Single().PicMove, ev, press)
                 Next
-                Assert.Equal(0, page.FLPMain.Controls.IndexOf(row))
+                Assert.Equal(0, page.FLPMain.Controls.IndexOf(rung))
                 page.WriteValue()
-                Assert.Equal(2, BigConfig.PLC.PlcNode(0).nodeType)
-                Assert.Equal(0, BigConfig.PLC.PlcNode(1).logicType)
+                Assert.Equal("0/5 8/3 9/0 0/0", String.Join(" ", Shape().Split(" "c).Take(4)))
             End Sub)
     End Sub
 
