@@ -6,6 +6,7 @@ Public Class ConfigFileTests
     Public Sub Dispose() Implements IDisposable.Dispose
         Run(Sub() StartMain().Aside.SelectPage(0))
     End Sub
+
     <Fact>
     Public Sub SaveAsNewOpenBringsThePagesBack()
         Dim main = StartMain()

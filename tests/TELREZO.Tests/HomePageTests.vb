@@ -6,18 +6,13 @@ Public Class HomePageTests
         Run(Sub() StartMain().Aside.SelectPage(0))
     End Sub
 
-    ''' <summary>Home page with two computations, a module and a data set to bind, emptied of tiles.</summary>
+    ''' <summary>Home page with two computations, a module and a data set to bind, and no tiles.</summary>
     Private Shared Function Home(main As FrmMain) As Frm_Home
-        Return [Get](Function()
-                         ' Leaving the Home page stores its tiles, so it is left before the configuration is reset.
-                         main.Aside.SelectPage(1)
-                         InitConfig()
-                         BigConfig.Computations = {Comp(1, "Power", unit:="kW"), Comp(2, "Energy", unit:="kWh")}
-                         BigConfig.Modules = {New _Module With {.id = 4, .title = "PV plant"}}
-                         BigConfig.DataSet = {New _Dataset With {.id = 2, .title = "Daily"}}
-                         main.Aside.SelectPage(0)
-                         Return CType(main.GetPage(0), Frm_Home)
-                     End Function)
+        Return CType(OpenPage(main, 0, Sub()
+                                           BigConfig.Computations = {Comp(1, "Power", unit:="kW"), Comp(2, "Energy", unit:="kWh")}
+                                           BigConfig.Modules = {New _Module With {.id = 4, .title = "PV plant"}}
+                                           BigConfig.DataSet = {New _Dataset With {.id = 2, .title = "Daily"}}
+                                       End Sub), Frm_Home)
     End Function
 
     ' What a palette icon hands to DoDragDrop: a new tile of its kind, offered for Copy only.

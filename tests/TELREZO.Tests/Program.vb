@@ -54,10 +54,13 @@ Public Module Program
                                       .label = New List(Of String) From {title, title}}
     End Function
 
-    ''' <summary>Leaves for the Home page, starts a new configuration, lets setup fill it, and opens page index from the menu.</summary>
+    ''' <summary>
+    ''' Starts a new configuration, lets setup fill it, and opens page index from the menu. A page
+    ''' stores itself when it is left, so it is left for the About page, which stores nothing, first.
+    ''' </summary>
     Public Function OpenPage(main As FrmMain, index As Integer, Optional setup As Action = Nothing) As Sunny.UI.UIPage
         Return [Get](Function()
-                         main.Aside.SelectPage(0)
+                         main.Aside.SelectPage(10)
                          InitConfig()
                          setup?.Invoke()
                          main.Aside.SelectPage(index)

@@ -67,6 +67,8 @@ Public Module Ui
         Dim tmr As New System.Windows.Forms.Timer With {.Interval = 50}
         pending.Add(tmr)
         AddHandler tmr.Tick, Sub()
+                                 ' A default instance that was closed may be shown again; it is then a new window to answer.
+                                 answered.RemoveWhere(Function(x) Not x.Visible)
                                  For Each f As Form In Application.OpenForms
                                      If f.GetType().Name = typeName AndAlso f.Visible AndAlso answered.Add(f) Then
                                          tmr.Dispose()
