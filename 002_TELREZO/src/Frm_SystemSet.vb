@@ -100,14 +100,22 @@ Public Class Frm_SystemSet
             Dim jData As _jData = jsonStr.ToObject(Of _jData)()
             ' A code of 1 means success. Otherwise the device's msg is shown.
             If jData.code = 1 Then
-                MsgBox(GetLangString(enum_LangStr.写入成功), MsgBoxStyle.Information, GetLangString(enum_LangStr.提示))
+                ShowResult(GetLangString(enum_LangStr.写入成功))
             Else
-                MsgBox(jData.msg, MsgBoxStyle.Information, GetLangString(enum_LangStr.提示))
+                ShowResult(jData.msg)
             End If
         Catch ex As Exception
             ' Network errors and unparsable replies both end here.
-            MsgBox(GetLangString(enum_LangStr.写入失败), MsgBoxStyle.Information, GetLangString(enum_LangStr.提示))
+            ShowResult(GetLangString(enum_LangStr.写入失败))
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' Shows the result on the page's own thread, as FrmMain does for Read and Write; under Mono a
+    ''' message box opened from the worker thread can corrupt the window system's state.
+    ''' </summary>
+    Private Sub ShowResult(msg As String)
+        Invoke(New Action(Sub() MsgBox(msg, MsgBoxStyle.Information, GetLangString(enum_LangStr.提示))))
     End Sub
     Private Sub UiTrackBar1_ValueChanged(sender As Object, e As EventArgs) Handles UiTrackBar1.ValueChanged
         ' Alpha is value + 10, e.g. 50 gives 60, so the swatch never goes fully transparent.

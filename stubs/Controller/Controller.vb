@@ -66,6 +66,14 @@ Public Class ControllerServer
     ''' <summary>The reply to one request; the path may come with a backslash ("\stat").</summary>
     Public Function Answer(method As String, url As Uri, body As String) As JToken
         Dim path = "/" & Uri.UnescapeDataString(url.AbsolutePath).Replace("\", "/").Trim("/"c)
+        Dim jo As JObject = Nothing
+        If method = "POST" Then
+            Try
+                jo = JObject.Parse(body)
+            Catch ex As Exception
+                Return Result(0, ex.Message)
+            End Try
+        End If
         Select Case method & " " & path
             Case "GET /"
                 If Config Is Nothing Then Return Result(0, "no configuration")
@@ -73,21 +81,9 @@ Public Class ControllerServer
                 r("data") = Config
                 Return r
             Case "POST /"
-                Dim jo As JObject
-                Try
-                    jo = JObject.Parse(body)
-                Catch ex As Exception
-                    Return Result(0, ex.Message)
-                End Try
                 Config = jo
                 Return Result(1, "stored " & jo.Properties().Count() & " sections")
             Case "POST /time"
-                Dim jo As JObject
-                Try
-                    jo = JObject.Parse(body)
-                Catch ex As Exception
-                    Return Result(0, ex.Message)
-                End Try
                 Dim t As Date
                 If Not Date.TryParseExact(CStr(jo("timeMillis")), "yyyy-MM-dd HH:mm:ss", Globalization.CultureInfo.InvariantCulture,
                                           Globalization.DateTimeStyles.None, t) Then Return Result(0, "bad timeMillis")

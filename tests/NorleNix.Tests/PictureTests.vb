@@ -1,10 +1,7 @@
-Imports System.Reflection
-
 ''' <summary>The two LCD picture editors, through ModDefine.selectPic as a host uses them.</summary>
 Public Class PictureTests
     Private Shared Sub Mouse(pb As Control, what As String, x As Integer, y As Integer)
-        GetType(Control).GetMethod("OnMouse" & what, BindingFlags.Instance Or BindingFlags.NonPublic).
-            Invoke(pb, {New MouseEventArgs(MouseButtons.Left, 1, x, y, 0)})
+        Raise(pb, "OnMouse" & what, New MouseEventArgs(MouseButtons.Left, 1, x, y, 0))
     End Sub
 
     ''' <summary>Paints cell (cx, cy) with a click, then presses OK.</summary>

@@ -1,10 +1,6 @@
 ''' <summary>The computations page (page 3) and its add dialog.</summary>
 Public Class ComputationPageTests
-    Implements IDisposable
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Run(Sub() StartMain().Aside.SelectPage(0))
-    End Sub
+    Inherits PageTest
 
     <Fact>
     Public Sub BoundComputationCannotBeDeletedAndAnUnboundOneIs()

@@ -1,11 +1,6 @@
 ''' <summary>New, Save as, Save and Open from the main window's toolbar.</summary>
 Public Class ConfigFileTests
-    Implements IDisposable
-
-    ' Each test leaves the program on its Home page, as it starts.
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Run(Sub() StartMain().Aside.SelectPage(0))
-    End Sub
+    Inherits PageTest
 
     <Fact>
     Public Sub SaveAsNewOpenBringsThePagesBack()
@@ -66,10 +61,6 @@ Public Class ConfigFileTests
         Toolbar(main, "UiSymbolButton3", path, seen)
         Assert.Single(seen)
         Assert.Contains(GetLangString(enum_LangStr.读取配置失败), seen(0))
-        Assert.NotEqual(path, Run2(Function() CurrentFileName))
+        Assert.NotEqual(path, [Get](Function() CurrentFileName))
     End Sub
-
-    Private Shared Function Run2(Of T)(f As Func(Of T)) As T
-        Return [Get](f)
-    End Function
 End Class

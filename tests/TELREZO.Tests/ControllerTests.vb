@@ -2,7 +2,7 @@ Imports Controller
 
 ''' <summary>The jobs that talk to the controller, against the stand-in on 127.0.0.1.</summary>
 Public Class ControllerTests
-    Implements IDisposable
+    Inherits PageTest
 
     Private ReadOnly server As ControllerServer
     Private ReadOnly port As Integer = FreePort()
@@ -17,12 +17,12 @@ Public Class ControllerTests
             End Sub)
     End Sub
 
-    Public Sub Dispose() Implements IDisposable.Dispose
+    Public Overrides Sub Dispose()
         Try
             server.Stop()
         Catch
         End Try
-        Run(Sub() StartMain().Aside.SelectPage(0))
+        MyBase.Dispose()
     End Sub
 
     <Fact>
@@ -79,7 +79,9 @@ Public Class ControllerTests
         Dim main = StartMain()
         Run(Sub() main.Aside.SelectPage(9))
         Dim page = [Get](Function() main.GetPage(9))
+        Dim seen As New List(Of String)
         Run(Sub()
+                AnswerBox("OK", seen)
                 Ctl(Of DateTimePicker)(page, "UiDatePicker1").Value = New Date(2030, 1, 2)
                 Ctl(Of DateTimePicker)(page, "UiTimePicker1").Value = New Date(2030, 1, 2, 3, 4, 5)
                 Ctl(Of ComboBox)(page, "UiComboBox2").SelectedIndex = 0
@@ -87,19 +89,12 @@ Public Class ControllerTests
             End Sub)
         WaitFor(Function() server.TimeZoneId <> "")
         Assert.Equal(Mod_ParaSet.TimeZone(0), server.TimeZoneId)
-        ' The page reports the result from its worker thread; that box is closed on its own thread.
-        WaitFor(Function() Application.OpenForms.Cast(Of Form).Any(Function(x) x.GetType().Name = "MessageBoxForm"))
-        CloseWorkerBoxes()
+        WaitFor(Function() seen.Count = 1)
+        Assert.Contains(GetLangString(enum_LangStr.写入成功), seen(0))
+        Run(Sub() ClearDialogs())
         WaitFor(Function() Ctl(Of Label)(page, "Label12").Text.StartsWith("2030-01-02 03:04"))
         server.Stop()
         WaitFor(Function() Ctl(Of Label)(page, "Label12").Text = "---", 20000)
-    End Sub
-
-    ''' <summary>Closes the message box that the page's worker thread shows after Set.</summary>
-    Private Shared Sub CloseWorkerBoxes()
-        For Each f In [Get](Function() Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList())
-            f.BeginInvoke(New Action(AddressOf f.Close))
-        Next
     End Sub
 
     <Fact>

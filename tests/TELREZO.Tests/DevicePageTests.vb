@@ -1,10 +1,6 @@
 ''' <summary>The device settings page (page 2): device cards, polling requests, bindings and .jdev files.</summary>
 Public Class DevicePageTests
-    Implements IDisposable
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Run(Sub() StartMain().Aside.SelectPage(0))
-    End Sub
+    Inherits PageTest
 
     ''' <summary>The device page, opened on a configuration holding computations and devices.</summary>
     Private Shared Function Devices(main As FrmMain, computations As _Computation(), Optional devs As _Device() = Nothing) As Frm_DeviceSet

@@ -1,10 +1,6 @@
 ''' <summary>The Home page layout editor (page 0): palette drops, tiles, their dialogs and the saving cards.</summary>
 Public Class HomePageTests
-    Implements IDisposable
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Run(Sub() StartMain().Aside.SelectPage(0))
-    End Sub
+    Inherits PageTest
 
     ''' <summary>Home page with two computations, a module and a data set to bind, and no tiles.</summary>
     Private Shared Function Home(main As FrmMain) As Frm_Home

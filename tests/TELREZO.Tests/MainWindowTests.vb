@@ -22,11 +22,7 @@ Public Class MainWindowTests
 End Class
 
 Public Class PageTests
-    Implements IDisposable
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Run(Sub() StartMain().Aside.SelectPage(0))
-    End Sub
+    Inherits PageTest
 
     <Fact>
     Public Sub EveryMenuEntryShowsItsPageWithoutError()

@@ -1,10 +1,6 @@
 ''' <summary>The modules page (page 4) and its card dialogs.</summary>
 Public Class ModulePageTests
-    Implements IDisposable
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Run(Sub() StartMain().Aside.SelectPage(0))
-    End Sub
+    Inherits PageTest
 
     Private Shared Function Modules(main As FrmMain, Optional dataSets As _Dataset() = Nothing) As Frm_ModuleSet
         Return CType(OpenPage(main, 4, Sub()
@@ -108,11 +104,7 @@ End Class
 
 ''' <summary>The data set page (page 5) and the colour page (page 6).</summary>
 Public Class DataSetAndColourPageTests
-    Implements IDisposable
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Run(Sub() StartMain().Aside.SelectPage(0))
-    End Sub
+    Inherits PageTest
 
     ''' <summary>Answers Frm_AddDataVar with a computation (grid row), a name and a unit.</summary>
     Private Shared Sub AnswerSource(row As Integer, name As String, unit As String)

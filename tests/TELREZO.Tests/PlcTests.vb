@@ -2,11 +2,7 @@ Imports Newtonsoft.Json
 
 ''' <summary>The PLC editor (page 8) and the PLC monitor (page 11).</summary>
 Public Class PlcTests
-    Implements IDisposable
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Run(Sub() StartMain().Aside.SelectPage(0))
-    End Sub
+    Inherits PageTest
 
     Private Shared Function N(nodeType As Integer, logic As Integer, a0 As Integer, a1 As Integer, ParamArray p() As Double) As _PlcNode
         Dim ps = Enumerable.Range(0, p.Length \ 2).Select(Function(i) New _PlcParameter With {.type = CInt(p(i * 2)), .value = p(i * 2 + 1)}).ToArray()
@@ -282,7 +278,7 @@ Public Class PlcTests
                                                    f.Close()
                                                End Sub)
                     Dim t = Ctl(Of FlowLayoutPanel)(main.GetPage(11), "FlpComputation").Controls(1)
-                    GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(t, {EventArgs.Empty})
+                    Raise(t, "OnDoubleClick")
                     ClearDialogs()
                 End Sub)
             Assert.Equal("4", shown)

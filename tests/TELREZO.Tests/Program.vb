@@ -88,3 +88,12 @@ Public Module Program
                                    End Sub)
     End Sub
 End Module
+
+''' <summary>Tests whose every test leaves the program on its Home page, as it starts.</summary>
+Public MustInherit Class PageTest
+    Implements IDisposable
+
+    Public Overridable Sub Dispose() Implements IDisposable.Dispose
+        Run(Sub() StartMain().Aside.SelectPage(0))
+    End Sub
+End Class

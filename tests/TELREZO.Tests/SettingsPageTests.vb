@@ -1,10 +1,6 @@
 ''' <summary>The custom settings page (page 7): CSV export and import of the setting items.</summary>
 Public Class SettingsPageTests
-    Implements IDisposable
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Run(Sub() StartMain().Aside.SelectPage(0))
-    End Sub
+    Inherits PageTest
 
     <Fact>
     Public Sub RenamedGroupComesBackUnderItsNewNameAfterCsvRoundTrip()
@@ -108,11 +104,7 @@ End Class
 
 ''' <summary>The port settings page (page 1) and the About page (page 10).</summary>
 Public Class PortAndAboutTests
-    Implements IDisposable
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Run(Sub() StartMain().Aside.SelectPage(0))
-    End Sub
+    Inherits PageTest
 
     <Fact>
     Public Sub LeavingThePortPageStoresAllSixPortsAndTheMaskAndGateway()
