@@ -14,16 +14,23 @@ Public Module Ui
         If host IsNot Nothing Then Return
         Dim ready As New ManualResetEvent(False)
         Dim f As Form = Nothing
+        Dim failed As Exception = Nothing
+        ' Without a display the window system throws here; the tests then fail instead of waiting.
         Dim t As New Thread(Sub()
-                                f = New Form
-                                Dim h = f.Handle
+                                Try
+                                    f = New Form
+                                    Dim h = f.Handle
+                                Catch ex As Exception
+                                    failed = ex
+                                End Try
                                 ready.Set()
-                                Application.Run()
+                                If failed Is Nothing Then Application.Run()
                             End Sub)
         t.SetApartmentState(ApartmentState.STA)
         t.IsBackground = True
         t.Start()
         ready.WaitOne()
+        If failed IsNot Nothing Then Throw New InvalidOperationException("no window system: " & failed.Message, failed)
         host = f
         ' A message box that no test answers is closed after a while, so a test fails instead of hanging.
         host.Invoke(Sub()
