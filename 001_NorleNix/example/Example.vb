@@ -2,7 +2,9 @@
 '   curve FILE.xml          add a curve, then modify the first one, and save the file
 '   pic132 IN|- OUT.bmp     edit a 132x64 picture and save it; pic240 for 240x128
 '   print IMEI              set up and print an IMEI label
-'   tcp PORT [START COUNT]  read registers from the device at 127.0.0.1:PORT, async and sync
+'   tcp PORT [START COUNT [ADDRESS=VALUE ...]]
+'                           write the given registers of the device at 127.0.0.1:PORT, then read
+'                           registers from it, async and sync
 Module Example
     <STAThread>
     Sub Main(args As String())
@@ -17,9 +19,9 @@ Module Example
                 Using f As New Frm_Printer
                     f.ShowDialog()
                 End Using
-            Case "tcp" : Tcp(CInt(args(1)), If(args.Length > 2, CUShort(args(2)), 0US), If(args.Length > 3, CUShort(args(3)), 4US))
+            Case "tcp" : Tcp(CInt(args(1)), If(args.Length > 2, CUShort(args(2)), 0US), If(args.Length > 3, CUShort(args(3)), 4US), args.Skip(4).ToArray())
             Case Else
-                Console.Error.WriteLine("usage: NorleNixExample curve FILE | pic132 IN OUT | pic240 IN OUT | print IMEI | tcp PORT [START COUNT]")
+                Console.Error.WriteLine("usage: NorleNixExample curve FILE | pic132 IN OUT | pic240 IN OUT | print IMEI | tcp PORT [START COUNT [ADDRESS=VALUE ...]]")
                 Environment.Exit(2)
         End Select
     End Sub
@@ -64,7 +66,7 @@ Module Example
         editor.Dispose()
     End Sub
 
-    Sub Tcp(port As Integer, start As UShort, count As UShort)
+    Sub Tcp(port As Integer, start As UShort, count As UShort, writes As String())
         Dim client As New TCPClient("127.0.0.1", port)
         Dim connected As New Threading.ManualResetEvent(False)
         AddHandler client.OnRetrunInfo, Sub(id, fun, code) If code = TCPClient.InfoNum.Ok_Connect Then connected.Set()
@@ -73,6 +75,12 @@ Module Example
             Console.Error.WriteLine("no connection")
             Environment.Exit(1)
         End If
+        ' Synchronous writes (function 6): the frame carries the value where a read carries the count; the device echoes it.
+        For Each w In writes
+            Dim kv = w.Split("="c)
+            Dim echo() As Byte = Nothing
+            If Not (client.WriteSyncData(CUShort(kv(0)), CUShort(kv(1)), 6) AndAlso client.ReadSyncData(echo)) Then Console.Error.WriteLine("write failed: " & w)
+        Next
         ' Asynchronous: a Modbus read frame sent as a hex text line; the reply is raw bytes.
         client.WriteAsyncData(New Byte() {0, 3, 0, 0, 0, 6, 0, 3, CByte(start >> 8), CByte(start And &HFF), CByte(count >> 8), CByte(count And &HFF)})
         Dim until = Date.Now.AddSeconds(3)

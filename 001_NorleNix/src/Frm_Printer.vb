@@ -266,10 +266,13 @@ Public Class Frm_Printer
         Dim ts As New _
             System.Drawing.Printing.PaperSize("p", Convert.ToInt32(NumPageWidth.Value), Convert.ToInt32(NumPageHeight.Value))
         Print_BarCode.DefaultPageSettings.PaperSize = ts
+        ' Under Mono the preview leaves its own print controller on the document; Print needs the earlier one.
+        Dim controller = Print_BarCode.PrintController
         Using pp As New PrintPreviewDialog()
             pp.Document = Print_BarCode
             pp.ShowDialog()
         End Using
+        Print_BarCode.PrintController = controller
     End Sub
 
     Private Sub Combo_Print_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Combo_Print.SelectedIndexChanged

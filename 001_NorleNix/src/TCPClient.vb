@@ -231,14 +231,14 @@ Public Class TCPClient
         If tcpAsyCl IsNot Nothing AndAlso tcpAsyCl.Connected Then
 
             Try
-                ReDim tcpSyncClBuffer(0 To ReadByteLen - 1)
+                ReDim tcpSyncBuffer(0 To ReadByteLen - 1)
 
                 ' Blocks up to Timeout. The buffer is freshly zeroed, so any bytes this single
                 ' call does not deliver read as 0.
-                tcpAsyCl.Receive(tcpSyncClBuffer, tcpSyncClBuffer.Length, SocketFlags.None)
+                tcpAsyCl.Receive(tcpSyncBuffer, tcpSyncBuffer.Length, SocketFlags.None)
                 ReDim inData(0 To DataByteLen - 1)
 
-                Array.Copy(tcpSyncClBuffer, StartByte, inData, 0, inData.Length)
+                Array.Copy(tcpSyncBuffer, StartByte, inData, 0, inData.Length)
                 Return True
             Catch ex As Exception
                 Call CallReturnInfo(write_data(7), write_data(7), 5)

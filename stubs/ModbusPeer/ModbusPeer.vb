@@ -71,7 +71,7 @@ Public Class ModbusPeerServer
             Return Enumerable.Range(0, line.Length \ 2).Select(Function(i) Convert.ToByte(line.Substring(i * 2, 2), 16)).ToArray()
         End If
         If pending.Count < 6 Then Return Nothing
-        Dim total = 6 + (pending(4) << 8 Or pending(5))
+        Dim total = 6 + (CInt(pending(4)) << 8 Or pending(5))
         If pending.Count < total Then Return Nothing
         Dim f = pending.Take(total).ToArray()
         pending.RemoveRange(0, total)
@@ -81,8 +81,8 @@ Public Class ModbusPeerServer
     ''' <summary>The reply frame to one request frame.</summary>
     Public Function Answer(req As Byte()) As Byte()
         Dim fc = req(7)
-        Dim start = req(8) << 8 Or req(9)
-        Dim count = req(10) << 8 Or req(11)
+        Dim start = CInt(req(8)) << 8 Or req(9)
+        Dim count = CInt(req(10)) << 8 Or req(11)
         Dim pdu As New List(Of Byte)
         Select Case fc
             Case 3, 4

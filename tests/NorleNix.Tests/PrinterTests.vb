@@ -2,9 +2,9 @@ Imports System.Drawing.Printing
 
 ''' <summary>The IMEI label: its QR code, its text and the settings the dialog keeps.</summary>
 Public Class PrinterTests
-    Private Const Imei As String = "867530912345678"
+    Friend Const Imei As String = "867530912345678"
 
-    Private Shared Function Decode(image As Bitmap) As String
+    Friend Shared Function Decode(image As Bitmap) As String
         ' Enlarged, with a white border as the quiet zone the reader needs.
         Using padded As New Bitmap(image.Width * 4 + 80, image.Height * 4 + 80)
             Using g = Graphics.FromImage(padded)
@@ -79,9 +79,20 @@ Public Class PrintJobTests
         Dim before = If(IO.Directory.Exists(spool), IO.Directory.GetFiles(spool).Length, 0)
         ReadPrintConfig()
         BarCode = "867530912345678"
+        Dim pages As New List(Of Image)
+        ' Preview, Print, and Preview again: the preview must not take the document's printing over.
+        Dim preview = Sub(f As Form)
+                          OnDialog("PrintPreviewDialog", Sub(p)
+                                                             pages.Add(PreviewPage(p))
+                                                             p.Close()
+                                                         End Sub)
+                          Ctl(Of Button)(f, "Button1").PerformClick()
+                      End Sub
         Run(Sub()
                 OnDialog("Frm_Printer", Sub(f)
+                                            preview(f)
                                             Ctl(Of Button)(f, "Button7").PerformClick()
+                                            preview(f)
                                             Ctl(Of Button)(f, "Button6").PerformClick()
                                         End Sub)
                 Using f As New Frm_Printer
@@ -94,5 +105,15 @@ Public Class PrintJobTests
             Assert.True(Date.Now < until, "no PDF in " & spool)
             Threading.Thread.Sleep(200)
         End While
+        Assert.Equal(2, pages.Count)
+        Assert.All(pages, Sub(p) Assert.Equal(PrinterTests.Imei, PrinterTests.Decode(CType(p, Bitmap))))
     End Sub
+
+    ' What the preview shows.
+    Private Shared Function PreviewPage(dialog As Form) As Image
+        Dim control = AllControls(dialog).OfType(Of PrintPreviewControl)().First()
+        Dim shown As New Bitmap(control.Width, control.Height)
+        control.DrawToBitmap(shown, New Rectangle(Point.Empty, control.Size))
+        Return shown
+    End Function
 End Class

@@ -1,6 +1,6 @@
 Imports ModbusPeer
 
-''' <summary>TCPClient against the device stand-in: asynchronous hex-line and synchronous binary reads.</summary>
+''' <summary>TCPClient against the device stand-in: a synchronous write, asynchronous hex-line and synchronous binary reads.</summary>
 Public Class TcpTests
     <Fact>
     Public Sub ReadsTheRegistersThePeerHolds()
@@ -18,6 +18,11 @@ Public Class TcpTests
                                         End Sub
         client.Connect()
         Assert.True(connected.WaitOne(3000))
+        ' A write (function 6) to an address above 255, echoed by the device, before the reads.
+        Dim data() As Byte = Nothing
+        Assert.True(client.WriteSyncData(300, 42, 6))
+        Assert.True(client.ReadSyncData(data))
+        Assert.Equal(42US, peer.Registers(300))
 
         client.WriteAsyncData(New Byte() {0, 3, 0, 0, 0, 6, 0, 3, 0, 100, 0, 2})
         Dim until = Date.Now.AddSeconds(3)
@@ -27,11 +32,13 @@ Public Class TcpTests
         Assert.True(client.ReadSuccess)
         Assert.Equal({CByte(3), CByte(4), CByte(&H4), CByte(&HD2), CByte(&HFF), CByte(&HFF)}, client.ReadData.Skip(7).Take(6).ToArray())
 
-        Dim data() As Byte = Nothing
         Assert.True(client.WriteSyncData(100, 2, 3))
         Assert.True(client.ReadSyncData(data))
         Assert.Equal({CByte(&H4), CByte(&HD2), CByte(&HFF), CByte(&HFF)}, data)
         Assert.Equal("123.4", NorleNix.SharedFun.GetMonitorValue(CUShort(data(0) * 256 + data(1)), 1))
+        Assert.True(client.WriteSyncData(300, 1, 3))
+        Assert.True(client.ReadSyncData(data))
+        Assert.Equal({CByte(0), CByte(42)}, data)
         client.DisConnect()
         peer.Stop()
     End Sub
