@@ -125,6 +125,8 @@ Public Class FrmMain
         ' Delete and Backspace act only while the PLC page (index 8) is current. KeyPreview on the
         ' form lets it see these keys before the child controls do.
         If CurrentpageIndex = 8 Then
+            ' A node dragged while Ctrl is held is copied instead of moved.
+            If e.KeyCode = Keys.ControlKey Then CtrlPressFlag = True
             If (e.KeyValue = Keys.Delete Or e.KeyValue = Keys.Back) Then
                 If PLC_Condition_Node.CurrentNode IsNot Nothing Then
                     PLC_Condition_Node.CurrentNode.DeleteMyself()
@@ -831,7 +833,7 @@ Public Class FrmMain
         Text = APPTitle + " V" + Application.ProductVersion + str
     End Sub
     Private Sub FrmMain_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
-
+        If e.KeyCode = Keys.ControlKey Then CtrlPressFlag = False
     End Sub
 
     ''' <summary>

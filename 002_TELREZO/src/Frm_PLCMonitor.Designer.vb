@@ -29,7 +29,6 @@ Partial Class Frm_PLCMonitor
         Me.FlpCycTimer = New System.Windows.Forms.FlowLayoutPanel()
         Me.FlpComputation = New System.Windows.Forms.FlowLayoutPanel()
         Me.FlpConfig = New System.Windows.Forms.FlowLayoutPanel()
-        Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.TabMain.SuspendLayout()
         Me.SuspendLayout()
         Me.FlpFlag.Dock = System.Windows.Forms.DockStyle.Fill
@@ -64,7 +63,6 @@ Partial Class Frm_PLCMonitor
         Me.TabMain.Controls.Add(Me.TabConfig)
         Me.TabMain.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TabMain.Name = "TabMain"
-        Me.Timer1.Interval = 1000
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.ClientSize = New System.Drawing.Size(900, 600)
         Me.Controls.Add(Me.TabMain)
@@ -86,5 +84,4 @@ Partial Class Frm_PLCMonitor
     Friend WithEvents FlpCycTimer As System.Windows.Forms.FlowLayoutPanel
     Friend WithEvents FlpComputation As System.Windows.Forms.FlowLayoutPanel
     Friend WithEvents FlpConfig As System.Windows.Forms.FlowLayoutPanel
-    Friend WithEvents Timer1 As System.Windows.Forms.Timer
 End Class

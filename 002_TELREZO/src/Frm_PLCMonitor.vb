@@ -8,7 +8,8 @@ Public Class Frm_PLCMonitor
     Implements BaseFrm
 
     Private configList As New List(Of _Computation)
-    Private polling As Task
+    ' This page's poll loop runs while it is set; a page that is left or closed ends its own loop.
+    Private polling As Boolean
 
     Private Sub Frm_PLCMonitor_VisibleChanged(sender As Object, e As EventArgs) Handles Me.VisibleChanged
         If Me.Visible Then
@@ -19,29 +20,47 @@ Public Class Frm_PLCMonitor
 
     Private Sub Frm_PLCMonitor_Finalize(sender As Object, e As EventArgs) Handles MyBase.Finalize
         ReadLiveFlag = False
+        polling = False
     End Sub
 
     Private Sub Frm_PLCMonitor_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         ReadLiveFlag = False
+        polling = False
     End Sub
 
-    ''' <summary>Polls /live on a worker while ReadLiveFlag stays set; the tiles follow on the UI thread.</summary>
+    ''' <summary>
+    ''' Polls /live on a worker while this page is shown; the tiles follow on the UI thread. A failed
+    ''' poll drops the last reading and says, once per outage, that the controller is not connected.
+    ''' </summary>
     Private Sub StartPolling()
         ReadLiveFlag = True
-        If polling IsNot Nothing AndAlso Not polling.IsCompleted Then Exit Sub
-        polling = Task.Run(Sub()
-                               While ReadLiveFlag
-                                   Dim s = GetLiveData(New UriBuilder(Uri.UriSchemeHttp, RemoteIP, RemotePort, RouterLive.Replace("\", "/")).Uri)
-                                   If ReadLiveOk AndAlso s <> "" Then
-                                       Try
-                                           LiveData = JObject.Parse(s).ToObject(Of _LiveData)()
-                                           If Not IsDisposed Then BeginInvoke(New Action(AddressOf ShowLive))
-                                       Catch
-                                       End Try
-                                   End If
-                                   Threading.Thread.Sleep(1000)
-                               End While
-                           End Sub)
+        If polling Then Exit Sub
+        polling = True
+        Task.Run(Sub()
+                     Dim offline = False
+                     While ReadLiveFlag AndAlso polling
+                         Dim s = GetLiveData(New UriBuilder(Uri.UriSchemeHttp, RemoteIP, RemotePort, RouterLive.Replace("\", "/")).Uri)
+                         If ReadLiveOk AndAlso s <> "" Then
+                             Try
+                                 LiveData = JObject.Parse(s).ToObject(Of _LiveData)()
+                                 offline = False
+                                 If Not IsDisposed Then BeginInvoke(New Action(AddressOf ShowLive))
+                             Catch
+                             End Try
+                         ElseIf Not offline AndAlso polling Then
+                             offline = True
+                             LiveData = Nothing
+                             If Not IsDisposed Then BeginInvoke(New Action(AddressOf ShowOffline))
+                         End If
+                         Threading.Thread.Sleep(1000)
+                     End While
+                 End Sub)
+    End Sub
+
+    ''' <summary>The tiles as the page first shows them, and a tip that the controller is not connected.</summary>
+    Private Sub ShowOffline()
+        ReadValue()
+        FrmMain.ShowErrorTip(GetLangString(enum_LangStr.未连接), 3000)
     End Sub
 
     Sub ReadValue() Implements BaseFrm.ReadValue
@@ -156,32 +175,3 @@ Public Class Frm_PLCMonitor
         Frm_PLC_Search.Close()
     End Sub
 End Class
-
-''' <summary>The controller's live values, as GET /live returns them (lists by position).</summary>
-Module Mod_LiveData
-    Public LiveData As _LiveData
-
-    Public Structure _LiveData
-        Public flag As List(Of _LiveFlag)
-        Public computation As List(Of _LiveValue)
-        Public configuration As List(Of _LiveValue)
-        Public timer As List(Of _LiveTimer)
-        Public cycTimer As List(Of _LiveTimer)
-    End Structure
-
-    Public Structure _LiveFlag
-        Public value As Boolean
-    End Structure
-
-    Public Structure _LiveValue
-        Public value As String
-    End Structure
-
-    Public Structure _LiveTimer
-        Public title As String
-        Public progress As String
-        Public target As String
-        Public pulse As String
-        Public value As Boolean
-    End Structure
-End Module

@@ -19,6 +19,7 @@ Module Mod_Define
     Public RouterStat As String = "\stat"
     Public LoadPLCFlag As Boolean = True
     Public ReadLiveFlag As Boolean = False
+    Public LiveData As _LiveData
     Public APPTitle As String = "TELREZO-EMS"
     ''相关结构体与枚举
     Public Structure ConfigTitle

@@ -228,4 +228,29 @@ Module Mod_Structs
         Public timeMillis As String
         Public timeZoneId As String
     End Structure
+
+    ''' <summary>The controller's live values, as GET /live returns them (lists by position).</summary>
+    Public Structure _LiveData
+        Public flag As List(Of _LiveFlag)
+        Public computation As List(Of _LiveValue)
+        Public configuration As List(Of _LiveValue)
+        Public timer As List(Of _LiveTimer)
+        Public cycTimer As List(Of _LiveTimer)
+    End Structure
+
+    Public Structure _LiveFlag
+        Public value As Boolean
+    End Structure
+
+    Public Structure _LiveValue
+        Public value As String
+    End Structure
+
+    Public Structure _LiveTimer
+        Public title As String
+        Public progress As String
+        Public target As String
+        Public pulse As String
+        Public value As Boolean
+    End Structure
 End Module

@@ -56,6 +56,7 @@ Public Class PLC_Information
             outLine = New Label With {.BackColor = Color.Black, .AutoSize = False,
                 .Bounds = New Rectangle(x, h \ 2, 3, (PLC_OUT_NodeList.Count - 1) * h)}
             ParentPNL.Controls.Add(outLine)
+            outLine.BringToFront()
         End If
     End Sub
 

@@ -193,6 +193,41 @@ Public Class PlcTests
     End Sub
 
     <Fact>
+    Public Sub ContactDraggedWithCtrlHeldIsCopied()
+        Dim main = StartMain()
+        Dim page = PlcPage(main, Program())
+        Run(Sub()
+                Dim rung = page.FLPMain.Controls(0)
+                Dim c = Contacts(rung)
+                Dim flag1 = c.Single(Function(x) x.NodeConditionType = Enum_NodeConditionType.Flag AndAlso x.NodePolarity = Enum_NodePolarity.NormallyOpen)
+                Dim timer = c.Single(Function(x) x.NodeConditionType = Enum_NodeConditionType.Timer)
+                ' Ctrl held: the drag carries a clone of flag 1 as Copy, and the drop opens no editor.
+                Raise(main, "OnKeyDown", New KeyEventArgs(Keys.ControlKey Or Keys.Control))
+                Dim copy As New PLC_Condition_Node
+                flag1.CopyNodeTo(copy)
+                Dim editor = False
+                OnDialog("Frm_PLC_Condition", Sub(f)
+                                                  editor = True
+                                                  f.Close()
+                                              End Sub)
+                Assert.Equal(DragDropEffects.Copy, Drop(timer.PnlRight, copy, DragDropEffects.Copy))
+                ClearDialogs()
+                Assert.False(editor)
+                Raise(main, "OnKeyUp", New KeyEventArgs(Keys.None))
+                Assert.Equal(4, Contacts(rung).Length)
+                page.WriteValue()
+            End Sub)
+        Dim stored = Shape()
+        Assert.Equal("0/0 5/0 2/2 2/0 8/0 9/0", String.Join(" ", stored.Split(" "c).Take(6)))
+        Assert.Empty(SaveAsNewOpen(main))
+        Run(Sub()
+                main.Aside.SelectPage(8)
+                CType(main.GetPage(8), Frm_PLC).WriteValue()
+            End Sub)
+        Assert.Equal(stored, Shape())
+    End Sub
+
+    <Fact>
     Public Sub RungDraggedByItsHeadsMoveHandleGoesWhereItIsDropped()
         Dim main = StartMain()
         Dim page = PlcPage(main, Program())
@@ -282,6 +317,17 @@ Public Class PlcTests
                     ClearDialogs()
                 End Sub)
             Assert.Equal("4", shown)
+            ' The controller stops answering: the last reading goes, and the page says so once.
+            Dim offlineTips = Function() Application.OpenForms.OfType(Of Sunny.UI.TipWindow).Count(Function(t) t.Controls(0).Text = GetLangString(enum_LangStr.未连接))
+            WaitFor(Function() offlineTips() = 0)
+            server.Stop()
+            WaitFor(Function() tile(0) = "1" AndAlso tile(1) = "2" AndAlso offlineTips() = 1, 8000)
+            ' Each failed poll comes a second apart and a tip stays three seconds: a second one would show beside it.
+            Pump(1500)
+            Assert.Equal(1, [Get](offlineTips))
+            server = New Controller.ControllerServer(port) With {.Config = Newtonsoft.Json.Linq.JObject.Parse("{""computations"":[{""value"":5},{""value"":6}]}")}
+            server.Start()
+            WaitFor(Function() tile(0) = "5" AndAlso tile(1) = "6", 8000)
             Run(Sub() main.Aside.SelectPage(0))
             Assert.False(ReadLiveFlag)
         Finally
