@@ -618,5 +618,14 @@ Module Common
             t2 = System.DateTime.Now
         Loop Until t2.Ticks - t1.Ticks >= num * 10000  ' 10000个Tick相当于1ms
     End Sub
+    ''' <summary>
+    ''' Puts cell into row at index in place of the cell there. Mono inserts an assigned cell and
+    ''' pushes the old one on; that one is taken out again, so later columns keep their cells.
+    ''' </summary>
+    Public Sub SetCell(row As DataGridViewRow, index As Integer, cell As DataGridViewCell)
+        Dim count = row.Cells.Count
+        row.Cells(index) = cell
+        If row.Cells.Count > count Then row.Cells.RemoveAt(index + 1)
+    End Sub
 
 End Module

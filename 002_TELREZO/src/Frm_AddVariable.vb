@@ -199,10 +199,10 @@ Public Class Frm_AddVariable
             ' With no options list, the view button cell is replaced by a plain text cell, so
             ' there is nothing to click.
             If options Is Nothing Then
-                uidg.Rows(newNode).Cells(4) = New DataGridViewTextBoxCell
+                SetCell(uidg.Rows(newNode), 4, New DataGridViewTextBoxCell)
             Else
                 If options.Length = 0 Then
-                    uidg.Rows(newNode).Cells(4) = New DataGridViewTextBoxCell
+                    SetCell(uidg.Rows(newNode), 4, New DataGridViewTextBoxCell)
                 End If
             End If
 
@@ -265,15 +265,15 @@ Public Class Frm_AddVariable
             editRow.Cells(2).Value = Trim(UiTextBox4.Text)
             editRow.Cells(3).Value = UiComboBox4.Text
             If options Is Nothing Then
-                editRow.Cells(4) = New DataGridViewTextBoxCell
+                SetCell(editRow, 4, New DataGridViewTextBoxCell)
             Else
                 If options.Length = 0 Then
-                    editRow.Cells(4) = New DataGridViewTextBoxCell
+                    SetCell(editRow, 4, New DataGridViewTextBoxCell)
                 Else
                     ' A button cell is created again here, because an earlier edit may have
                     ' swapped it for a text cell. Its style is copied from column 27 so it looks
                     ' like the other buttons.
-                    editRow.Cells(4) = New DataGridViewButtonCell
+                    SetCell(editRow, 4, New DataGridViewButtonCell)
                     editRow.Cells(4).Value = GetLangString(enum_LangStr.查看)
                     editRow.Cells(4).Style = editRow.Cells(27).Style
                 End If

@@ -239,7 +239,7 @@ Public Class Frm_Configs
                                 End If
 
                                 '构建输入
-                                line = cf.id & "," & cf.title & "," & cf.value & "," & cf.unit & "," & options & "," & uc.UiTextBox1.Text & "," & cf.access & "," & cf.outAddress & "," & GetLangString(cf.outType, OutputTypesStr) & "," & cf.outRatio & "," & cf.outOffset
+                                line = cf.id & "," & cf.title & "," & cf.value & "," & cf.unit & "," & options & "," & cf.groupName & "," & cf.access & "," & cf.outAddress & "," & GetLangString(cf.outType, OutputTypesStr) & "," & cf.outRatio & "," & cf.outOffset
                                 SW.WriteLine(line)
                             Next
                         Next

@@ -37,10 +37,10 @@ Public Class Frm_SelectVariable
             If cp.options Is Nothing Then
                 ' Swapping in a text cell drops the button, so the row shows plain text instead of
                 ' a "view" button.
-                UiDataGridView1.Rows(index).Cells(4) = New DataGridViewTextBoxCell
+                SetCell(UiDataGridView1.Rows(index), 4, New DataGridViewTextBoxCell)
             Else
                 If cp.options.Length = 0 Then
-                    UiDataGridView1.Rows(index).Cells(4) = New DataGridViewTextBoxCell
+                    SetCell(UiDataGridView1.Rows(index), 4, New DataGridViewTextBoxCell)
                 Else
                     ' Only rows that keep the button get the smaller font.
                     UiDataGridView1.Rows(index).Cells(4).Style.Font = New Font("宋体", 9, GraphicsUnit.Point)

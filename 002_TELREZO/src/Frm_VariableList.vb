@@ -31,10 +31,10 @@ Public Class Frm_VariableList
                     If cp.options Is Nothing Then
                         ' With no option strings, the button cell becomes a plain text cell, so no
                         ' "view" button is shown.
-                        UiDataGridView1.Rows(n).Cells(3) = New DataGridViewTextBoxCell
+                        SetCell(UiDataGridView1.Rows(n), 3, New DataGridViewTextBoxCell)
                     Else
                         If cp.options.Length = 0 Then
-                            UiDataGridView1.Rows(n).Cells(3) = New DataGridViewTextBoxCell
+                            SetCell(UiDataGridView1.Rows(n), 3, New DataGridViewTextBoxCell)
                         Else
                             UiDataGridView1.Rows(n).Cells(3).Style.Font = New Font("宋体", 9.0!, GraphicsUnit.Point)
                         End If
@@ -67,10 +67,10 @@ Public Class Frm_VariableList
                                                 GetLangString(enum_LangStr.解绑))
             UiDataGridView1.Rows(n).Tag = vs
             If vs.options Is Nothing Then
-                UiDataGridView1.Rows(n).Cells(3) = New DataGridViewTextBoxCell
+                SetCell(UiDataGridView1.Rows(n), 3, New DataGridViewTextBoxCell)
             Else
                 If vs.options.Length = 0 Then
-                    UiDataGridView1.Rows(n).Cells(3) = New DataGridViewTextBoxCell
+                    SetCell(UiDataGridView1.Rows(n), 3, New DataGridViewTextBoxCell)
                 Else
                     UiDataGridView1.Rows(n).Cells(3).Style.Font = New Font("宋体", 9.0!, GraphicsUnit.Point)
                 End If

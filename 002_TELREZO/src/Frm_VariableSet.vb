@@ -94,9 +94,9 @@ Public Class Frm_VariableSet
                             ' With no options the view button cell is swapped for an empty text
                             ' cell, so no button shows. The new cell does not keep the font that
                             ' RowsAdded set on the old cell.
-                            UiDataGridView1.Rows(index).Cells(4) = New DataGridViewTextBoxCell
+                            SetCell(UiDataGridView1.Rows(index), 4, New DataGridViewTextBoxCell)
                         ElseIf tmpcomp.options.Length = 0 Then
-                            UiDataGridView1.Rows(index).Cells(4) = New DataGridViewTextBoxCell
+                            SetCell(UiDataGridView1.Rows(index), 4, New DataGridViewTextBoxCell)
                         Else
                             ' Gives the options button the same per-cell style as the edit button
                             ' (column 27), which RowsAdded has already set.

@@ -38,10 +38,13 @@ Public Class UC_ColorSet
     End Sub
 
     Private Sub Label1_Click(sender As Object, e As EventArgs) Handles Label1.Click
-        ' On Cancel the dialog keeps its previous color, so the preview keeps its color.
-        ColorDialog1.ShowDialog()
-
-        Label1.BackColor = Color.FromArgb(UiIntegerUpDown1.Value, ColorDialog1.Color)
+        ' Only OK takes the dialog's colour; Cancel leaves it as it was (Mono's dialog keeps what it showed).
+        Dim before = ColorDialog1.Color
+        If ColorDialog1.ShowDialog() = DialogResult.OK Then
+            Label1.BackColor = Color.FromArgb(UiIntegerUpDown1.Value, ColorDialog1.Color)
+        Else
+            ColorDialog1.Color = before
+        End If
     End Sub
     Private Sub Linguister()
 

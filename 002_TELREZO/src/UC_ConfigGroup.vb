@@ -51,6 +51,8 @@ Public Class UC_ConfigGroup
             If TypeOf ctrl Is UC_ConfigItem Then
                 Dim p As UC_ConfigItem = ctrl
                 result(idx) = p.configItem
+                ' Each item carries its group's current name, also after the group is renamed.
+                result(idx).groupName = Trim(UiTextBox1.Text)
                 idx += 1
             End If
         Next

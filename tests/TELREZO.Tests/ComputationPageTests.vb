@@ -84,7 +84,14 @@ Public Class ComputationPageTests
                                                                                Ctl(Of ComboBox)(f, "UiComboBox5").SelectedIndex = 2
                                                                                Ctl(Of TextBox)(f, "UiTextBox9").Text = "1A2B"
                                                                            End Sub))
-        Assert.Equal(3, [Get](Function() Ctl(Of DataGridView)(page, "UiDataGridView1").Rows.Count))
+        Run(Sub()
+                ' Values and buttons under their own headings; only the string list has a view button.
+                Dim grid = Ctl(Of DataGridView)(page, "UiDataGridView1")
+                Assert.Equal(3, grid.Rows.Count)
+                AssertCells(grid)
+                Assert.All(grid.Rows.Cast(Of DataGridViewRow), Sub(r) Assert.Equal({GetLangString(enum_LangStr.编辑), GetLangString(enum_LangStr.删除)}, {r.Cells(27).Value, r.Cells(28).Value}))
+                Assert.Equal({False, True, False}, grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) TypeOf r.Cells(4) Is DataGridViewButtonCell).ToArray())
+            End Sub)
         Ui.Click(page, "UiSymbolButton4", Sub() AnswerFile(file))
         Assert.Null([Get](Function() BigConfig.Computations))
         Ui.Click(page, "UiSymbolButton3", Sub() AnswerFile(file))
@@ -112,8 +119,11 @@ Public Class ComputationPageTests
                 BigConfig.Computations = {Comp(5, "Voltage", -1), Comp(6, "Current", -1)}
                 main.Aside.SelectPage(3)
                 AnswerComputation("Load", 7, Sub(f) Ctl(Of TextBox)(f, "UiTextBox4").Text = "12.5")
-                Raise(Ctl(Of DataGridView)(main.GetPage(3), "UiDataGridView1"), "OnCellContentClick", New DataGridViewCellEventArgs(27, 0))
+                Dim grid = Ctl(Of DataGridView)(main.GetPage(3), "UiDataGridView1")
+                Raise(grid, "OnCellContentClick", New DataGridViewCellEventArgs(27, 0))
                 ClearDialogs()
+                AssertCells(grid)
+                Assert.Equal(GetLangString(enum_LangStr.删除), grid.Rows(0).Cells(28).Value)
                 main.Aside.SelectPage(0)
                 Dim edited = BigConfig.Computations(0)
                 Assert.Equal({"5", "Load", "12.5", "7", "Load-zh"}, {CStr(edited.id), edited.title, CStr(edited.value), CStr(edited.outAddress), edited.label(0)})

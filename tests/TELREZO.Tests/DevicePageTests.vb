@@ -148,6 +148,7 @@ Public Class DevicePageTests
                                                                                     s.Close()
                                                                                 End Sub)
                                                  Ctl(Of Button)(f, "uiSymbolButton1").PerformClick()
+                                                 AssertCells(grid)
                                                  AnswerBox("OK")
                                                  Raise(grid, "OnCellContentClick", New DataGridViewCellEventArgs(11, 0))
                                                  f.Close()

@@ -187,6 +187,14 @@ Public Class DataSetAndColourPageTests
                 Raise(entries(1).Label1, "OnClick")
                 ClearDialogs()
                 Assert.Equal(Color.FromArgb(128, 255, 16, 32).ToArgb(), entries(1).Label1.BackColor.ToArgb())
+                ' Another colour chosen in the dialog, then Cancel: the colour stays as it was.
+                OnDialog("DialogForm", Sub(f)
+                                           entries(1).ColorDialog1.Color = Color.Blue
+                                           AllControls(f).OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "Cancel").PerformClick()
+                                       End Sub)
+                Raise(entries(1).Label1, "OnClick")
+                ClearDialogs()
+                Assert.Equal(Color.FromArgb(128, 255, 16, 32).ToArgb(), entries(1).Label1.BackColor.ToArgb())
                 AnswerBox("OK")
                 Ctl(Of Button)(entries(0), "UiSymbolButton3").PerformClick()
                 ClearDialogs()

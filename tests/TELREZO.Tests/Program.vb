@@ -43,10 +43,16 @@ Public Module Program
     Public Function PickComputation(index As Integer) As Action
         Return Sub() OnDialog("Frm_SelectVariable", Sub(f)
                                                         Dim grid = Ctl(Of DataGridView)(f, "UiDataGridView1")
+                                                        AssertCells(grid)
                                                         grid.CurrentCell = grid.Rows(index).Cells(1)
                                                         Ctl(Of Button)(f, "UiSymbolButton3").PerformClick()
                                                     End Sub)
     End Function
+
+    ''' <summary>Each row of grid has one cell a column, so every value stands under its own heading.</summary>
+    Public Sub AssertCells(grid As DataGridView)
+        Assert.All(grid.Rows.Cast(Of DataGridViewRow), Sub(r) Assert.Equal(grid.ColumnCount, r.Cells.Count))
+    End Sub
 
     ''' <summary>A computation as the add dialog makes one: no output address, ratios 1, labels in both languages.</summary>
     Friend Function Comp(id As Integer, title As String, Optional deviceId As Integer = -1, Optional unit As String = Nothing) As _Computation
@@ -77,13 +83,6 @@ Public Module Program
                                                                      Ctl(Of Button)(b, "UiSymbolButton3").PerformClick()
                                                                  End Sub)
                                        Ctl(Of Button)(s, "uiSymbolButton1").PerformClick()
-                                       ' Under Mono the grid's EditOnEnter turns its new row into an empty row as the
-                                       ' dialog opens; a user deletes it with its Delete cell.
-                                       Dim grid = Ctl(Of DataGridView)(s, "UiDataGridView1")
-                                       If grid.Rows.Count > chinese.Length + 1 Then
-                                           AnswerBox("OK")
-                                           Raise(grid, "OnCellContentClick", New DataGridViewCellEventArgs(4, 0))
-                                       End If
                                        Ctl(Of Button)(s, "UiSymbolButton3").PerformClick()
                                    End Sub)
     End Sub

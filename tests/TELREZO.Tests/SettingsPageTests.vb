@@ -13,7 +13,7 @@ Public Class SettingsPageTests
                                            .label = New List(Of String) From {"速度", "Speed"}}}}}
                 main.Aside.SelectPage(7)
                 Dim group = AllControls(main.GetPage(7)).OfType(Of UC_ConfigGroup).Single()
-                group.UiTextBox1.Text = "New"
+                group.UiTextBox1.Text = " New "
             End Sub)
         Dim page = [Get](Function() main.GetPage(7))
         Ui.Click(page, "UiSymbolButton4", Sub() AnswerFile(file))

@@ -73,8 +73,10 @@ Public Module Ui
     Public Sub OnDialog(typeName As String, answer As Action(Of Form))
         Dim tmr As New System.Windows.Forms.Timer With {.Interval = 50}
         pending.Add(tmr)
+        ' A window that was answered and hidden (a closed default instance, a dialog kept by its
+        ' component) may be shown again; it is then a new window to answer.
+        answered.RemoveWhere(Function(x) Not x.Visible)
         AddHandler tmr.Tick, Sub()
-                                 ' A default instance that was closed may be shown again; it is then a new window to answer.
                                  answered.RemoveWhere(Function(x) Not x.Visible)
                                  For Each f As Form In Application.OpenForms
                                      If f.GetType().Name = typeName AndAlso f.Visible AndAlso answered.Add(f) Then
