@@ -1,6 +1,6 @@
 ' Stand-in for the Sunny.UI library (not served by any registry here): the controls TELREZO uses,
-' each built on the Windows Forms control it stands for. Colours, radius, symbols and zoom are plain
-' properties that change nothing.
+' each built on the Windows Forms control it stands for. Radius, symbols, zoom and most colours are
+' plain properties that change nothing; a panel's border and a card's title band are drawn.
 
 Public Class UISymbolButton
     Inherits Button
@@ -26,12 +26,32 @@ Public Class UISymbolButton
     Public Property SymbolSize As Integer
     Public Property TipsFont As Font
     Public Property ZoomScaleRect As Rectangle
+
+    ''' <summary>
+    ''' The room Sunny.UI keeps for the symbol. The stand-in draws no symbol, so this is not the
+    ''' button's layout padding: the caption keeps the whole button (Mono draws none in too little room).
+    ''' </summary>
+    Public Shadows Property Padding As Padding
 End Class
 
 Public Class UILabel
     Inherits Label
     Public Property Style As UIStyle
     Public Property ZoomScaleRect As Rectangle
+
+    ' Mono's Label draws nothing when its text is taller than the label; the text is then drawn
+    ' here, unclipped, where TextAlign puts it.
+    Protected Overrides Sub OnPaint(e As PaintEventArgs)
+        If TextRenderer.MeasureText(Text, Font).Height <= Height Then
+            MyBase.OnPaint(e)
+            Return
+        End If
+        Dim a = CInt(TextAlign)
+        Dim flags = TextFormatFlags.NoClipping Or
+            If((a And &H111) <> 0, TextFormatFlags.Left, If((a And &H222) <> 0, TextFormatFlags.HorizontalCenter, TextFormatFlags.Right)) Or
+            If(a < &H10, TextFormatFlags.Top, If(a < &H100, TextFormatFlags.VerticalCenter, TextFormatFlags.Bottom))
+        TextRenderer.DrawText(e.Graphics, Text, Font, ClientRectangle, ForeColor, flags)
+    End Sub
 End Class
 
 Public Class UISymbolLabel
@@ -407,7 +427,7 @@ Public Class UIPanel
     Public Property FillColorGradient As Boolean
     Public Property Radius As Integer
     Public Property RadiusSides As UICornerRadiusSides
-    Public Property RectColor As Color
+    Private _rectColor As Color
     Public Property RectSides As ToolStripStatusLabelBorderSides
     Public Property Style As UIStyle
     Public Property StyleCustomMode As Boolean
@@ -435,10 +455,22 @@ Public Class UIPanel
         End Set
     End Property
 
+    ''' <summary>The border colour, drawn round the panel once one is set.</summary>
+    Public Property RectColor As Color
+        Get
+            Return _rectColor
+        End Get
+        Set(v As Color)
+            _rectColor = v
+            Invalidate()
+        End Set
+    End Property
+
     Protected Overrides Sub OnPaint(e As PaintEventArgs)
         MyBase.OnPaint(e)
         TextRenderer.DrawText(e.Graphics, Text, Font, ClientRectangle, ForeColor,
                               TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
+        If Not _rectColor.IsEmpty Then ControlPaint.DrawBorder(e.Graphics, ClientRectangle, _rectColor, ButtonBorderStyle.Solid)
     End Sub
 End Class
 
@@ -454,8 +486,11 @@ Public Class UITitlePanel
     Public Property TitleColor As Color = Color.FromArgb(80, 160, 255)
     Public Property ZoomScaleRect As Rectangle
 
+    ''' <summary>Takes the style and paints the title band in its main colour.</summary>
     Public Shadows Sub SetStyle(style As UIStyle)
         Me.Style = style
+        TitleColor = UIStyles.MainColor(style)
+        Invalidate()
     End Sub
 
     <Browsable(True)>

@@ -62,6 +62,23 @@ Public NotInheritable Class UIStyles
     Public Shared Function Value(style As UIStyle) As Integer
         Return CInt(style)
     End Function
+
+    ''' <summary>The one main colour of a style (the stand-in's own choice); Custom and Colorful keep blue.</summary>
+    Friend Shared Function MainColor(style As UIStyle) As Color
+        Select Case style
+            Case UIStyle.Green : Return Color.SeaGreen
+            Case UIStyle.Orange : Return Color.DarkOrange
+            Case UIStyle.Red : Return Color.IndianRed
+            Case UIStyle.Gray : Return Color.Gray
+            Case UIStyle.Purple : Return Color.MediumPurple
+            Case UIStyle.LayuiGreen : Return Color.Teal
+            Case UIStyle.LayuiRed : Return Color.OrangeRed
+            Case UIStyle.LayuiOrange : Return Color.Goldenrod
+            Case UIStyle.DarkBlue : Return Color.MidnightBlue
+            Case UIStyle.Black : Return Color.FromArgb(48, 48, 48)
+            Case Else : Return Color.FromArgb(80, 160, 255)
+        End Select
+    End Function
 End Class
 
 Public NotInheritable Class EnumEx
@@ -94,10 +111,29 @@ End Class
 Public Class NavMenuItem
 End Class
 
-''' <summary>Manages the colour style of the program's forms; the stand-in keeps the value.</summary>
+''' <summary>Manages the colour style of the program's forms: the title bands of their cards take its main colour.</summary>
 Public Class UIStyleManager
     Inherits Component
-    Public Property Style As UIStyle = UIStyle.Blue
+    Private _style As UIStyle = UIStyle.Blue
+
+    Public Property Style As UIStyle
+        Get
+            Return _style
+        End Get
+        Set(v As UIStyle)
+            _style = v
+            For Each f As Form In Application.OpenForms
+                ApplyTo(f)
+            Next
+        End Set
+    End Property
+
+    Private Sub ApplyTo(c As Control)
+        For Each child As Control In c.Controls
+            If TypeOf child Is UITitlePanel Then CType(child, UITitlePanel).SetStyle(_style)
+            ApplyTo(child)
+        Next
+    End Sub
 
     Public Sub New()
     End Sub

@@ -13,8 +13,27 @@ Public Class UIForm
     Public Property ShowShadow As Boolean
     Public Property ShowDragStretch As Boolean
     Public Property ShowTitleIcon As Boolean
-    Public Property ExtendBox As Boolean
     Public Property ExtendMenu As ContextMenuStrip
+    Private extendButton As Button
+    Private _extendBox As Boolean
+
+    ''' <summary>Shows a small button at the top right of the window that drops ExtendMenu down.</summary>
+    Public Property ExtendBox As Boolean
+        Get
+            Return _extendBox
+        End Get
+        Set(v As Boolean)
+            _extendBox = v
+            If v AndAlso extendButton Is Nothing Then
+                extendButton = New Button With {.Name = "ExtendBox", .Text = "▼", .Size = New Size(30, 26), .TabStop = False,
+                    .Anchor = AnchorStyles.Top Or AnchorStyles.Right, .Location = New Point(ClientSize.Width - 34, 4)}
+                AddHandler extendButton.Click, Sub() ExtendMenu?.Show(extendButton, New Point(0, extendButton.Height))
+                Controls.Add(extendButton)
+                extendButton.BringToFront()
+            End If
+            If extendButton IsNot Nothing Then extendButton.Visible = v
+        End Set
+    End Property
     Public Property ControlBoxFillHoverColor As Color
     Public Property RectColor As Color
     Public Property TitleColor As Color

@@ -299,11 +299,18 @@ Public Class PlcTests
                     InitConfig()
                     BigConfig.Computations = {New _Computation With {.id = 1, .title = "A", .value = 1, .label = New List(Of String) From {"A", "A"}},
                                               New _Computation With {.id = 2, .title = "B", .value = 2, .label = New List(Of String) From {"B", "B"}}}
+                    BigConfig.PLC.PlcNode = Program()
                 End Sub)
             server.Config = Newtonsoft.Json.Linq.JObject.Parse("{""computations"":[{""value"":11.5},{""value"":22}]}")
             Run(Sub() main.Aside.SelectPage(11))
             Dim tile = Function(i As Integer) [Get](Function() CType(Ctl(Of FlowLayoutPanel)(main.GetPage(11), "FlpComputation").Controls(i), UVar).value)
             WaitFor(Function() tile(0) = "11.5" AndAlso tile(1) = "22", 8000)
+            ' The flags the ladder uses have a green border, the others the designer's.
+            Dim border = Function(i As Integer) [Get](Function()
+                                                           Dim p = Ctl(Of Sunny.UI.UIPanel)(Ctl(Of FlowLayoutPanel)(main.GetPage(11), "FlpFlag").Controls(i), "uiPanel1")
+                                                           Return Ui.Shown(p).GetPixel(0, p.Height \ 2).ToArgb()
+                                                       End Function)
+            Assert.Equal({Color.FromArgb(43, 211, 43).ToArgb(), Color.FromArgb(158, 235, 255).ToArgb()}, {border(0), border(2)})
             server.Config = Newtonsoft.Json.Linq.JObject.Parse("{""computations"":[{""value"":3},{""value"":4}]}")
             WaitFor(Function() tile(0) = "3" AndAlso tile(1) = "4", 8000)
             Dim shown As String = Nothing

@@ -76,7 +76,10 @@ Public Class SettingsPageTests
                 Dim mode = BigConfig.Configs(1).configs.Single()
                 Assert.Equal({"自动/Auto", "手动/Manual"}, mode.options.Select(Function(o) o.label(0) & "/" & o.label(1)).ToArray())
                 Assert.Equal("Modes", mode.groupName)
-                Assert.Equal("60 kW", CType(Groups(page)(0).FlowLayoutPanel1.Controls(0), UC_ConfigItem).UiLabel2.Text)
+                Dim item = CType(Groups(page)(0).FlowLayoutPanel1.Controls(0), UC_ConfigItem)
+                Assert.Equal("60 kW", item.UiLabel2.Text)
+                ' The value column and the item's Edit caption are drawn on screen.
+                Assert.True(Ink(item.UiLabel2) > 0 AndAlso Ink(Ctl(Of Button)(item, "uiSymbolButton1")) > 0)
             End Sub)
     End Sub
 

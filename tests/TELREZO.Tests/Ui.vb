@@ -181,6 +181,20 @@ Public Module Ui
         Return e.Effect
     End Function
 
+    ''' <summary>The control as it draws itself on screen.</summary>
+    Public Function Shown(c As Control) As Bitmap
+        Dim b As New Bitmap(c.Width, c.Height)
+        c.DrawToBitmap(b, New Rectangle(Point.Empty, c.Size))
+        Return b
+    End Function
+
+    ''' <summary>How many dark pixels (text, lines) the control draws.</summary>
+    Public Function Ink(c As Control) As Integer
+        Using b = Shown(c)
+            Return Enumerable.Range(0, b.Width * b.Height).Count(Function(i) b.GetPixel(i Mod b.Width, i \ b.Width).GetBrightness() < 0.5)
+        End Using
+    End Function
+
     ''' <summary>A TCP port on 127.0.0.1 that nothing listens on now.</summary>
     Public Function FreePort() As Integer
         Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
