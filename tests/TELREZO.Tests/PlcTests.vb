@@ -76,6 +76,8 @@ Public Class PlcTests
     Public Sub DroppedContactMakesARungAndCancelRemovesIt()
         Dim main = StartMain()
         Dim page = PlcPage(main)
+        ' The palette's placeholder pictures can be seen: their middle is drawn, not transparent.
+        Assert.All({page.PicNO, page.PicNC, page.PicOUT}, Sub(p) Assert.Equal(255, [Get](Function() CType(p.Image, Bitmap).GetPixel(p.Image.Width \ 2, p.Image.Height \ 2).A)))
         DropContact(page.FLPMain, Sub(f) Ctl(Of Button)(f, "Btn_Cancel").PerformClick())
         Assert.Equal(0, [Get](Function() page.FLPMain.Controls.Count))
         DropContact(page.FLPMain, Contact(Enum_NodeConditionType.Flag, 4, closed:=True))
