@@ -78,12 +78,12 @@ Public Class PrintJobTests
         Dim spool = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
         Dim before = If(IO.Directory.Exists(spool), IO.Directory.GetFiles(spool).Length, 0)
         ReadPrintConfig()
-        BarCode = "867530912345678"
-        Dim pages As New List(Of Image)
+        BarCode = PrinterTests.Imei
+        Dim pages As New List(Of Bitmap)
         ' Preview, Print, and Preview again: the preview must not take the document's printing over.
         Dim preview = Sub(f As Form)
                           OnDialog("PrintPreviewDialog", Sub(p)
-                                                             pages.Add(PreviewPage(p))
+                                                             pages.Add(Shown(AllControls(p).OfType(Of PrintPreviewControl)().First()))
                                                              p.Close()
                                                          End Sub)
                           Ctl(Of Button)(f, "Button1").PerformClick()
@@ -106,14 +106,6 @@ Public Class PrintJobTests
             Threading.Thread.Sleep(200)
         End While
         Assert.Equal(2, pages.Count)
-        Assert.All(pages, Sub(p) Assert.Equal(PrinterTests.Imei, PrinterTests.Decode(CType(p, Bitmap))))
+        Assert.All(pages, Sub(p) Assert.Equal(PrinterTests.Imei, PrinterTests.Decode(p)))
     End Sub
-
-    ' What the preview shows.
-    Private Shared Function PreviewPage(dialog As Form) As Image
-        Dim control = AllControls(dialog).OfType(Of PrintPreviewControl)().First()
-        Dim shown As New Bitmap(control.Width, control.Height)
-        control.DrawToBitmap(shown, New Rectangle(Point.Empty, control.Size))
-        Return shown
-    End Function
 End Class
