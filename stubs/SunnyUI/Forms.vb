@@ -116,9 +116,10 @@ Public Class TipWindow
         f.Controls.Add(New Label With {.Text = text, .Dock = DockStyle.Fill, .ForeColor = Color.White,
                                        .TextAlign = ContentAlignment.MiddleCenter})
         Dim t As New Timer With {.Interval = Math.Max(delay, 100)}
+        ' Disposed, not closed: Mono ignores Close while another window is modal, and the tip would stay.
         AddHandler t.Tick, Sub()
                                t.Dispose()
-                               f.Close()
+                               f.Dispose()
                            End Sub
         f.Show()
         t.Start()
