@@ -483,7 +483,7 @@ Public Class UITitlePanel
     Public Property ShowText As Boolean
     Public Property Style As UIStyle
     Public Property TextAlignment As ContentAlignment
-    Public Property TitleColor As Color = Color.FromArgb(80, 160, 255)
+    Public Property TitleColor As Color = UIStyles.MainColor(UIStyle.Blue)
     Public Property ZoomScaleRect As Rectangle
 
     ''' <summary>Takes the style and paints the title band in its main colour.</summary>
