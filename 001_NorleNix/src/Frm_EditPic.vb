@@ -93,11 +93,16 @@ Public Class Frm_EditPic
         Dim x1, y1 As Integer
         x1 = X \ CellSize
         y1 = y \ CellSize
-        If x1 > 131 Or y1 > 63 Then Exit Sub
+        If x1 > 131 Or y1 > 63 Then
+            g.Dispose()
+            Exit Sub
+        End If
         Dim sb As New SolidBrush(SBColor)
         ' Fills the 7x7 inside of the cell and leaves the grid line. Cell (2, 3) covers x 17..23
         ' and y 25..31.
         g.FillRectangle(sb, CellSize * x1 + 1, CellSize * y1 + 1, CellSize - 1, CellSize - 1)
+        sb.Dispose()
+        g.Dispose()
         ' This check runs before PointArr is updated below, so it sees whether this cell really
         ' changes. Repainting a cell already in the brush colour records nothing.
         If SBColor = Color.Black And PointArr(x1, y1) = False Then
@@ -140,8 +145,10 @@ Public Class Frm_EditPic
                 End If
                 Dim sb As New SolidBrush(SBColor)
                 g.FillRectangle(sb, CellSize * x + 1, CellSize * y + 1, CellSize - 1, CellSize - 1)
+                sb.Dispose()
             Next
         Next
+        g.Dispose()
 
         PictureBox1.Image = BMP
     End Sub
@@ -159,6 +166,8 @@ Public Class Frm_EditPic
         For X = CellSize To PicWidth Step CellSize
             g.DrawLine(p, X, 1, X, PicHeight)
         Next
+        p.Dispose()
+        g.Dispose()
         PictureBox1.Image = BMP
     End Sub
 #End Region
@@ -219,6 +228,9 @@ Public Class Frm_EditPic
 
     Private Sub MovePic(ByVal direc As Direction)
         ' A shift drops any redo position and becomes one new history entry.
+        If CurrIndex <> -1 Then
+            AddRecord()
+        End If
         CurrIndex = -1
         Button8.Enabled = True
         Button9.Enabled = False
@@ -360,9 +372,11 @@ Public Class Frm_EditPic
     End Sub
 
     Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
+        If CurrIndex <> -1 Then
+            AddRecord()
+        End If
         For i As Integer = 0 To PointArr.GetLength(0) - 1
             For j As Integer = 0 To PointArr.GetLength(1) - 1
-                ' Inversion adds no history entry and leaves CurrIndex unchanged.
                 If PointArr(i, j) Then
                     PointArr(i, j) = False
                 Else
@@ -371,11 +385,16 @@ Public Class Frm_EditPic
             Next
         Next
         DrawPic()
+        AddRecord()
+        CurrIndex = -1
+        Button8.Enabled = True
+        Button9.Enabled = False
     End Sub
 
     Private Sub Button3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Dim saveDialog As New SaveFileDialog()
-        saveDialog.Filter = "bmp files (*.bmp)|"
+        saveDialog.Filter = "bmp files (*.bmp)|*.bmp"
+        saveDialog.DefaultExt = "bmp"
         saveDialog.RestoreDirectory = True
 
         Dim bm As Bitmap
@@ -391,9 +410,11 @@ Public Class Frm_EditPic
             Next
         Next
         If saveDialog.ShowDialog() = DialogResult.OK Then
-            ' ".bmp" is appended to whatever name the dialog returns.
-            bm.Save(saveDialog.FileName & ".bmp", System.Drawing.Imaging.ImageFormat.Bmp)
+            ' The dialog adds ".bmp" when the name has no extension.
+            bm.Save(saveDialog.FileName, System.Drawing.Imaging.ImageFormat.Bmp)
         End If
+        bm.Dispose()
+        saveDialog.Dispose()
     End Sub
 
     Public Sub Linguister()
