@@ -73,16 +73,18 @@ Public Class Frm_EditPic95
         ' This check is needed because integer division rounds toward zero. For example, -3 \ 4 =
         ' 0, so without it a drag just left of the box would paint column 0.
         If X < 0 Or y < 0 Then Return
-        gr = Graphics.FromImage(BMP)
         x1 = X \ CellSize
         y1 = y \ CellSize
         ' Dragging past the right or bottom edge gives cells beyond the 240×128 grid, and those
         ' must be ignored.
         If x1 > 239 Or y1 > 127 Then Return
+        gr = Graphics.FromImage(BMP)
         Dim cellBrush As New SolidBrush(SBColor)
         ' Filling from +1 with size CellSize-1 leaves the dotted grid lines intact. For example,
         ' cell (2,3) fills x 9..11 and y 13..15, while the lines stay at 8 and 12.
         gr.FillRectangle(cellBrush, CellSize * x1 + 1, CellSize * y1 + 1, CellSize - 1, CellSize - 1)
+        cellBrush.Dispose()
+        gr.Dispose()
 
         ' The record is taken before PointArr is updated further down, so it keeps the state that
         ' was on screen after undo. Moving the update above this check would record the changed
@@ -128,8 +130,10 @@ Public Class Frm_EditPic95
                 End If
                 Dim cellBrush As New SolidBrush(SBColor)
                 gr.FillRectangle(cellBrush, CellSize * x1 + 1, CellSize * y1 + 1, CellSize - 1, CellSize - 1)
+                cellBrush.Dispose()
             Next
         Next
+        gr.Dispose()
         PictureBox1.Image = BMP
     End Sub
     Private Sub DrawTable()
@@ -149,6 +153,8 @@ Public Class Frm_EditPic95
         For i = CellSize To PicWidth Step CellSize
             gr.DrawLine(dotPen, i, 1, i, PicHeight)
         Next
+        dotPen.Dispose()
+        gr.Dispose()
         PictureBox1.Image = BMP
     End Sub
 
@@ -201,6 +207,9 @@ Public Class Frm_EditPic95
     Private Sub MovePic(ByVal direc As Direction)
         ' A shift always becomes the newest state: undo position is reset, and the shifted picture
         ' is recorded at the end.
+        If Me.CurrIndex <> -1 Then
+            AddRecord()
+        End If
         Me.CurrIndex = -1
         Button8.Enabled = True
         Button9.Enabled = False
@@ -336,6 +345,9 @@ Public Class Frm_EditPic95
     End Sub
 
     Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
+        If CurrIndex <> -1 Then
+            AddRecord()
+        End If
         For i As Integer = 0 To PointArr.GetLength(0) - 1
             For j As Integer = 0 To PointArr.GetLength(1) - 1
                 If PointArr(i, j) Then
@@ -346,11 +358,16 @@ Public Class Frm_EditPic95
             Next
         Next
         DrawPic()
+        AddRecord()
+        CurrIndex = -1
+        Button8.Enabled = True
+        Button9.Enabled = False
     End Sub
 
     Private Sub Button3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Dim saveFD As New SaveFileDialog
-        saveFD.Filter = "bmp files (*.bmp)|"
+        saveFD.Filter = "bmp files (*.bmp)|*.bmp"
+        saveFD.DefaultExt = "bmp"
         saveFD.RestoreDirectory = True
         Dim B As New Bitmap(PointArr.GetLength(0), PointArr.GetLength(1))
         For i As Integer = 0 To PointArr.GetLength(0) - 1
@@ -363,9 +380,11 @@ Public Class Frm_EditPic95
             Next
         Next
         If saveFD.ShowDialog = Windows.Forms.DialogResult.OK Then
-            ' ".bmp" is always appended to the chosen name.
-            B.Save(saveFD.FileName + ".bmp", Imaging.ImageFormat.Bmp)
+            ' The dialog adds ".bmp" to the chosen name when it has no extension.
+            B.Save(saveFD.FileName, Imaging.ImageFormat.Bmp)
         End If
+        B.Dispose()
+        saveFD.Dispose()
     End Sub
     Public Sub Linguister()
         If Common.Language = Common._Language.简体中文 Then
