@@ -165,6 +165,7 @@ Public Class Frm_Printer
             ' inch.
             Dim image2 As Bitmap = New Bitmap(PictureBox1.Width, PictureBox1.Height)
             Dim g As Graphics = Graphics.FromImage(image2)
+            Dim oldCode As Image = PictureBox2.Image
             g.SmoothingMode = System.Drawing.Drawing2D.SmoothingMode.HighQuality
             g.Clear(Color.White)
             '填充背景
@@ -179,7 +180,7 @@ Public Class Frm_Printer
             If tmpLen > 24 Then
                 tmpStr = Mid(tmpStr, 1, 24)
             ElseIf tmpLen < 24 Then
-                tmpStr = Mid(tmpStr + "**********", 1, 24)
+                tmpStr = Mid(tmpStr + New String("*"c, 24), 1, 24)
             End If
 
             g.DrawString("IMEI:", PrinterPara.fontU, System.Drawing.Brushes.Black, (numBarCodeSize.Value + NumStrLeft.Value + NumBarcodeLeft.Value), NumStrTop.Value)
@@ -196,10 +197,14 @@ Public Class Frm_Printer
             ' first line's top.
             g.DrawString(tmpLine, PrinterPara.fontU, System.Drawing.Brushes.Black, (PrinterPara.fontU.Size * 4 + CSng(numBarCodeSize.Value) + CSng(NumStrLeft.Value) + CSng(NumBarcodeLeft.Value)), ((New Decimal(PrinterPara.fontU.Height) + NumStrRowledge.Value) - 1 + NumStrTop.Value))
 
+            g.Dispose()
+            Dim oldPreview As Image = PictureBox1.Image
             PictureBox1.Image = image2
+            If oldPreview IsNot Nothing Then oldPreview.Dispose()
             ' This is the raw encoder output at scale 2. The label above redraws it into a
             ' numBarCodeSize square, so the scale does not set the printed size.
             PictureBox2.Image = image
+            If oldCode IsNot Nothing AndAlso oldCode IsNot image Then oldCode.Dispose()
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
