@@ -43,8 +43,8 @@ Public Module Mod_QRcode
         If iLen > 24 Then
             str_temp = Mid(str_temp, 1, 24)
         ElseIf iLen < 24 Then
-            ' A 15-character ID gains 9 stars: 15 plus 10 stars, cut back to 24.
-            str_temp = Mid(str_temp & "**********", 1, 24)
+            ' A 15-character ID gains 9 stars, filling it out to 24.
+            str_temp = str_temp.PadRight(24, "*"c)
         End If
 
         e.Graphics.DrawString("IMEI:", PrinterPara.fontU, Brushes.Black, PrinterPara.二维码大小 + PrinterPara.字串左边距 + PrinterPara.二维码左边距, PrinterPara.字串上边距)
@@ -72,7 +72,7 @@ Public Module Mod_QRcode
         PrinterPara.fontName = My.Settings.fontName
         PrinterPara.fontSize = My.Settings.fontSize
         PrinterPara.fontBolid = My.Settings.fontBolid
-        PrinterPara.fontU = New Font(PrinterPara.fontName, PrinterPara.fontSize, FontStyle.Bold)
+        PrinterPara.fontU = New Font(PrinterPara.fontName, PrinterPara.fontSize, If(PrinterPara.fontBolid, FontStyle.Bold, FontStyle.Regular))
     End Sub
 
 End Module
