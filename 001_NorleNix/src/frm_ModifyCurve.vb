@@ -38,7 +38,7 @@ Public Class frm_ModifyCurve
     End Sub
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
-        If TextBox1.Text = "" Then
+        If Trim(TextBox1.Text) = "" Then
             MsgBox(Info(info_Text.请输入曲线名称), MsgBoxStyle.Information, Info(info_Text.提示))
             Exit Sub
         End If
