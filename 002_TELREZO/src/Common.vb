@@ -604,6 +604,8 @@ Module Common
             Com.DropDownWidth = maxWidth
         Catch ex As Exception
             Com.DropDownWidth = maxWidth
+        Finally
+            gDrawStr.Dispose()
         End Try
     End Sub
     ''' <summary>
