@@ -7,6 +7,7 @@ Public Class Frm_AddButtonStr
             For i = 0 To editConfig.options.Length - 1
                 Dim uc As New UC_AddBtStrEdit
                 UiFlowLayoutPanel1.Add(uc)
+                If editConfig.options(i).label IsNot Nothing AndAlso editConfig.options(i).label.Count > 0 Then uc.UiTextBox2.Text = editConfig.options(i).label(0)
                 ' A value outside the option range checks no row.
                 If i = editConfig.value Then
                     uc.UiRadioButton1.Checked = True
@@ -26,6 +27,7 @@ Public Class Frm_AddButtonStr
         For i = 0 To UiFlowLayoutPanel1.FlowLayoutPanel.Controls.Count - 1
             ' This cast assumes every child of the panel is a UC_AddBtStrEdit.
             With CType(UiFlowLayoutPanel1.FlowLayoutPanel.Controls(i), UC_AddBtStrEdit)
+                editConfig.options(i).label = New List(Of String) From {.UiTextBox2.Text}
                 If .UiRadioButton1.Checked = True Then
                     editConfig.value = i
                 End If
