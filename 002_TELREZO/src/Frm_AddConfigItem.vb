@@ -70,7 +70,7 @@ Public Class Frm_AddConfigItem
             If e.KeyChar = "-" Then  '输入符号
                 If tempStr = "" Then '第一位可以输入符号
                     e.Handled = False
-                ElseIf sender.SelectionStart = 0 Then  '光标定在第一位
+                ElseIf sender.SelectionStart = 0 And Strings.Left(tempStr, 1) <> "-" Then  '光标定在第一位
                     e.Handled = False
                 Else  '其它情况不能输入符号
                     e.Handled = True
@@ -84,7 +84,7 @@ Public Class Frm_AddConfigItem
     Private Sub UiSymbolButton3_Click(sender As Object, e As EventArgs) Handles UiSymbolButton3.Click
         If Trim(UiTextBox1.Text) = "" Then
             MsgBox(GetLangString(enum_LangStr.名称不能为空), MsgBoxStyle.Information, GetLangString(enum_LangStr.提示))
-            UiComboBox2.Focus()
+            UiTextBox1.Focus()
             Exit Sub
         End If
 
@@ -95,7 +95,7 @@ Public Class Frm_AddConfigItem
             For Each id In dic.Keys
                 If Trim(UiTextBox1.Text) = dic.Item(id) Then
                     MsgBox(GetLangString(enum_LangStr.名称已使用), MsgBoxStyle.Information, GetLangString(enum_LangStr.提示))
-                    UiComboBox2.Focus()
+                    UiTextBox1.Focus()
                     Exit Sub
                 End If
             Next
@@ -127,7 +127,7 @@ Public Class Frm_AddConfigItem
                 ' When editing, a name only clashes with a different setting.
                 If Trim(UiTextBox1.Text) = dic.Item(id) And id <> editConfig.id Then
                     MsgBox(GetLangString(enum_LangStr.名称已使用), MsgBoxStyle.Information, GetLangString(enum_LangStr.提示))
-                    UiComboBox2.Focus()
+                    UiTextBox1.Focus()
                     Exit Sub
                 End If
             Next
