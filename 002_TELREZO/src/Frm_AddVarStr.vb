@@ -15,7 +15,7 @@ Public Class Frm_AddVarStr
 
     Private Sub UiSymbolButton3_Click(sender As Object, e As EventArgs) Handles UiSymbolButton3.Click
         ' VB Trim strips only spaces, so blank lines still become empty entries, and an empty box
-        ' still gives one "" entry, so a blank row is added.
+        ' still gives one "" entry; pairs where both sides are blank are skipped below.
         Dim ChineseStr() As String = Split(Trim(UiTextBox1.Text), vbCrLf)
         Dim EnglishString() As String = Split(Trim(UiTextBox2.Text), vbCrLf)
 
@@ -44,8 +44,10 @@ Public Class Frm_AddVarStr
             ' Numbering continues from the current row count.
             Dim j As Integer = uidg.Rows.Count
             For i = 0 To ChineseStr.Length - 1
-                uidg.AddRow(j, ChineseStr(i), EnglishString(i), "", GetLangString(Mod_Language.enum_LangStr.删除))
-                j += 1
+                If Trim(ChineseStr(i)) <> "" OrElse Trim(EnglishString(i)) <> "" Then
+                    uidg.AddRow(j, ChineseStr(i), EnglishString(i), "", GetLangString(Mod_Language.enum_LangStr.删除))
+                    j += 1
+                End If
             Next
 
         End If
