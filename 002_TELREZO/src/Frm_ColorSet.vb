@@ -3,6 +3,8 @@ Imports Sunny.UI
 Public Class Frm_ColorSet
     Implements BaseFrm
 
+    Private loadFailed As Boolean
+
     Private Sub Frm_PortSet_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.UiFlowLayoutPanel1.RectSides = ToolStripStatusLabelBorderSides.None
     End Sub
@@ -36,7 +38,11 @@ Public Class Frm_ColorSet
         Dim aData As UC_ColorSet
 
         ''读取配色数据
+        loadFailed = False
         Try
+            For i As Integer = Me.UiFlowLayoutPanel1.FlowLayoutPanel.Controls.Count - 1 To 0 Step -1
+                Me.UiFlowLayoutPanel1.FlowLayoutPanel.Controls(i).Dispose()
+            Next
             Me.UiFlowLayoutPanel1.FlowLayoutPanel.Controls.Clear()
 
             If BigConfig.ColorSet Is Nothing Then Exit Sub
@@ -58,7 +64,7 @@ Public Class Frm_ColorSet
                 ' blue 00.
                 atmp1 = Microsoft.VisualBasic.Left(atmp1 & "00000000", 8)
                 ' A non-hex pair throws on conversion, and the catch below then stops the whole
-                ' load, leaving only the items already added.
+                ' load; the stored colours are then kept when the page is left.
                 Dim a As Integer = "&H" & Mid(atmp1, 1, 2)
                 Dim r As Integer = "&H" & Mid(atmp1, 3, 2)
                 Dim g As Integer = "&H" & Mid(atmp1, 5, 2)
@@ -84,6 +90,7 @@ Public Class Frm_ColorSet
             ''局部刷新
             Me.Timer1.Enabled = True
         Catch ex As Exception
+            loadFailed = True
             MsgBox("LoadData Error", MsgBoxStyle.Information, GetLangString(enum_LangStr.提示))
             Exit Sub
         End Try
@@ -98,6 +105,7 @@ Public Class Frm_ColorSet
 
 
     Public Sub WriteValue() Implements BaseFrm.WriteValue
+        If loadFailed Then Exit Sub
         Dim aData As UC_ColorSet
 
         Try
