@@ -630,4 +630,44 @@ Module Common
         If row.Cells.Count > count Then row.Cells.RemoveAt(index + 1)
     End Sub
 
+    Public Function CsvField(s As String) As String
+        If s Is Nothing Then Return ""
+        If s.Contains(",") OrElse s.Contains("""") Then
+            Return """" & s.Replace("""", """""") & """"
+        End If
+        Return s
+    End Function
+
+    Public Function SplitCsvLine(s As String) As String()
+        Dim fields As New List(Of String)
+        Dim sb As New System.Text.StringBuilder
+        Dim quoted As Boolean = False
+        Dim i As Integer = 0
+        Do While i < s.Length
+            Dim c As Char = s(i)
+            If quoted Then
+                If c = """"c Then
+                    If i + 1 < s.Length AndAlso s(i + 1) = """"c Then
+                        sb.Append(c)
+                        i += 1
+                    Else
+                        quoted = False
+                    End If
+                Else
+                    sb.Append(c)
+                End If
+            ElseIf c = ","c Then
+                fields.Add(sb.ToString)
+                sb.Clear()
+            ElseIf c = """"c AndAlso sb.Length = 0 Then
+                quoted = True
+            Else
+                sb.Append(c)
+            End If
+            i += 1
+        Loop
+        fields.Add(sb.ToString)
+        Return fields.ToArray
+    End Function
+
 End Module

@@ -239,7 +239,7 @@ Public Class Frm_Configs
                                 End If
 
                                 '构建输入
-                                line = cf.id & "," & cf.title & "," & cf.value & "," & cf.unit & "," & options & "," & cf.groupName & "," & cf.access & "," & cf.outAddress & "," & GetLangString(cf.outType, OutputTypesStr) & "," & cf.outRatio & "," & cf.outOffset
+                                line = cf.id & "," & CsvField(cf.title) & "," & cf.value & "," & CsvField(cf.unit) & "," & CsvField(options) & "," & CsvField(cf.groupName) & "," & cf.access & "," & cf.outAddress & "," & CsvField(GetLangString(cf.outType, OutputTypesStr)) & "," & cf.outRatio & "," & cf.outOffset
                                 SW.WriteLine(line)
                             Next
                         Next
@@ -300,7 +300,7 @@ Public Class Frm_Configs
                                     ' Columns are positional and must match the order written by
                                     ' the export header: id, title, value, unit, options, group,
                                     ' access, address, type, ratio, offset.
-                                    Dim Data() As String = StringEx.Split(Str, ",")
+                                    Dim Data() As String = SplitCsvLine(Str)
                                     lane = New _Computation
 
                                     ' Val yields 0 for non-numeric text, so a bad ID reads as 0
