@@ -43,8 +43,9 @@ Public Class Frm_DataSet
     Public Sub ReadValue() Implements BaseFrm.ReadValue
         Try
             ' Any exception below, such as a stored type outside a combo box's item range, leaves
-            ' the panel with no entries.
-            UiFlowLayoutPanel1.FlowLayoutPanel.Controls.Clear()
+            ' the panel with no entries, and the stored entries are kept when the page is left.
+            loadFailed = False
+            ClearEntries()
 
             If BigConfig.DataSet Is Nothing Then Exit Sub
             If BigConfig.DataSet.Length = 0 Then Exit Sub
@@ -69,6 +70,7 @@ Public Class Frm_DataSet
 
             Timer1.Enabled = True
         Catch ex As Exception
+            loadFailed = True
             MsgBox("LoadData Error", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, GetLangString(enum_LangStr.提示))
         End Try
     End Sub
@@ -82,7 +84,19 @@ Public Class Frm_DataSet
         UiFlowLayoutPanel1.FlowLayoutPanel.AutoScroll = True
     End Sub
 
+    Private loadFailed As Boolean
+
+    Private Sub ClearEntries()
+        Dim old(UiFlowLayoutPanel1.FlowLayoutPanel.Controls.Count - 1) As Control
+        UiFlowLayoutPanel1.FlowLayoutPanel.Controls.CopyTo(old, 0)
+        UiFlowLayoutPanel1.FlowLayoutPanel.Controls.Clear()
+        For Each c In old
+            c.Dispose()
+        Next
+    End Sub
+
     Public Sub WriteValue() Implements BaseFrm.WriteValue
+        If loadFailed Then Exit Sub
         Try
 
             ' Sized from the panel, so an empty panel (Count 0, upper bound -1) saves an empty
@@ -117,7 +131,7 @@ Public Class Frm_DataSet
         If res = MsgBoxResult.Ok Then
 
             ' Only the panel is cleared; the config changes when WriteValue runs.
-            UiFlowLayoutPanel1.FlowLayoutPanel.Controls.Clear()
+            ClearEntries()
         End If
     End Sub
 
