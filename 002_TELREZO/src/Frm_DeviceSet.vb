@@ -104,7 +104,12 @@ Public Class Frm_DeviceSet
 
     Public Sub ReadValue() Implements BaseFrm.ReadValue
         Try
+            Dim oldControls(UiFlowLayoutPanel1.FlowLayoutPanel.Controls.Count - 1) As Control
+            UiFlowLayoutPanel1.FlowLayoutPanel.Controls.CopyTo(oldControls, 0)
             UiFlowLayoutPanel1.FlowLayoutPanel.Controls.Clear()
+            For Each oldCon In oldControls
+                oldCon.Dispose()
+            Next
             If BigConfig.Devices Is Nothing Then Exit Sub
             If BigConfig.Devices.Length = 0 Then Exit Sub
 
@@ -205,7 +210,7 @@ Public Class Frm_DeviceSet
                         dev.id = GetMaxId() + 1
 
                         ' Handle Computations import
-                        If dev.computations IsNot Nothing AndAlso dev.computationIds.Length > 0 Then
+                        If dev.computations IsNot Nothing Then
                             ' Import Computation object
                             Dim allComputations = New List(Of _Computation)()
                             Dim allcomputationIds = New List(Of Integer)()
