@@ -19,24 +19,21 @@ Public Class Frm_EditHomeChart
         End If
         UiComboBox1.Items.AddRange(denshu.ToArray)
         UiTextBox1.Text = ucd.homeSection3.title
+        ' A type outside 0 to 4 keeps the designer's default picture.
+        icoId = ucd.homeSection3.type
+        Select Case icoId
+            Case 0
+                PictureBox1.Image = My.Resources.cure_qx
+            Case 1
+                PictureBox1.Image = My.Resources.cure_zz
+            Case 2
+                PictureBox1.Image = My.Resources.cure_sxzz
+            Case 3
+                PictureBox1.Image = My.Resources.cure_yh
+            Case 4
+                PictureBox1.Image = My.Resources.cure_bt
+        End Select
         If (ucd.homeSection3.dataSetIds IsNot Nothing) Then
-
-
-            ' If dataSetIds is Nothing, icoId stays 0. A type outside 0 to 4 keeps the designer's
-            ' default picture.
-            icoId = ucd.homeSection3.type
-            Select Case icoId
-                Case 0
-                    PictureBox1.Image = My.Resources.cure_qx
-                Case 1
-                    PictureBox1.Image = My.Resources.cure_zz
-                Case 2
-                    PictureBox1.Image = My.Resources.cure_sxzz
-                Case 3
-                    PictureBox1.Image = My.Resources.cure_yh
-                Case 4
-                    PictureBox1.Image = My.Resources.cure_bt
-            End Select
             If UiComboBox1.Items.Count > 0 Then
                 Dim defaultID As Integer
                 If des.ContainsKey(ucd.homeSection3.dataSetIds(0)) Then
@@ -57,7 +54,7 @@ Public Class Frm_EditHomeChart
     End Sub
 
     Private Sub UiSymbolButton3_Click(sender As Object, e As EventArgs) Handles UiSymbolButton3.Click
-        If Trim(Me.UiComboBox1.Text) = "" Then
+        If Trim(Me.UiComboBox1.Text) = "" OrElse Not dicID.ContainsKey(Me.UiComboBox1.SelectedIndex) Then
             MsgBox(GetLangString(enum_LangStr.数据来源不能为空), MsgBoxStyle.Information + MsgBoxStyle.OkOnly, GetLangString(enum_LangStr.提示))
             Me.UiComboBox1.Focus()
         Else
