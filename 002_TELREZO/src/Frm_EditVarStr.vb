@@ -160,16 +160,18 @@ Public Class Frm_EditVarStr
 #Region "处理数字和非数字"
     Private cellIndex As Integer
     Private Sub UiDataGridView1_CellMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles UiDataGridView1.CellMouseClick
-        ' The column is taken from the last mouse click, not from keyboard moves.
+        ' The column is also set again when editing starts, so keyboard moves are covered.
         Me.cellIndex = e.ColumnIndex
     End Sub
 
     Private Sub UiDataGridView1_EditingControlShowing(sender As Object, e As DataGridViewEditingControlShowingEventArgs) Handles UiDataGridView1.EditingControlShowing
 
+        Me.cellIndex = UiDataGridView1.CurrentCellAddress.X
         Dim ctrl As TextBox = TryCast(e.Control, TextBox)
 
         If ctrl IsNot Nothing Then
 
+            RemoveHandler ctrl.KeyPress, AddressOf control_KeyPress
             AddHandler ctrl.KeyPress, AddressOf control_KeyPress             '把按键事件添加到正在编辑的单元格控件上
 
         End If
