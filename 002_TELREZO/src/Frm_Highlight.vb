@@ -56,11 +56,13 @@ Public Class Frm_Highlight
                 End If
 
 
-                UiIntegerUpDown4.Value = ucd.EditModule.section2(1).maxValue
-                UiIntegerUpDown3.Value = ucd.EditModule.section2(1).minValue
-                If dicRelationship.ContainsKey(ucd.EditModule.section2(1).dataBlockId) Then
-                    index = dicRelationship(ucd.EditModule.section2(1).dataBlockId)
-                    UiComboBox4.SelectedIndex = index
+                If ucd.EditModule.section2.Length > 1 Then
+                    UiIntegerUpDown4.Value = ucd.EditModule.section2(1).maxValue
+                    UiIntegerUpDown3.Value = ucd.EditModule.section2(1).minValue
+                    If dicRelationship.ContainsKey(ucd.EditModule.section2(1).dataBlockId) Then
+                        index = dicRelationship(ucd.EditModule.section2(1).dataBlockId)
+                        UiComboBox4.SelectedIndex = index
+                    End If
                 End If
             End If
         End If
