@@ -138,7 +138,9 @@ Partial Public Class Frm_Home
                         MC_Mod.HowRow = 1
                 End Select
                 If TgtPnl.Controls.Count > 0 Then
+                    Dim oldCtl As Control = TgtPnl.Controls(0)
                     TgtPnl.Controls.Clear()
+                    If oldCtl IsNot MC_Mod Then oldCtl.Dispose()
                 End If
                 TgtPnl.Controls.Add(MC_Mod)
             ElseIf e.Effect = DragDropEffects.Move Then '移动
@@ -177,7 +179,9 @@ Partial Public Class Frm_Home
             MC_Mod2 = e.Data.GetData(GetType(UC_homeCurve))
             If e.Effect = DragDropEffects.Copy Then  '复制
                 If TgtPnl.Controls.Count > 0 Then
+                    Dim oldCtl As Control = TgtPnl.Controls(0)
                     TgtPnl.Controls.Clear()
+                    If oldCtl IsNot MC_Mod2 Then oldCtl.Dispose()
                 End If
                 TgtPnl.Controls.Add(MC_Mod2)
             ElseIf e.Effect = DragDropEffects.Move Then  '移动
