@@ -47,9 +47,18 @@ Public Class Frm_ModuleSet
         Return id
     End Function
 
+    Private Sub ClearCards()
+        Dim cards(UiFlowLayoutPanel1.FlowLayoutPanel.Controls.Count - 1) As Control
+        UiFlowLayoutPanel1.FlowLayoutPanel.Controls.CopyTo(cards, 0)
+        UiFlowLayoutPanel1.FlowLayoutPanel.Controls.Clear()
+        For Each c As Control In cards
+            c.Dispose()
+        Next
+    End Sub
+
     Public Sub ReadValue() Implements BaseFrm.ReadValue
         Try
-            UiFlowLayoutPanel1.FlowLayoutPanel.Controls.Clear()
+            ClearCards()
 
             If BigConfig.Modules Is Nothing Then Return
             If BigConfig.Modules.Length = 0 Then Return
@@ -126,7 +135,7 @@ Public Class Frm_ModuleSet
     Private Sub UiSymbolButton2_Click(sender As Object, e As EventArgs) Handles UiSymbolButton2.Click
         If MsgBox(GetLangString(enum_LangStr.确定删除吗), MsgBoxStyle.OkCancel Or MsgBoxStyle.Information, GetLangString(enum_LangStr.提示)) = MsgBoxResult.Ok Then
             ' This clears only the cards. BigConfig changes only when WriteValue runs.
-            UiFlowLayoutPanel1.FlowLayoutPanel.Controls.Clear()
+            ClearCards()
         End If
     End Sub
 
