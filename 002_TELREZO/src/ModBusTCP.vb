@@ -230,7 +230,12 @@ Public Class ModbusTCP
         If tcpAsyCl IsNot Nothing AndAlso tcpAsyCl.Connected Then
             Try
                 ReDim tcpSyncClBuffer(0 To ReadByteLen - 1)
-                tcpAsyCl.Receive(tcpSyncClBuffer, tcpSyncClBuffer.Length, SocketFlags.None)
+                Dim got As Integer = 0
+                While got < tcpSyncClBuffer.Length
+                    Dim n As Integer = tcpAsyCl.Receive(tcpSyncClBuffer, got, tcpSyncClBuffer.Length - got, SocketFlags.None)
+                    If n = 0 Then Throw New SocketException(CInt(SocketError.ConnectionReset))
+                    got += n
+                End While
                 ReDim inData(0 To DataByteLen - 1)
                 Array.Copy(tcpSyncClBuffer, StartByte, inData, 0, inData.Length)
                 Return True
@@ -263,7 +268,7 @@ Public Class ModbusTCP
         If tcpAsyCl IsNot Nothing AndAlso tcpAsyCl.Connected = True Then
             write_data = CreateReadHeader(FunNum, startAddress, length, FunNum)
             Try
-                tcpAsyCl.BeginSend(write_data, 0, write_data.Length, SocketFlags.None, New AsyncCallback(AddressOf OnSend), Nothing)
+                tcpAsyCl.BeginSend(write_data, 0, write_data.Length, SocketFlags.None, New AsyncCallback(AddressOf OnSend), tcpAsyCl)
 
                 ' Sizes are set before BeginReceive so that OnReceive copies with this request's
                 ' StartByte and DataByteLen.
@@ -289,6 +294,7 @@ Public Class ModbusTCP
                 tcpAsyCl.BeginReceive(tcpSyncClBuffer, 0, tcpSyncClBuffer.Length, SocketFlags.None, New AsyncCallback(AddressOf OnReceive), tcpAsyCl)
             Catch ex As Exception
                 If Not tcpAsyCl.Connected Then
+                    Dispose()
                     Connect()
                 End If
             End Try
@@ -296,16 +302,23 @@ Public Class ModbusTCP
     End Sub
 
     Private Sub OnSend(result As IAsyncResult)
-        If result.IsCompleted = False Then
+        Try
+            CType(result.AsyncState, Socket).EndSend(result)
+        Catch ex As Exception
             CallReturnInfo(255, 255, 4)
-        End If
+        End Try
     End Sub
 
     ''' <summary>
     ''' Reads the shared buffer and sizes. A new WriteAsyncData before this runs replaces both.
     ''' </summary>
     Private Sub OnReceive(result As IAsyncResult)
-        If result.IsCompleted = False Then
+        Dim got As Integer = 0
+        Try
+            got = CType(result.AsyncState, Socket).EndReceive(result)
+        Catch ex As Exception
+        End Try
+        If got = 0 Then
             ReadSuccess = False
             CallReturnInfo(255, 255, 5)
         Else
