@@ -692,7 +692,14 @@ Public Class PLC_Condition_Node
         ' A lone leaf is laid out on its own. The panel is cleared, a new head control is added,
         ' and the node sits right of the head in row 0 with the end piece.
         If RootNode.NodeType = Enum_NodeType.Leaf Then
+            Dim OldHeads As New List(Of PLC_User_Head)
+            For Each tempCtrl As Control In PS.Controls
+                If TypeOf tempCtrl Is PLC_User_Head Then OldHeads.Add(CType(tempCtrl, PLC_User_Head))
+            Next
             PS.Controls.Clear()
+            For Each OldHead As PLC_User_Head In OldHeads
+                OldHead.Dispose()
+            Next
 
             Dim NewLPH As New PLC_User_Head
 
@@ -1301,11 +1308,11 @@ Public Class PLC_Condition_Node
                         Exit Sub
                     End If
 
-                    ' On this path the original is detached with MoveMyself instead of being
-                    ' deleted.
+                    ' On this path the original is detached with MoveMyself and then disposed.
                     If e.Effect = DragDropEffects.Move Then
                         If PLCN IsNot Me Then
                             PLCN.MoveMyself()
+                            PLCN.Dispose()
                         End If
                     End If
 
@@ -1417,6 +1424,7 @@ Public Class PLC_Condition_Node
             Dim tempNode As PLC_Condition_Node
             tempNode = CType(e.Data.GetData(GetType(PLC_Condition_Node)), PLC_Condition_Node)
 
+            If tempNode Is Me Then Exit Sub
             If tempNode Is Me = False AndAlso DragNode IsNot Nothing Then
                 If DragNode = Me Then
                     Exit Sub
@@ -1651,7 +1659,7 @@ Public Class PLC_Condition_Node
                 If NodeDisplayType = Enum_NodeDisplayType.Display_Last Then
                     CreateLadder()
                 ElseIf NodeDisplayType = Enum_NodeDisplayType.Display_LineLast Then
-                    LineRelatedNode.CreateLadder()
+                    LineRelatedNode.CreateLadder(LineRelatedNode, CType(Me.Parent, Panel))
                 End If
 
             End If
@@ -1780,8 +1788,8 @@ Public Class PLC_Condition_Node
                         tempNode.MoveMyself()
                     End If
 
-                    ' Layout starts from the branch, never from this filler.
-                    LineRelatedNode.CreateLadder(LineRelatedNode, CType(Me.Parent, Panel))
+                    ' Layout starts from the inserted node, never from this filler.
+                    CurrentNode.CreateLadder(CurrentNode, CType(Me.Parent, Panel))
                 End If
             End If
 
@@ -1928,7 +1936,7 @@ Public Class PLC_Condition_Node
                 Exit Sub
             End If
 
-            If CtrlPressFlag = False Then
+            If e.Effect = DragDropEffects.Copy AndAlso CtrlPressFlag = False Then
                 Frm_PLC_Condition.EditNode = DragNode
                 Frm_PLC_Condition.ShowDialog()
 
@@ -2021,6 +2029,9 @@ Public Class PLC_Condition_Node
                             ' 0 is DragDropEffects.None: nothing accepted the clone, so it is
                             ' disposed.
                             If Me.DoDragDrop(tempNewNode, DragDropEffects.Copy) = 0 Then
+                                If EnterOtherMove = True Then
+                                    MoveCoverDragNode()
+                                End If
                                 EnterOtherMove = False
                                 DragNode = Nothing
                                 If tempNewNode IsNot Nothing Then tempNewNode.Dispose()
