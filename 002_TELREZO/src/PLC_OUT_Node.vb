@@ -255,6 +255,7 @@ Public Class PLC_OUT_Node
     End Sub
 
     Public Sub DeleteMyself()
+        If Me.Parent Is Nothing Then Exit Sub
         Dim info As PLC_Information = Me.PLC_InfoClass
         ' Only a node still in the list is removed, so a second call does nothing. The ladder is
         ' rebuilt after removal.
@@ -464,9 +465,11 @@ Public Class PLC_OUT_Node
 
             End If
             '对拖入的节点再做一次处理 没有拖入的节点是选中的状态
-            PLC_Condition_Node.CurrentNode = NewNode
-            NewNode.SetNodeColor(Enum_NodeColor.Red)
-            NewNode.MiddleTreeToLadder(NewNode, pnl)
+            If e.Effect <> DragDropEffects.None Then
+                PLC_Condition_Node.CurrentNode = NewNode
+                NewNode.SetNodeColor(Enum_NodeColor.Red)
+                NewNode.MiddleTreeToLadder(NewNode, pnl)
+            End If
             PLC_Define.MarkLine.Visible = False
 
         ElseIf e.Data.GetDataPresent(GetType(PLC_OUT_Node)) Then
@@ -494,6 +497,7 @@ Public Class PLC_OUT_Node
                     Else
                         NewNode.DeleteMyself()
                         NewNode.Dispose()
+                        DragNode = Nothing
                     End If
                     Frm_PLC_OUT.Close()
                 End If
@@ -505,8 +509,10 @@ Public Class PLC_OUT_Node
 
             ' DragNode is the preview node inserted on DragEnter, and it becomes the selected node
             ' whichever way the drop ended.
-            CurrentOUT = DragNode '现在是Copy状态 只要Leave没有Drop之后赋Current为空 不管复制到哪个位置松开鼠标(前后左右)
-            CurrentOUT.SetNodeColor(Enum_NodeColor.Red)
+            If DragNode IsNot Nothing Then
+                CurrentOUT = DragNode '现在是Copy状态 只要Leave没有Drop之后赋Current为空 不管复制到哪个位置松开鼠标(前后左右)
+                CurrentOUT.SetNodeColor(Enum_NodeColor.Red)
+            End If
             If NewNode.Parent IsNot Nothing Then
                 Try
                     ' This scrolls only when the node sits within two node heights of the bottom.
