@@ -24,9 +24,10 @@ Public Class PLC_Variable
         If MsgBox(GetLangString(enum_LangStr.确定删除吗), MsgBoxStyle.OkCancel + MsgBoxStyle.Question + MsgBoxStyle.Critical, GetLangString(enum_LangStr.警告)) <> MsgBoxResult.Ok Then
             Exit Sub
         End If
-        ' The row is only detached from its container here, not disposed.
+        ' The row is detached from its container here, then disposed.
         Me.Parent.Controls.Remove(Me)
         SetCurrentNodeNothing()
+        Me.Dispose()
     End Sub
 
     Private Sub Pic3_Click(sender As Object, e As EventArgs)
