@@ -13,6 +13,7 @@ Public Class UC_AddBtStrEdit
 
     Private Sub UiSymbolButton2_Click(sender As Object, e As EventArgs) Handles UiSymbolButton2.Click
         Parent.Controls.Remove(Me)
+        Me.Dispose()
     End Sub
 
     Private Sub UiTextBox1_MouseDown(sender As Object, e As MouseEventArgs) Handles UiTextBox1.MouseDown
