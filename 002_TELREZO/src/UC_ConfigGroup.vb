@@ -14,6 +14,7 @@ Public Class UC_ConfigGroup
     Private Sub UiSymbolButton3_Click_1(sender As Object, e As EventArgs) Handles UiSymbolButton3.Click
         If MsgBox(GetLangString(enum_LangStr.确定删除吗), vbOKCancel + vbInformation, GetLangString(enum_LangStr.提示)) = vbOK Then
             Me.Parent.Controls.Remove(Me)
+            Me.Dispose()
         End If
     End Sub
 
