@@ -13,8 +13,9 @@ Public Class UC_ConfigItem
     End Sub
     '删除配置项
     Private Sub UiSymbolButton2_Click(sender As Object, e As EventArgs) Handles UiSymbolButton2.Click
-        ' The row is only detached from its container.
+        ' The row is detached from its container and then released.
         Me.Parent.Controls.Remove(Me)
+        Me.Dispose()
         LoadPLCFlag = True
     End Sub
 
