@@ -42,6 +42,7 @@ Public Class UC_DataSet
         If MsgBox(GetLangString(enum_LangStr.确定删除吗), vbOKCancel + vbInformation, GetLangString(enum_LangStr.提示)) = vbOK Then
 
             Me.Parent.Controls.Remove(Me)
+            Me.Dispose()
         End If
     End Sub
 
