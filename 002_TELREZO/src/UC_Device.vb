@@ -56,6 +56,7 @@ Public Class UC_Device
             ' Runs after the removal, so the deleted id no longer appears in the parent lists.
             frmdset.changeComboItem()
             LoadPLCFlag = True
+            Me.Dispose()
         End If
     End Sub
 
