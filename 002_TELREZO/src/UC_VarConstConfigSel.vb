@@ -92,6 +92,7 @@ Public Class UC_VarConstConfigSel
         ' Values and Keys enumerate in the same order, so item i matches the i-th key recorded
         ' below.
         dicConfig.Values.CopyTo(ArrConfig, 0)
+        cbo_ConfigValue.Items.Clear()
         cbo_ConfigValue.Items.AddRange(ArrConfig)
 
         dicID_Index.Clear()
