@@ -101,6 +101,7 @@ Public Class UC_VarSelect
         ReDim Me.ArrConfig(dicConfig.Count - 1)
         dicConfig.Values.CopyTo(ArrConfig, 0)
 
+        cbo_ConfigValue.Items.Clear()
         cbo_ConfigValue.Items.AddRange(ArrConfig)
 
         dicID_Index.Clear()
