@@ -106,6 +106,7 @@ Public Class UC_homeCurve
     Private Sub UiSymbolButton1_Click(sender As Object, e As EventArgs) Handles UiSymbolButton1.Click
         If MsgBox(Mod_Language.GetLangString(Mod_Language.enum_LangStr.确定删除吗), MsgBoxStyle.OkCancel + MsgBoxStyle.Information, Mod_Language.GetLangString(Mod_Language.enum_LangStr.提示)) = MsgBoxResult.Ok Then
             Me.Parent.Controls.Remove(Me)
+            Me.Dispose()
 
         End If
     End Sub
