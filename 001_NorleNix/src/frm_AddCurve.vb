@@ -47,7 +47,7 @@ Public Class frm_AddCurve
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        If TextBox1.Text = "" Then
+        If Trim(TextBox1.Text) = "" Then
             MsgBox(Info(info_Text.请输入曲线名称), vbInformation, Info(info_Text.提示))
             Exit Sub
         End If
