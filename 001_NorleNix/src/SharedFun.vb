@@ -412,6 +412,8 @@ Public Class SharedFun
             Com.DropDownWidth = itemWidth
         Catch ex As Exception
             Com.DropDownWidth = itemWidth
+        Finally
+            g.Dispose()
         End Try
     End Sub
 
