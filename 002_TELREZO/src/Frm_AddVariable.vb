@@ -474,14 +474,14 @@ Public Class Frm_AddVariable
                 e.Handled = False
             End If
         Else
-            ' A '-' is accepted only on empty text or at the caret's first position. Every other
+            ' A '-' is accepted only on empty text or at the first position of a text without one. Every other
             ' character except digits, '.' and Backspace is refused.
             If e.KeyChar = "-" Then
                 If t = "" Then   '没有数字时可以输入-
                     e.Handled = False
                     Exit Sub
                 End If
-                If sender.SelectionStart = 0 Then
+                If sender.SelectionStart = 0 And Strings.Left(t, 1) <> "-" Then
                     e.Handled = False
                     Exit Sub
                 End If

@@ -186,7 +186,7 @@ Public Class UC_VarSelect
         ElseIf e.KeyChar = "-" Then
             If str = "" Then        '第一个输入可以为“-”
                 e.Handled = False
-            ElseIf txtConstValue.SelectionStart = 0 Then
+            ElseIf txtConstValue.SelectionStart = 0 And Strings.Left(str, 1) <> "-" Then
                 e.Handled = False
             Else
                 e.Handled = True
