@@ -385,10 +385,7 @@ Public Class Frm_VariableSet
                                         Exit Do
                                     End If
 
-                                    ' A plain comma split with no quote handling, so a comma
-                                    ' inside a name, unit, label or option text shifts every later
-                                    ' field and corrupts or rejects the row.
-                                    Dim lin() = temp.Split(",")                                    '分割
+                                    Dim lin() = SplitCsvLine(temp)                                    '分割
 
                                     Dim tempComp As New _Computation
                                     tempComp.id = Val(lin(0))
@@ -657,10 +654,10 @@ Public Class Frm_VariableSet
                                     Next
                                 End If
                                 txt = comp.id _
-                                    & "," & comp.title _
+                                    & "," & CsvField(comp.title) _
                                     & "," & comp.value _
-                                    & "," & comp.unit _
-                                    & "," & t1 _
+                                    & "," & CsvField(comp.unit) _
+                                    & "," & CsvField(t1) _
                                     & "," & comp.deviceId _
                                     & "," & GetLangString(comp.protocolType, protoTypeStr) _
                                     & "," & IIf(comp.protocolType = 1, GetLangString(comp.funcCode, FunctionCode_Str), "") _
@@ -675,8 +672,8 @@ Public Class Frm_VariableSet
                                     & "," & GetLangString(comp.outType, OutputTypesStr) _
                                     & "," & comp.outRatio _
                                     & "," & comp.outOffset _
-                                    & "," & comp.label(0) _
-                                    & "," & comp.label(1) _
+                                    & "," & CsvField(comp.label(0)) _
+                                    & "," & CsvField(comp.label(1)) _
                                     & "," & IIf(comp.connectFlag, "1", "0") _
                                     & "," & IIf(comp.warningFlag, "1", "0") _
                                     & "," & comp.storeCycle _
