@@ -4,6 +4,7 @@ Public Class Frm_Configs
     Inherits UIPage
     Implements BaseFrm
 
+    Private loadFailed As Boolean
 
     Private Sub Frm_PortSet_Load(sender As Object, e As EventArgs) Handles Me.Load
         Me.UiFlowLayoutPanel1.RectSides = ToolStripStatusLabelBorderSides.None
@@ -39,6 +40,7 @@ Public Class Frm_Configs
     End Sub
 
     Public Sub ReadValue() Implements BaseFrm.ReadValue
+        loadFailed = False
         Try
 
             '清空面板
@@ -82,6 +84,7 @@ Public Class Frm_Configs
 
 
         Catch ex As Exception
+            loadFailed = True
             MsgBox("LoadData Error", MsgBoxStyle.Information, GetLangString(enum_LangStr.提示))
         End Try
     End Sub
@@ -94,6 +97,7 @@ Public Class Frm_Configs
     End Sub
 
     Public Sub WriteValue() Implements BaseFrm.WriteValue
+        If loadFailed Then Exit Sub
 
         Dim n As Integer
 

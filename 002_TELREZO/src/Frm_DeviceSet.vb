@@ -1,6 +1,8 @@
 Public Class Frm_DeviceSet
     Implements BaseFrm
 
+    Private loadFailed As Boolean
+
     Private Sub Frm_PortSet_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         UiFlowLayoutPanel1.RectSides = ToolStripStatusLabelBorderSides.None
     End Sub
@@ -103,6 +105,7 @@ Public Class Frm_DeviceSet
 
 
     Public Sub ReadValue() Implements BaseFrm.ReadValue
+        loadFailed = False
         Try
             Dim oldControls(UiFlowLayoutPanel1.FlowLayoutPanel.Controls.Count - 1) As Control
             UiFlowLayoutPanel1.FlowLayoutPanel.Controls.CopyTo(oldControls, 0)
@@ -131,6 +134,7 @@ Public Class Frm_DeviceSet
             Timer1.Enabled = True
 
         Catch ex As Exception
+            loadFailed = True
             MsgBox("LoadData Error", MsgBoxStyle.Information, GetLangString(enum_LangStr.提示))
 
         End Try
@@ -145,6 +149,7 @@ Public Class Frm_DeviceSet
     End Sub
 
     Public Sub WriteValue() Implements BaseFrm.WriteValue
+        If loadFailed Then Exit Sub
         Try
             ' The array is sized from all child controls. Any control that is not a UC_Device
             ' leaves a Nothing slot at the end. An empty panel gives an empty array.

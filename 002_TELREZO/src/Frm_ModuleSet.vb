@@ -1,6 +1,8 @@
 Public Class Frm_ModuleSet
     Implements BaseFrm
 
+    Private loadFailed As Boolean
+
     Private Sub Frm_PortSet_Load(sender As Object, e As EventArgs) Handles Me.Load
 
         UiFlowLayoutPanel1.RectSides = ToolStripStatusLabelBorderSides.None
@@ -57,6 +59,7 @@ Public Class Frm_ModuleSet
     End Sub
 
     Public Sub ReadValue() Implements BaseFrm.ReadValue
+        loadFailed = False
         Try
             ClearCards()
 
@@ -81,6 +84,7 @@ Public Class Frm_ModuleSet
 
             Timer1.Enabled = True
         Catch ex As Exception
+            loadFailed = True
             MsgBox("LoadData Error", MsgBoxStyle.Information, GetLangString(enum_LangStr.提示))
         End Try
     End Sub
@@ -94,6 +98,7 @@ Public Class Frm_ModuleSet
 
 
     Public Sub WriteValue() Implements BaseFrm.WriteValue
+        If loadFailed Then Exit Sub
         Dim n As Integer
         Try
             ' The array is sized to every control in the panel, but only UC_Module controls fill

@@ -4,6 +4,8 @@ Imports Sunny.UI
 Public Class Frm_VariableSet
     Implements BaseFrm
 
+    Private loadFailed As Boolean
+
     Private Sub Frm_PortSet_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub
@@ -42,6 +44,7 @@ Public Class Frm_VariableSet
     ''' 写入界面参数
     ''' </summary>
     Public Sub ReadValue() Implements BaseFrm.ReadValue
+        loadFailed = False
         Try
             ' Rows are cleared first, so a Nothing or empty Computations array leaves an empty
             ' grid.
@@ -108,6 +111,7 @@ Public Class Frm_VariableSet
             End If
         Catch ex As Exception
             ' Rows added before the failure stay in the grid.
+            loadFailed = True
             MsgBox("LoadData Error", vbInformation, GetLangString(enum_LangStr.提示))
         End Try
     End Sub
@@ -116,6 +120,7 @@ Public Class Frm_VariableSet
     ''' 写出界面参数
     ''' </summary>
     Public Sub WriteValue() Implements BaseFrm.WriteValue
+        If loadFailed Then Exit Sub
         Try
             '先根据列的值排序，用于保证一一对应，意思可以直接按索引写入配置
             UiDataGridView1.Sort(UiDataGridView1.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
