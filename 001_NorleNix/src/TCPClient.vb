@@ -233,9 +233,14 @@ Public Class TCPClient
             Try
                 ReDim tcpSyncBuffer(0 To ReadByteLen - 1)
 
-                ' Blocks up to Timeout. The buffer is freshly zeroed, so any bytes this single
-                ' call does not deliver read as 0.
-                tcpAsyCl.Receive(tcpSyncBuffer, tcpSyncBuffer.Length, SocketFlags.None)
+                ' Each Receive blocks up to Timeout; a reply split over several segments is read
+                ' until the buffer is full.
+                Dim got As Integer = 0
+                While got < tcpSyncBuffer.Length
+                    Dim n As Integer = tcpAsyCl.Receive(tcpSyncBuffer, got, tcpSyncBuffer.Length - got, SocketFlags.None)
+                    If n = 0 Then Throw New SocketException(CInt(SocketError.ConnectionReset))
+                    got += n
+                End While
                 ReDim inData(0 To DataByteLen - 1)
 
                 Array.Copy(tcpSyncBuffer, StartByte, inData, 0, inData.Length)
@@ -281,7 +286,7 @@ Public Class TCPClient
                 Dim tmp As String = BitConverter.ToString(dataBuf).Replace("-", "")
                 tmp += vbCrLf
                 Dim buff() As Byte = System.Text.Encoding.UTF8.GetBytes(tmp)
-                tcpAsyCl.BeginSend(buff, 0, buff.Length, SocketFlags.None, AddressOf OnSend, Nothing)
+                tcpAsyCl.BeginSend(buff, 0, buff.Length, SocketFlags.None, AddressOf OnSend, tcpAsyCl)
                 ' Cleared so bytes from the previous reply cannot appear in ReadData.
                 For i As Integer = 0 To tcpSyncClBuffer.Length - 1
 
@@ -295,6 +300,7 @@ Public Class TCPClient
                 ' resent.
                 If (Not tcpAsyCl.Connected) Then
 
+                    Dispose()
                     Connect()
                 End If
             End Try
@@ -304,14 +310,21 @@ Public Class TCPClient
     End Sub
     Private Sub OnSend(ByVal result As IAsyncResult)
         ''发送完成
-        If Not result.IsCompleted Then
+        Try
+            CType(result.AsyncState, Socket).EndSend(result)
+        Catch ex As Exception
             Call CallReturnInfo(255, 255, 4)
-        End If
+        End Try
 
     End Sub
 
     Private Sub OnReceive(ByVal result As IAsyncResult)
-        If Not result.IsCompleted Then
+        Dim got As Integer = 0
+        Try
+            got = CType(result.AsyncState, Socket).EndReceive(result)
+        Catch ex As Exception
+        End Try
+        If got = 0 Then
             ReadSuccess = False
             Call CallReturnInfo(255, 255, 5)
 
