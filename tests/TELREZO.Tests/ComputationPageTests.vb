@@ -80,7 +80,7 @@ Public Class ComputationPageTests
                                                                               AnswerStringList({"关", "开"}, {"Off", "On"})
                                                                               Ctl(Of Button)(f, "UiSymbolButton1").PerformClick()
                                                                           End Sub))
-        Ui.Click(page, "uiSymbolButton1", Sub() AnswerComputation("Power", 20, Sub(f)
+        Ui.Click(page, "uiSymbolButton1", Sub() AnswerComputation("Power, AC", 20, Sub(f)
                                                                                Ctl(Of ComboBox)(f, "UiComboBox5").SelectedIndex = 2
                                                                                Ctl(Of TextBox)(f, "UiTextBox9").Text = "1A2B"
                                                                            End Sub))
@@ -96,7 +96,7 @@ Public Class ComputationPageTests
         Assert.Null([Get](Function() BigConfig.Computations))
         Ui.Click(page, "UiSymbolButton3", Sub() AnswerFile(file))
         Dim check = Sub()
-                        Assert.Equal({"Voltage", "Mode", "Power"}, BigConfig.Computations.Select(Function(c) c.title).ToArray())
+                        Assert.Equal({"Voltage", "Mode", "Power, AC"}, BigConfig.Computations.Select(Function(c) c.title).ToArray())
                         Assert.Equal({"230", "V", "Voltage-zh"}, {CStr(BigConfig.Computations(0).value), BigConfig.Computations(0).unit, BigConfig.Computations(0).label(0)})
                         Assert.Equal({"关/Off", "开/On"}, BigConfig.Computations(1).options.Select(Function(o) o.label(0) & "/" & o.label(1)).ToArray())
                         Assert.Equal({1.0, 2.0}, BigConfig.Computations(1).options.Select(Function(o) o.value).ToArray())

@@ -207,4 +207,27 @@ Public Class DataSetAndColourPageTests
                 Assert.Equal(New _ColorSet With {.id = 1, .description = "Alarm", .value = "80FF1020"}, BigConfig.ColorSet.Single())
             End Sub)
     End Sub
+
+    <Fact>
+    Public Sub ListThatFailsToLoadIsKeptWhenItsPageIsLeft()
+        Dim main = StartMain()
+        Dim colours = {New _ColorSet With {.id = 1, .description = "Alarm", .value = "80FF10ZZ"}}
+        Dim dataSets = {New _Dataset With {.id = 0, .title = "Daily", .type = 99}}
+        Dim seen As New List(Of String)
+        Run(Sub()
+                main.Aside.SelectPage(10)
+                InitConfig()
+                BigConfig.ColorSet = colours
+                BigConfig.DataSet = dataSets
+                For Each index In {6, 5}
+                    AnswerBox("OK", seen)
+                    main.Aside.SelectPage(index)
+                    ClearDialogs()
+                    main.Aside.SelectPage(10)
+                Next
+                Assert.Same(colours, BigConfig.ColorSet)
+                Assert.Same(dataSets, BigConfig.DataSet)
+            End Sub)
+        Assert.Equal(2, seen.Where(Function(s) s.Contains("LoadData Error")).Count())
+    End Sub
 End Class

@@ -10,7 +10,8 @@ Public Class SettingsPageTests
                 InitConfig()
                 BigConfig.Configs = {New _Config With {.title = "Old", .configs = {
                     New _Computation With {.id = 1, .title = "Speed", .groupName = "Old", .value = 3, .outAddress = 10, .outRatio = 1,
-                                           .label = New List(Of String) From {"速度", "Speed"}}}}}
+                                           .label = New List(Of String) From {"速度", "Speed"}},
+                    New _Computation With {.id = 2, .title = "Speed, max", .unit = "m/s", .groupName = "Old", .value = 9, .outAddress = 11, .outRatio = 1}}}}
                 main.Aside.SelectPage(7)
                 Dim group = AllControls(main.GetPage(7)).OfType(Of UC_ConfigGroup).Single()
                 group.UiTextBox1.Text = " New "
@@ -22,7 +23,8 @@ Public Class SettingsPageTests
         Ui.Click(page, "UiSymbolButton3", Sub() AnswerFile(file))
         Run(Sub()
                 Assert.Equal("New", BigConfig.Configs.Single().title)
-                Assert.Equal("Speed", BigConfig.Configs(0).configs.Single().title)
+                Assert.Equal({"Speed", "Speed, max"}, BigConfig.Configs(0).configs.Select(Function(c) c.title).ToArray())
+                Assert.Equal({9.0, "m/s"}, {BigConfig.Configs(0).configs(1).value, BigConfig.Configs(0).configs(1).unit})
                 Assert.Equal("New", AllControls(page).OfType(Of UC_ConfigGroup).Single().UiTextBox1.Text)
             End Sub)
     End Sub
