@@ -609,6 +609,17 @@ Module Common
         End Try
     End Sub
     ''' <summary>
+    ''' Empties the collection and disposes every control that was in it.
+    ''' </summary>
+    Public Sub ClearControls(controls As Control.ControlCollection)
+        Dim old(controls.Count - 1) As Control
+        controls.CopyTo(old, 0)
+        controls.Clear()
+        For Each c In old
+            c.Dispose()
+        Next
+    End Sub
+    ''' <summary>
     ''' Waits num milliseconds, keeping the CPU busy, while DoEvents pumps messages, so other
     ''' handlers, user clicks included, can run inside the wait.
     ''' </summary>

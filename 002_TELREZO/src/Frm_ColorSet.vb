@@ -40,10 +40,7 @@ Public Class Frm_ColorSet
         ''读取配色数据
         loadFailed = False
         Try
-            For i As Integer = Me.UiFlowLayoutPanel1.FlowLayoutPanel.Controls.Count - 1 To 0 Step -1
-                Me.UiFlowLayoutPanel1.FlowLayoutPanel.Controls(i).Dispose()
-            Next
-            Me.UiFlowLayoutPanel1.FlowLayoutPanel.Controls.Clear()
+            ClearControls(Me.UiFlowLayoutPanel1.FlowLayoutPanel.Controls)
 
             If BigConfig.ColorSet Is Nothing Then Exit Sub
             If BigConfig.ColorSet.Length = 0 Then Exit Sub

@@ -45,7 +45,7 @@ Public Class Frm_DataSet
             ' Any exception below, such as a stored type outside a combo box's item range, leaves
             ' the panel with no entries, and the stored entries are kept when the page is left.
             loadFailed = False
-            ClearEntries()
+            ClearControls(UiFlowLayoutPanel1.FlowLayoutPanel.Controls)
 
             If BigConfig.DataSet Is Nothing Then Exit Sub
             If BigConfig.DataSet.Length = 0 Then Exit Sub
@@ -86,15 +86,6 @@ Public Class Frm_DataSet
 
     Private loadFailed As Boolean
 
-    Private Sub ClearEntries()
-        Dim old(UiFlowLayoutPanel1.FlowLayoutPanel.Controls.Count - 1) As Control
-        UiFlowLayoutPanel1.FlowLayoutPanel.Controls.CopyTo(old, 0)
-        UiFlowLayoutPanel1.FlowLayoutPanel.Controls.Clear()
-        For Each c In old
-            c.Dispose()
-        Next
-    End Sub
-
     Public Sub WriteValue() Implements BaseFrm.WriteValue
         If loadFailed Then Exit Sub
         Try
@@ -131,7 +122,7 @@ Public Class Frm_DataSet
         If res = MsgBoxResult.Ok Then
 
             ' Only the panel is cleared; the config changes when WriteValue runs.
-            ClearEntries()
+            ClearControls(UiFlowLayoutPanel1.FlowLayoutPanel.Controls)
         End If
     End Sub
 

@@ -107,12 +107,7 @@ Public Class Frm_DeviceSet
     Public Sub ReadValue() Implements BaseFrm.ReadValue
         loadFailed = False
         Try
-            Dim oldControls(UiFlowLayoutPanel1.FlowLayoutPanel.Controls.Count - 1) As Control
-            UiFlowLayoutPanel1.FlowLayoutPanel.Controls.CopyTo(oldControls, 0)
-            UiFlowLayoutPanel1.FlowLayoutPanel.Controls.Clear()
-            For Each oldCon In oldControls
-                oldCon.Dispose()
-            Next
+            ClearControls(UiFlowLayoutPanel1.FlowLayoutPanel.Controls)
             If BigConfig.Devices Is Nothing Then Exit Sub
             If BigConfig.Devices.Length = 0 Then Exit Sub
 

@@ -44,11 +44,7 @@ Partial Public Class Frm_Home
         ' Panels are emptied before tiles are added again, so repeated showings do not stack
         ' views. Each panel holds at most one view, and WriteValue reads only Controls(0).
         For Each OldPnl As Control In New Control() {Pnl1, Pnl2, Pnl3, Pnl4, Pnl5, pnl6, pnl7, pnl8, pnl9, pnl10, pnl11, pnl12, pnl13}
-            Dim OldViews(OldPnl.Controls.Count - 1) As Control
-            OldPnl.Controls.CopyTo(OldViews, 0)
-            For Each OldView As Control In OldViews
-                OldView.Dispose()
-            Next
+            ClearControls(OldPnl.Controls)
         Next
         Pnl1.Controls.Clear()
         Pnl2.Controls.Clear()

@@ -49,19 +49,10 @@ Public Class Frm_ModuleSet
         Return id
     End Function
 
-    Private Sub ClearCards()
-        Dim cards(UiFlowLayoutPanel1.FlowLayoutPanel.Controls.Count - 1) As Control
-        UiFlowLayoutPanel1.FlowLayoutPanel.Controls.CopyTo(cards, 0)
-        UiFlowLayoutPanel1.FlowLayoutPanel.Controls.Clear()
-        For Each c As Control In cards
-            c.Dispose()
-        Next
-    End Sub
-
     Public Sub ReadValue() Implements BaseFrm.ReadValue
         loadFailed = False
         Try
-            ClearCards()
+            ClearControls(UiFlowLayoutPanel1.FlowLayoutPanel.Controls)
 
             If BigConfig.Modules Is Nothing Then Return
             If BigConfig.Modules.Length = 0 Then Return
@@ -140,7 +131,7 @@ Public Class Frm_ModuleSet
     Private Sub UiSymbolButton2_Click(sender As Object, e As EventArgs) Handles UiSymbolButton2.Click
         If MsgBox(GetLangString(enum_LangStr.确定删除吗), MsgBoxStyle.OkCancel Or MsgBoxStyle.Information, GetLangString(enum_LangStr.提示)) = MsgBoxResult.Ok Then
             ' This clears only the cards. BigConfig changes only when WriteValue runs.
-            ClearCards()
+            ClearControls(UiFlowLayoutPanel1.FlowLayoutPanel.Controls)
         End If
     End Sub
 
