@@ -1,6 +1,54 @@
 Partial Class Frm_Home
     Inherits Sunny.UI.UIPage
 
+    Friend WithEvents UiPanel1 As Sunny.UI.UIPanel
+    Friend WithEvents UiFlowLayoutPanel1 As Sunny.UI.UIFlowLayoutPanel
+    Friend WithEvents UiLine1 As Sunny.UI.UILine
+    Friend WithEvents UiPanel2 As Sunny.UI.UIPanel
+    Friend WithEvents UiPanel3 As Sunny.UI.UIPanel
+    Friend WithEvents UiLine5 As Sunny.UI.UILine
+    Friend WithEvents UiLine4 As Sunny.UI.UILine
+    Friend WithEvents UiLine3 As Sunny.UI.UILine
+    Friend WithEvents UiLine2 As Sunny.UI.UILine
+    Friend WithEvents UiPanel7 As Sunny.UI.UIPanel
+    Friend WithEvents UiLine18 As Sunny.UI.UILine
+    Friend WithEvents UiLine19 As Sunny.UI.UILine
+    Friend WithEvents UiLine20 As Sunny.UI.UILine
+    Friend WithEvents UiLine21 As Sunny.UI.UILine
+    Friend WithEvents Label1 As Label
+    Friend WithEvents UiPanel6 As Sunny.UI.UIPanel
+    Friend WithEvents UiLine14 As Sunny.UI.UILine
+    Friend WithEvents UiLine15 As Sunny.UI.UILine
+    Friend WithEvents UiLine16 As Sunny.UI.UILine
+    Friend WithEvents UiLine17 As Sunny.UI.UILine
+    Friend WithEvents UiPanel5 As Sunny.UI.UIPanel
+    Friend WithEvents UiLine10 As Sunny.UI.UILine
+    Friend WithEvents UiLine11 As Sunny.UI.UILine
+    Friend WithEvents UiLine12 As Sunny.UI.UILine
+    Friend WithEvents UiLine13 As Sunny.UI.UILine
+    Friend WithEvents UiPanel4 As Sunny.UI.UIPanel
+    Friend WithEvents UiLine6 As Sunny.UI.UILine
+    Friend WithEvents UiLine7 As Sunny.UI.UILine
+    Friend WithEvents UiLine8 As Sunny.UI.UILine
+    Friend WithEvents UiLine9 As Sunny.UI.UILine
+    Friend WithEvents Pic6 As PictureBox
+    Friend WithEvents Pic5 As PictureBox
+    Friend WithEvents Pic4 As PictureBox
+    Friend WithEvents Pic3 As PictureBox
+    Friend WithEvents Pic2 As PictureBox
+    Friend WithEvents Pic1 As PictureBox
+    Friend WithEvents Pnl1 As Panel
+    Friend WithEvents Pnl5 As Panel
+    Friend WithEvents Pnl4 As Panel
+    Friend WithEvents Pnl3 As Panel
+    Friend WithEvents Pnl2 As Panel
+    Friend WithEvents UiPanel12 As Sunny.UI.UIPanel
+    Friend WithEvents pnl10 As Panel
+    Friend WithEvents UiLine38 As Sunny.UI.UILine
+    Friend WithEvents UiLine39 As Sunny.UI.UILine
+    Friend WithEvents UiLine40 As Sunny.UI.UILine
+    Friend WithEvents UiLine41 As Sunny.UI.UILine
+    Friend WithEvents UiPanel11 As Sunny.UI.UIPanel
     Friend WithEvents pnl9 As Panel
     Friend WithEvents UiLine34 As Sunny.UI.UILine
     Friend WithEvents UiLine35 As Sunny.UI.UILine
