@@ -4,12 +4,12 @@ Public Class Frm_EditHomeChart
     Dim dicID As New Dictionary(Of Integer, Integer)
     Private Sub Frm_AddRequest_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Linguister()
-        Dim denshu As New List(Of String)
+        Dim dataSetItems As New List(Of String)
         Dim des As New Dictionary(Of Integer, Integer)
         If BigConfig.DataSet IsNot Nothing Then
             Dim index As Integer
             For Each _d As _Dataset In BigConfig.DataSet
-                denshu.Add(_d.id & "-" & _d.title)
+                dataSetItems.Add(_d.id & "-" & _d.title)
                 ' des maps a dataset id to its combo index. Add throws if two datasets share an
                 ' id.
                 des.Add(_d.id, index)
@@ -17,7 +17,7 @@ Public Class Frm_EditHomeChart
                 index += 1
             Next
         End If
-        UiComboBox1.Items.AddRange(denshu.ToArray)
+        UiComboBox1.Items.AddRange(dataSetItems.ToArray)
         UiTextBox1.Text = ucd.homeSection3.title
         ' A type outside 0 to 4 keeps the designer's default picture.
         icoId = ucd.homeSection3.type
