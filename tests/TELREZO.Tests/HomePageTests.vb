@@ -69,7 +69,7 @@ Public Class HomePageTests
                 Dim load = Tile(Of UC_homeModule)(page, "pnl7")
                 Assert.Equal({enum_Ico.Load, 1}, {load.ModType, load.HowRow})
                 Dim chart = Tile(Of UC_homeCurve)(page, "pnl11")
-                Assert.Equal({"Yield", "2"}, {chart.homeSection3.title, CStr(chart.homeSection3.dataSetIds.Single())})
+                Assert.Equal({"Yield", "2", "4"}, {chart.homeSection3.title, CStr(chart.homeSection3.dataSetIds.Single()), CStr(chart.homeSection3.type)})
                 Assert.Equal(3, AllControls(page).OfType(Of UC_homeModule).Count() + AllControls(page).OfType(Of UC_homeCurve).Count())
                 Assert.Equal({"CO2", "1000t"}, {Ctl(Of Label)(page, "Label2").Text, Ctl(Of Label)(page, "Label3").Text})
                 Assert.Equal(1, BigConfig.Home.section2(0).computationId)
