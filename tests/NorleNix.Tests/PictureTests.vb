@@ -4,8 +4,8 @@ Public Class PictureTests
         Raise(pb, "OnMouse" & what, New MouseEventArgs(MouseButtons.Left, 1, x, y, 0))
     End Sub
 
-    ''' <summary>Paints cell (cx, cy) with a click, then presses OK.</summary>
-    Private Shared Function PaintCell(editor As Form, cell As Integer, cx As Integer, cy As Integer) As DialogResult
+    ''' <summary>Paints cell (cx, cy) with a click, presses the buttons named in more, then OK.</summary>
+    Private Shared Function PaintCell(editor As Form, cell As Integer, cx As Integer, cy As Integer, ParamArray more As String()) As DialogResult
         Dim result As DialogResult
         Run(Sub()
                 OnDialog(editor.GetType().Name, Sub(f)
@@ -13,6 +13,9 @@ Public Class PictureTests
                                                     Mouse(pb, "Down", cx * cell + 2, cy * cell + 2)
                                                     Mouse(pb, "Click", cx * cell + 2, cy * cell + 2)
                                                     Mouse(pb, "Up", cx * cell + 2, cy * cell + 2)
+                                                    For Each b In more
+                                                        Ctl(Of Button)(f, b).PerformClick()
+                                                    Next
                                                     Ctl(Of Button)(f, "Button2").PerformClick()
                                                 End Sub)
                 result = editor.ShowDialog()
@@ -50,5 +53,19 @@ Public Class PictureTests
         Assert.Equal(New Size(240, 128), pic.Size)
         Assert.Equal(Color.Black.ToArgb(), pic.GetPixel(200, 100).ToArgb())
         Assert.Equal(Color.Black.ToArgb(), pic.GetPixel(10, 20).ToArgb())
+    End Sub
+
+    <Fact>
+    Public Sub UndoAfterAShiftOrAnInversionGoesBackOneStep()
+        ' Undo, shift right, undo: the picture before the shift, not the undone stroke.
+        ModDefine.selectPic = Nothing
+        PaintCell(New Frm_EditPic, 8, 2, 3, "Button8", "Button5", "Button8")
+        Assert.Equal(Color.White.ToArgb(), ModDefine.selectPic.GetPixel(2, 3).ToArgb())
+        Assert.Equal(Color.White.ToArgb(), ModDefine.selectPic.GetPixel(3, 3).ToArgb())
+        ' Invert, undo: the picture before the inversion.
+        ModDefine.selectPic = New Bitmap(240, 128)
+        PaintCell(New Frm_EditPic95, 4, 10, 20, "Button10", "Button8")
+        Assert.Equal(Color.Black.ToArgb(), ModDefine.selectPic.GetPixel(10, 20).ToArgb())
+        Assert.Equal(Color.White.ToArgb(), ModDefine.selectPic.GetPixel(11, 20).ToArgb())
     End Sub
 End Class
