@@ -3,6 +3,8 @@ Imports System.Windows.Forms.VisualStyles.VisualStyleElement
 Public Class Frm_DataSet
     Implements BaseFrm
 
+    Private loadFailed As Boolean
+
     Private Sub Frm_PortSet_Load(sender As Object, e As EventArgs) Handles Me.Load
         UiFlowLayoutPanel1.RectSides = ToolStripStatusLabelBorderSides.None
     End Sub
@@ -83,8 +85,6 @@ Public Class Frm_DataSet
         UiFlowLayoutPanel1.FlowLayoutPanel.VerticalScroll.Value = 0
         UiFlowLayoutPanel1.FlowLayoutPanel.AutoScroll = True
     End Sub
-
-    Private loadFailed As Boolean
 
     Public Sub WriteValue() Implements BaseFrm.WriteValue
         If loadFailed Then Exit Sub

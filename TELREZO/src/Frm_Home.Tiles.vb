@@ -46,19 +46,6 @@ Partial Public Class Frm_Home
         For Each OldPnl As Control In New Control() {Pnl1, Pnl2, Pnl3, Pnl4, Pnl5, pnl6, pnl7, pnl8, pnl9, pnl10, pnl11, pnl12, pnl13}
             ClearControls(OldPnl.Controls)
         Next
-        Pnl1.Controls.Clear()
-        Pnl2.Controls.Clear()
-        Pnl3.Controls.Clear()
-        Pnl4.Controls.Clear()
-        Pnl5.Controls.Clear()
-        pnl6.Controls.Clear()
-        pnl7.Controls.Clear()
-        pnl8.Controls.Clear()
-        pnl9.Controls.Clear()
-        pnl10.Controls.Clear()
-        pnl11.Controls.Clear()
-        pnl12.Controls.Clear()
-        pnl13.Controls.Clear()
         ' A section1 entry gets a tile only if it exists and has at least one block. Entries 0 to
         ' 4 go to Pnl1 to Pnl5, and entries 5 to 9 go to pnl6 to pnl10 with HowRow = 1. Entries
         ' past index 9 are ignored.
