@@ -66,15 +66,15 @@ Public Class Frm_SystemSet
             ' Date comes from the date picker and time from the time picker. Milliseconds are
             ' dropped.
             BigConfig.System.timestamp = Common.GetTimeSpan(New DateTime(UiDatePicker1.Value.Year, UiDatePicker1.Value.Month, UiDatePicker1.Value.Day, UiTimePicker1.Value.Hour, UiTimePicker1.Value.Minute, UiTimePicker1.Value.Second))
-            ' CInt throws on empty or non-numeric text. Any fields assigned above keep their new
-            ' values, and those below keep their old ones.
-            BigConfig.System.password = CInt(UiTextBox1.Text)
             BigConfig.System.speakerEnable = UiSwitch1.Active
             BigConfig.System.proximitySensorEnable = UiSwitch2.Active
             BigConfig.System.autoBacklightEnable = UiSwitch3.Active
             BigConfig.System.manualBacklightValue = UiTrackBar1.Value
             ' Throws if nothing is selected, because SelectedIndex is -1.
             BigConfig.System.timeZoneId = TimeZone(UiComboBox2.SelectedIndex)
+            ' CInt throws on empty or non-numeric text, so the password is taken last: the fields
+            ' above keep their new values and only the password keeps its old one.
+            BigConfig.System.password = CInt(UiTextBox1.Text)
         Catch ex As Exception
             MsgBox("WriteValue Error", MsgBoxStyle.Information, GetLangString(enum_LangStr.提示))
         End Try

@@ -132,6 +132,26 @@ Public Class PortAndAboutTests
     End Sub
 
     <Fact>
+    Public Sub LeavingTheSystemPageWithAnEmptyPasswordStillStoresItsSwitchesBacklightAndTimeZone()
+        Dim main = StartMain()
+        Dim seen As New List(Of String)
+        Dim page = OpenPage(main, 9)
+        Run(Sub()
+                AnswerBox("OK", seen)
+                Ctl(Of TextBox)(page, "UiTextBox1").Text = ""
+                Ctl(Of CheckBox)(page, "UiSwitch1").Checked = False
+                Ctl(Of TrackBar)(page, "UiTrackBar1").Value = 70
+                Ctl(Of ComboBox)(page, "UiComboBox2").SelectedIndex = 3
+                main.Aside.SelectPage(0)
+                Assert.Equal({False, True}, {BigConfig.System.speakerEnable, BigConfig.System.proximitySensorEnable})
+                Assert.Equal(70, BigConfig.System.manualBacklightValue)
+                Assert.Equal(Mod_ParaSet.TimeZone(3), BigConfig.System.timeZoneId)
+                Assert.Equal(318, BigConfig.System.password)
+            End Sub)
+        Assert.Contains("WriteValue Error", seen.Single())
+    End Sub
+
+    <Fact>
     Public Sub AboutShowsTheVersionsOfAnOpenedFile()
         Dim main = StartMain()
         OpenPage(main, 0, Sub() BigConfig.About = New _About With {.model = "EMS-15", .softwareVersion = "1.2", .hardwareVersion = "3.4", .PD = "2024-05"})
